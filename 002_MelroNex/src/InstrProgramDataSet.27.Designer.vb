@@ -1,0 +1,476 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class InstrProgramDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class CVmuModulo15DataTable
+        Inherits Global.System.Data.TypedTableBase(Of CVmuModulo15Row)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnIDGruppo = MyBase.Columns("IDGruppo")
+            Me.columnm_ModuloPos = MyBase.Columns("m_ModuloPos")
+            Me.columnm_ModuleType = MyBase.Columns("m_ModuleType")
+            Me.columnm_Base00 = MyBase.Columns("m_Base00")
+            Me.columnm_Base01 = MyBase.Columns("m_Base01")
+            Me.columnm_Base02 = MyBase.Columns("m_Base02")
+            Me.columnm_Base03 = MyBase.Columns("m_Base03")
+            Me.columnm_Base04 = MyBase.Columns("m_Base04")
+            Me.columnm_Base05 = MyBase.Columns("m_Base05")
+            Me.columnm_Base06 = MyBase.Columns("m_Base06")
+            Me.columnm_Base07 = MyBase.Columns("m_Base07")
+            Me.columnm_Base08 = MyBase.Columns("m_Base08")
+            Me.columnm_Base09 = MyBase.Columns("m_Base09")
+            Me.columnm_Base0A = MyBase.Columns("m_Base0A")
+            Me.columnm_Base0B = MyBase.Columns("m_Base0B")
+            Me.columnm_Base0C = MyBase.Columns("m_Base0C")
+            Me.columnm_Base0D = MyBase.Columns("m_Base0D")
+            Me.columnm_Base0E = MyBase.Columns("m_Base0E")
+            Me.columnm_Base0F = MyBase.Columns("m_Base0F")
+            Me.columnm_Base10 = MyBase.Columns("m_Base10")
+            Me.columnm_Base11 = MyBase.Columns("m_Base11")
+            Me.columnm_Base12 = MyBase.Columns("m_Base12")
+            Me.columnm_Base13 = MyBase.Columns("m_Base13")
+            Me.columnm_Base14 = MyBase.Columns("m_Base14")
+            Me.columnm_Base15 = MyBase.Columns("m_Base15")
+            Me.columnm_Base16 = MyBase.Columns("m_Base16")
+            Me.columnm_Base17 = MyBase.Columns("m_Base17")
+            Me.columnm_Base18 = MyBase.Columns("m_Base18")
+            Me.columnm_Base19 = MyBase.Columns("m_Base19")
+            Me.columnm_Base1A = MyBase.Columns("m_Base1A")
+            Me.columnm_Base1B = MyBase.Columns("m_Base1B")
+            Me.columnm_Base1C = MyBase.Columns("m_Base1C")
+            Me.columnm_Base1D = MyBase.Columns("m_Base1D")
+            Me.columnm_Base1E = MyBase.Columns("m_Base1E")
+            Me.columnm_Base1F = MyBase.Columns("m_Base1F")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnIDGruppo = New Global.System.Data.DataColumn("IDGruppo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIDGruppo)
+            Me.columnm_ModuloPos = New Global.System.Data.DataColumn("m_ModuloPos", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_ModuloPos)
+            Me.columnm_ModuleType = New Global.System.Data.DataColumn("m_ModuleType", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_ModuleType)
+            Me.columnm_Base00 = New Global.System.Data.DataColumn("m_Base00", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base00)
+            Me.columnm_Base01 = New Global.System.Data.DataColumn("m_Base01", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base01)
+            Me.columnm_Base02 = New Global.System.Data.DataColumn("m_Base02", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base02)
+            Me.columnm_Base03 = New Global.System.Data.DataColumn("m_Base03", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base03)
+            Me.columnm_Base04 = New Global.System.Data.DataColumn("m_Base04", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base04)
+            Me.columnm_Base05 = New Global.System.Data.DataColumn("m_Base05", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base05)
+            Me.columnm_Base06 = New Global.System.Data.DataColumn("m_Base06", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base06)
+            Me.columnm_Base07 = New Global.System.Data.DataColumn("m_Base07", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base07)
+            Me.columnm_Base08 = New Global.System.Data.DataColumn("m_Base08", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base08)
+            Me.columnm_Base09 = New Global.System.Data.DataColumn("m_Base09", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base09)
+            Me.columnm_Base0A = New Global.System.Data.DataColumn("m_Base0A", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base0A)
+            Me.columnm_Base0B = New Global.System.Data.DataColumn("m_Base0B", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base0B)
+            Me.columnm_Base0C = New Global.System.Data.DataColumn("m_Base0C", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base0C)
+            Me.columnm_Base0D = New Global.System.Data.DataColumn("m_Base0D", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base0D)
+            Me.columnm_Base0E = New Global.System.Data.DataColumn("m_Base0E", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base0E)
+            Me.columnm_Base0F = New Global.System.Data.DataColumn("m_Base0F", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base0F)
+            Me.columnm_Base10 = New Global.System.Data.DataColumn("m_Base10", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base10)
+            Me.columnm_Base11 = New Global.System.Data.DataColumn("m_Base11", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base11)
+            Me.columnm_Base12 = New Global.System.Data.DataColumn("m_Base12", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base12)
+            Me.columnm_Base13 = New Global.System.Data.DataColumn("m_Base13", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base13)
+            Me.columnm_Base14 = New Global.System.Data.DataColumn("m_Base14", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base14)
+            Me.columnm_Base15 = New Global.System.Data.DataColumn("m_Base15", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base15)
+            Me.columnm_Base16 = New Global.System.Data.DataColumn("m_Base16", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base16)
+            Me.columnm_Base17 = New Global.System.Data.DataColumn("m_Base17", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base17)
+            Me.columnm_Base18 = New Global.System.Data.DataColumn("m_Base18", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base18)
+            Me.columnm_Base19 = New Global.System.Data.DataColumn("m_Base19", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base19)
+            Me.columnm_Base1A = New Global.System.Data.DataColumn("m_Base1A", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base1A)
+            Me.columnm_Base1B = New Global.System.Data.DataColumn("m_Base1B", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base1B)
+            Me.columnm_Base1C = New Global.System.Data.DataColumn("m_Base1C", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base1C)
+            Me.columnm_Base1D = New Global.System.Data.DataColumn("m_Base1D", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base1D)
+            Me.columnm_Base1E = New Global.System.Data.DataColumn("m_Base1E", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base1E)
+            Me.columnm_Base1F = New Global.System.Data.DataColumn("m_Base1F", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_Base1F)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
+            Me.columnID.AutoIncrement = true
+            Me.columnID.AutoIncrementSeed = -1
+            Me.columnID.AutoIncrementStep = -1
+            Me.columnID.AllowDBNull = false
+            Me.columnID.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewCVmuModulo15Row() As CVmuModulo15Row
+            Return CType(Me.NewRow,CVmuModulo15Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CVmuModulo15Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CVmuModulo15Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent CVmuModulo15RowChanged(Me, New CVmuModulo15RowChangeEvent(CType(e.Row,CVmuModulo15Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent CVmuModulo15RowChanging(Me, New CVmuModulo15RowChangeEvent(CType(e.Row,CVmuModulo15Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent CVmuModulo15RowDeleted(Me, New CVmuModulo15RowChangeEvent(CType(e.Row,CVmuModulo15Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent CVmuModulo15RowDeleting(Me, New CVmuModulo15RowChangeEvent(CType(e.Row,CVmuModulo15Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveCVmuModulo15Row(ByVal row As CVmuModulo15Row)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As InstrProgramDataSet = New InstrProgramDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "CVmuModulo15DataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class CVmuMPVParameterDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CVmuMPVParameterRow)
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnIDGruppo As Global.System.Data.DataColumn
+        
+        Private columnm_PVMaximumPower As Global.System.Data.DataColumn
+        
+        Private columnm_PVPRef As Global.System.Data.DataColumn
+        
+        Private columnm_PVTotalArea As Global.System.Data.DataColumn
+        
+        Private columnm_PVPowerTempCoeff As Global.System.Data.DataColumn
+        
+        Private columnm_PVNominalWorkCellTemp As Global.System.Data.DataColumn
+        
+        Private columnm_PVOtherPowerLoss As Global.System.Data.DataColumn
+        
+        Private columnm_StringControlWindowAlarm As Global.System.Data.DataColumn
+        
+        Private columnm_DCACEfficiencyAlarmLink As Global.System.Data.DataColumn
+        
+        Private columnm_SetPoint1 As Global.System.Data.DataColumn
+        
+        Private columnm_SetPoint2 As Global.System.Data.DataColumn
+        
+        Private columnm_Delay As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CVmuMPVParameter"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDGruppoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIDGruppo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_PVMaximumPowerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_PVMaximumPower
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_PVPRefColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_PVPRef
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_PVTotalAreaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_PVTotalArea
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_PVPowerTempCoeffColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_PVPowerTempCoeff
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_PVNominalWorkCellTempColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_PVNominalWorkCellTemp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_PVOtherPowerLossColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_PVOtherPowerLoss
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_StringControlWindowAlarmColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_StringControlWindowAlarm
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_DCACEfficiencyAlarmLinkColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_DCACEfficiencyAlarmLink
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_SetPoint1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_SetPoint1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_SetPoint2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_SetPoint2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property m_DelayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_Delay
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CVmuMPVParameterRow
+            Get
+                Return CType(Me.Rows(index),CVmuMPVParameterRow)
+            End Get
+        End Property
+        
+        Public Event CVmuMPVParameterRowChanging As CVmuMPVParameterRowChangeEventHandler
+        
+        Public Event CVmuMPVParameterRowChanged As CVmuMPVParameterRowChangeEventHandler
+        
+        Public Event CVmuMPVParameterRowDeleting As CVmuMPVParameterRowChangeEventHandler
+        
+        Public Event CVmuMPVParameterRowDeleted As CVmuMPVParameterRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddCVmuMPVParameterRow(ByVal row As CVmuMPVParameterRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddCVmuMPVParameterRow(ByVal parentCGruppoMasterRowByCGruppoVMUCVmuMPVParameter As CGruppoMasterRow, ByVal m_PVMaximumPower As Short, ByVal m_PVPRef As Short, ByVal m_PVTotalArea As Short, ByVal m_PVPowerTempCoeff As Short, ByVal m_PVNominalWorkCellTemp As Short, ByVal m_PVOtherPowerLoss As Short, ByVal m_StringControlWindowAlarm As Short, ByVal m_DCACEfficiencyAlarmLink As Short, ByVal m_SetPoint1 As Short, ByVal m_SetPoint2 As Short, ByVal m_Delay As Short) As CVmuMPVParameterRow
+            Dim rowCVmuMPVParameterRow As CVmuMPVParameterRow = CType(Me.NewRow,CVmuMPVParameterRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, m_PVMaximumPower, m_PVPRef, m_PVTotalArea, m_PVPowerTempCoeff, m_PVNominalWorkCellTemp, m_PVOtherPowerLoss, m_StringControlWindowAlarm, m_DCACEfficiencyAlarmLink, m_SetPoint1, m_SetPoint2, m_Delay}
+            If (Not (parentCGruppoMasterRowByCGruppoVMUCVmuMPVParameter) Is Nothing) Then
+                columnValuesArray(1) = parentCGruppoMasterRowByCGruppoVMUCVmuMPVParameter(0)
+            End If
+            rowCVmuMPVParameterRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCVmuMPVParameterRow)
+            Return rowCVmuMPVParameterRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByID(ByVal ID As Integer) As CVmuMPVParameterRow
+            Return CType(Me.Rows.Find(New Object() {ID}),CVmuMPVParameterRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As CVmuMPVParameterDataTable = CType(MyBase.Clone,CVmuMPVParameterDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CVmuMPVParameterDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnIDGruppo = MyBase.Columns("IDGruppo")
+            Me.columnm_PVMaximumPower = MyBase.Columns("m_PVMaximumPower")
+            Me.columnm_PVPRef = MyBase.Columns("m_PVPRef")
+            Me.columnm_PVTotalArea = MyBase.Columns("m_PVTotalArea")
+            Me.columnm_PVPowerTempCoeff = MyBase.Columns("m_PVPowerTempCoeff")
+            Me.columnm_PVNominalWorkCellTemp = MyBase.Columns("m_PVNominalWorkCellTemp")
+            Me.columnm_PVOtherPowerLoss = MyBase.Columns("m_PVOtherPowerLoss")
+            Me.columnm_StringControlWindowAlarm = MyBase.Columns("m_StringControlWindowAlarm")
+            Me.columnm_DCACEfficiencyAlarmLink = MyBase.Columns("m_DCACEfficiencyAlarmLink")
+            Me.columnm_SetPoint1 = MyBase.Columns("m_SetPoint1")
+            Me.columnm_SetPoint2 = MyBase.Columns("m_SetPoint2")
+            Me.columnm_Delay = MyBase.Columns("m_Delay")
+        End Sub
+        
+    End Class
+    
+End Class
