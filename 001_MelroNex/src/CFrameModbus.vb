@@ -69,15 +69,15 @@ Public Class CFrameModbus
     Public Sub ReadMultipleWord(ByVal networkAdd As Short, ByVal Addr As Short, ByVal nWord As Short)
 
         ReDim m_RequestFrame(5)
-        m_RequestFrame(0) = CWelneRelGlobal.LoByte(networkAdd)
+        m_RequestFrame(0) = CTortalorClassGlobal.LoByte(networkAdd)
         ' Function code 4. The expected reply is address, function code, byte count, then two
         ' bytes per word: 10 words give 10 * 2 + 3 = 23 bytes before the link adds its own
         ' bytes.
         m_RequestFrame(1) = 4
-        m_RequestFrame(2) = CWelneRelGlobal.HiByte(Addr)
-        m_RequestFrame(3) = CWelneRelGlobal.LoByte(Addr)
-        m_RequestFrame(4) = CWelneRelGlobal.HiByte(nWord)
-        m_RequestFrame(5) = CWelneRelGlobal.LoByte(nWord)
+        m_RequestFrame(2) = CTortalorClassGlobal.HiByte(Addr)
+        m_RequestFrame(3) = CTortalorClassGlobal.LoByte(Addr)
+        m_RequestFrame(4) = CTortalorClassGlobal.HiByte(nWord)
+        m_RequestFrame(5) = CTortalorClassGlobal.LoByte(nWord)
 
         PrepareSendingFrame(CType(nWord * 2 + 3, Short))
 
@@ -92,12 +92,12 @@ Public Class CFrameModbus
     Public Sub ReadWord(ByVal networkAdd As Short, ByVal Addr As Short)
 
         ReDim m_RequestFrame(5)
-        m_RequestFrame(0) = CWelneRelGlobal.LoByte(networkAdd)
+        m_RequestFrame(0) = CTortalorClassGlobal.LoByte(networkAdd)
         ' Function code 3 with the quantity fixed at one word. The reply is address, function
         ' code, byte count and one word, hence 5 bytes.
         m_RequestFrame(1) = 3
-        m_RequestFrame(2) = CWelneRelGlobal.HiByte(Addr)
-        m_RequestFrame(3) = CWelneRelGlobal.LoByte(Addr)
+        m_RequestFrame(2) = CTortalorClassGlobal.HiByte(Addr)
+        m_RequestFrame(3) = CTortalorClassGlobal.LoByte(Addr)
         m_RequestFrame(4) = 0
         m_RequestFrame(5) = 1
 
@@ -118,13 +118,13 @@ Public Class CFrameModbus
         ' An upper bound of nWord * 2 + 6 gives 7 header bytes plus the data, so 2 words make
         ' an 11-byte request.
         ReDim m_RequestFrame(nWord * 2 + 6)
-        m_RequestFrame(0) = CWelneRelGlobal.LoByte(networkAdd)
+        m_RequestFrame(0) = CTortalorClassGlobal.LoByte(networkAdd)
         m_RequestFrame(1) = 16
-        m_RequestFrame(2) = CWelneRelGlobal.HiByte(Addr)
-        m_RequestFrame(3) = CWelneRelGlobal.LoByte(Addr)
-        m_RequestFrame(4) = CWelneRelGlobal.HiByte(nWord)
-        m_RequestFrame(5) = CWelneRelGlobal.LoByte(nWord)
-        m_RequestFrame(6) = CWelneRelGlobal.LoByte(nWord * 2)
+        m_RequestFrame(2) = CTortalorClassGlobal.HiByte(Addr)
+        m_RequestFrame(3) = CTortalorClassGlobal.LoByte(Addr)
+        m_RequestFrame(4) = CTortalorClassGlobal.HiByte(nWord)
+        m_RequestFrame(5) = CTortalorClassGlobal.LoByte(nWord)
+        m_RequestFrame(6) = CTortalorClassGlobal.LoByte(nWord * 2)
 
         ' ab must hold at least nWord * 2 bytes, otherwise Array.Copy throws.
         Array.Copy(ab, 0, m_RequestFrame, 7, nWord * 2)
@@ -145,12 +145,12 @@ Public Class CFrameModbus
     Public Sub WriteWord(ByVal networkAdd As Short, ByVal Addr As Short, ByVal value As Short)
 
         ReDim m_RequestFrame(5)
-        m_RequestFrame(0) = CWelneRelGlobal.LoByte(networkAdd)
+        m_RequestFrame(0) = CTortalorClassGlobal.LoByte(networkAdd)
         m_RequestFrame(1) = 6
-        m_RequestFrame(2) = CWelneRelGlobal.HiByte(Addr)
-        m_RequestFrame(3) = CWelneRelGlobal.LoByte(Addr)
-        m_RequestFrame(4) = CWelneRelGlobal.HiByte(value)
-        m_RequestFrame(5) = CWelneRelGlobal.LoByte(value)
+        m_RequestFrame(2) = CTortalorClassGlobal.HiByte(Addr)
+        m_RequestFrame(3) = CTortalorClassGlobal.LoByte(Addr)
+        m_RequestFrame(4) = CTortalorClassGlobal.HiByte(value)
+        m_RequestFrame(5) = CTortalorClassGlobal.LoByte(value)
 
         ' The reply to function 6 echoes the whole 6-byte request.
         PrepareSendingFrame(CType(6, Short))
@@ -169,18 +169,18 @@ Public Class CFrameModbus
 
         ReDim m_RequestFrame(9)
 
-        m_RequestFrame(0) = CWelneRelGlobal.LoByte(networkAdd)
+        m_RequestFrame(0) = CTortalorClassGlobal.LoByte(networkAdd)
         m_RequestFrame(1) = 20
         ' Function 20 sub-request: byte count 7 covers reference type, file number, record
         ' number and record length (1 + 2 + 2 + 2), and the reference type is always 6.
         m_RequestFrame(2) = 7
         m_RequestFrame(3) = 6
-        m_RequestFrame(4) = CWelneRelGlobal.HiByte(FileNum)
-        m_RequestFrame(5) = CWelneRelGlobal.LoByte(FileNum)
-        m_RequestFrame(6) = CWelneRelGlobal.HiByte(RecNum)
-        m_RequestFrame(7) = CWelneRelGlobal.LoByte(RecNum)
-        m_RequestFrame(8) = CWelneRelGlobal.HiByte(NumWordPerRecord)
-        m_RequestFrame(9) = CWelneRelGlobal.LoByte(NumWordPerRecord)
+        m_RequestFrame(4) = CTortalorClassGlobal.HiByte(FileNum)
+        m_RequestFrame(5) = CTortalorClassGlobal.LoByte(FileNum)
+        m_RequestFrame(6) = CTortalorClassGlobal.HiByte(RecNum)
+        m_RequestFrame(7) = CTortalorClassGlobal.LoByte(RecNum)
+        m_RequestFrame(8) = CTortalorClassGlobal.HiByte(NumWordPerRecord)
+        m_RequestFrame(9) = CTortalorClassGlobal.LoByte(NumWordPerRecord)
 
         ' The reply is address, function code, data length, sub-response length and reference
         ' type, then the record words. 4 words give 5 + 8 = 13 bytes.
@@ -217,7 +217,7 @@ Public Class CFrameModbus
         ' The last two bytes are the transmitted CRC and the rest is what it covers, so this
         ' applies to serial frames only. A buffer shorter than two bytes makes the index
         ' negative and throws.
-        CRC_Ricevuto = CWelneRelGlobal.MakeUShort(buffer(buffer.Length - 2), buffer(buffer.Length - 1))
+        CRC_Ricevuto = CTortalorClassGlobal.MakeUShort(buffer(buffer.Length - 2), buffer(buffer.Length - 1))
 
         CRC_Calcolato = Calcolo_CRC(buffer, buffer.Length - 2)
 
@@ -282,8 +282,8 @@ Public Class CFrameModbus
             Dim crc As UShort = Calcolo_CRC(m_RequestFrame, m_RequestFrame.Length)
             Array.Copy(m_RequestFrame, 0, m_SendingFrame, 0, m_RequestFrame.Length)
             ' The CRC goes low byte first, the order Modbus RTU uses on the line.
-            m_SendingFrame(m_SendingFrame.Length - 2) = CWelneRelGlobal.LoByte(crc)
-            m_SendingFrame(m_SendingFrame.Length - 1) = CWelneRelGlobal.HiByte(crc)
+            m_SendingFrame(m_SendingFrame.Length - 2) = CTortalorClassGlobal.LoByte(crc)
+            m_SendingFrame(m_SendingFrame.Length - 1) = CTortalorClassGlobal.HiByte(crc)
 
             m_BytesToSend = m_SendingFrame.Length
             ' The reply carries its own 2-byte CRC.
@@ -302,8 +302,8 @@ Public Class CFrameModbus
             m_SendingFrame(3) = 0
             ' The length field counts the bytes after the header, i.e. the whole request. A
             ' 6-byte ReadWord request gives length 6 and a 12-byte frame.
-            m_SendingFrame(4) = CWelneRelGlobal.HiByte(m_RequestFrame.Length)
-            m_SendingFrame(5) = CWelneRelGlobal.LoByte(m_RequestFrame.Length)
+            m_SendingFrame(4) = CTortalorClassGlobal.HiByte(m_RequestFrame.Length)
+            m_SendingFrame(5) = CTortalorClassGlobal.LoByte(m_RequestFrame.Length)
             Array.Copy(m_RequestFrame, 0, m_SendingFrame, 6, m_RequestFrame.Length)
 
             m_BytesToSend = m_SendingFrame.Length

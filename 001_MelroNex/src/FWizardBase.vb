@@ -59,14 +59,14 @@ Public Class FWizardBase
     Private Sub FWizardBase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' These captions replace the designer texts on every load.
-        cmdEnd.Text = CWelneRelGlobal.ResourcesString("tfEndButton")
-        cmdNext.Text = CWelneRelGlobal.ResourcesString("tfNextButton")
-        cmdBack.Text = CWelneRelGlobal.ResourcesString("tfBackButton")
-        cmdCancel.Text = CWelneRelGlobal.ResourcesString("tfCancelButton")
-        cmdDialogCancel.Text = CWelneRelGlobal.ResourcesString("tfCancelButton")
-        cmdDialogOK.Text = CWelneRelGlobal.ResourcesString("tfOKButton")
+        cmdEnd.Text = CTortalorClassGlobal.ResourcesString("tfEndButton")
+        cmdNext.Text = CTortalorClassGlobal.ResourcesString("tfNextButton")
+        cmdBack.Text = CTortalorClassGlobal.ResourcesString("tfBackButton")
+        cmdCancel.Text = CTortalorClassGlobal.ResourcesString("tfCancelButton")
+        cmdDialogCancel.Text = CTortalorClassGlobal.ResourcesString("tfCancelButton")
+        cmdDialogOK.Text = CTortalorClassGlobal.ResourcesString("tfOKButton")
         'Carica i testi dei controlli
-        CWelneRelGlobal.LoadControlCaption(Me)
+        CTortalorClassGlobal.LoadControlCaption(Me)
 
         OnLoad(sender, e)
     End Sub

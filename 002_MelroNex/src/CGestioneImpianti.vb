@@ -202,7 +202,7 @@ Friend Class CGestioneImpianti
         ' The copy takes the next free network address and advances the counter for the next copy.
         m_DatiGruppoMaster.NetworkAdd = m_DatiGruppoMaster.NextNetworkAdd
         m_DatiGruppoMaster.NextNetworkAdd = CShort(m_DatiGruppoMaster.NextNetworkAdd + 1)
-        m_DatiGruppoMaster.NomeGruppo = String.Format(CWelneRelGlobal.ResourcesString("tmCopyGruppo"), m_DatiGruppoMaster.RealNetworkAdd)
+        m_DatiGruppoMaster.NomeGruppo = String.Format(CTortalorClassGlobal.ResourcesString("tmCopyGruppo"), m_DatiGruppoMaster.RealNetworkAdd)
         m_DatiGruppoMaster.DataVariazione = Now.ToShortDateString
         m_DatiGruppoMaster.DownloadToVMU = True
         LoadDataFromDBInstr(SourceIDGruppo)

@@ -61,7 +61,7 @@ Public Class CGruppoMasterVariable
     ''' data arrives, columns 1 to 6 show the no-value text.
     ''' </summary>
     Sub New(ByVal IDGruppo As Integer, ByVal Indice As Integer)
-        m_TextCol(0) = CWelneRelGlobal.ResourcesString("tmTotalVMU_S")
+        m_TextCol(0) = CTortalorClassGlobal.ResourcesString("tmTotalVMU_S")
         m_TextCol(1) = ViewVariableConst.VARIABLE_NORMAL + ViewVariableConst.TEXT_NO_VALUE
         m_TextCol(2) = ViewVariableConst.VARIABLE_NORMAL + ViewVariableConst.TEXT_NO_VALUE
         m_TextCol(3) = ViewVariableConst.VARIABLE_NORMAL + ViewVariableConst.TEXT_NO_VALUE
@@ -92,7 +92,7 @@ Public Class CGruppoMasterVariable
         m_VMU_MVariable.AzzeraValoriModulo()
         m_VMU_PVariable.AzzeraValoriModulo()
         'Text labels
-        m_TextCol(0) = CWelneRelGlobal.ResourcesString("tmTotalVMU_S")
+        m_TextCol(0) = CTortalorClassGlobal.ResourcesString("tmTotalVMU_S")
         m_TextCol(1) = ViewVariableConst.TEXT_NO_VALUE
         m_TextCol(2) = ViewVariableConst.TEXT_NO_VALUE
         m_TextCol(3) = ViewVariableConst.TEXT_NO_VALUE
@@ -328,9 +328,9 @@ Public Class CGruppoMasterVariable
         ' reported. Any positive total shows the alarm colours; zero or below shows OK.
         If (m_VmuMMainParameter.StringControlFunction <> eStringControlFunction.StringControlDisabled) And (m_ControlloStringaTotale <> ViewVariableConst.VALUE_NOT_PRESENT) Then
             If (m_ControlloStringaTotale > 0) Then
-                m_TextCol(2) = ViewVariableConst.VARIABLE_ALARM + CWelneRelGlobal.ResourcesString("tmStringControlStatusAlarm")
+                m_TextCol(2) = ViewVariableConst.VARIABLE_ALARM + CTortalorClassGlobal.ResourcesString("tmStringControlStatusAlarm")
             Else
-                m_TextCol(2) = ViewVariableConst.VARIABLE_NORMAL + CWelneRelGlobal.ResourcesString("tmStringControlStatusOK")
+                m_TextCol(2) = ViewVariableConst.VARIABLE_NORMAL + CTortalorClassGlobal.ResourcesString("tmStringControlStatusOK")
             End If
         End If
         m_TextCol(1) = ViewVariableConst.VARIABLE_NORMAL

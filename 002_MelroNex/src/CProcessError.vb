@@ -13,10 +13,10 @@ Imports System.Diagnostics
 ''' del download automatico.
 ''' </summary>
 Public Class CProcessError
-    Private Shared m_CommuncicationType As CommType = CommType.Serial
+    Private Shared m_CommuncicationType As CommType = CommType.Rs232
 
     Public Shared Sub SetSerialComm()
-        m_CommuncicationType = CommType.Serial
+        m_CommuncicationType = CommType.Rs232
     End Sub
 
     ''' <summary>
@@ -56,7 +56,7 @@ Public Class CProcessError
 
         ' The resource string takes {0} plant name, {1} short date and {2} long time, both in the
         ' current culture.
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmStartDownloadNetwork"), _
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmStartDownloadNetwork"), _
         NomeImpianto, DateTime.Now.ToString("d"), DateTime.Now.ToString("T")))
         ' Close flushes the writer and closes the underlying file, so each call leaves the file
         ' free for the next one.
@@ -70,7 +70,7 @@ Public Class CProcessError
         sw = New StreamWriter(StreamLog)
         StreamLog.Seek(0, SeekOrigin.End)
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmEndDownloadNetwork"), _
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmEndDownloadNetwork"), _
             NomeImpianto, DateTime.Now.ToString("d"), DateTime.Now.ToString("T")))
         sw.Close()
     End Sub
@@ -87,7 +87,7 @@ Public Class CProcessError
         sw = New StreamWriter(StreamLog)
         StreamLog.Seek(0, SeekOrigin.End)
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmDeleteLogText"), _
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmDeleteLogText"), _
             DateTime.Now.ToString("d"), DateTime.Now.ToString("T")))
         sw.Close()
     End Sub
@@ -105,8 +105,8 @@ Public Class CProcessError
 
         ' All per-group entries share the tmHeaderLineError format: {0} group name, {1} network
         ' address, {2} step text. The methods below differ only in the resource key used for {2}.
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
-            NetworkAdd, CWelneRelGlobal.ResourcesString("tmErrorPasswordFiletext")))
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
+            NetworkAdd, CTortalorClassGlobal.ResourcesString("tmErrorPasswordFiletext")))
         sw.Close()
     End Sub
 
@@ -118,8 +118,8 @@ Public Class CProcessError
         sw = New StreamWriter(StreamLog)
         StreamLog.Seek(0, SeekOrigin.End)
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
-            NetworkAdd, CWelneRelGlobal.ResourcesString("tmErrorCommFiletext")))
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
+            NetworkAdd, CTortalorClassGlobal.ResourcesString("tmErrorCommFiletext")))
         sw.Close()
     End Sub
 
@@ -130,8 +130,8 @@ Public Class CProcessError
         sw = New StreamWriter(StreamLog)
         StreamLog.Seek(0, SeekOrigin.End)
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
-               NetworkAdd, CWelneRelGlobal.ResourcesString("tmStartDownloadFiletext")))
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
+               NetworkAdd, CTortalorClassGlobal.ResourcesString("tmStartDownloadFiletext")))
         sw.Close()
     End Sub
     Public Shared Sub StepEndOKDownloadFile(ByVal NomeGruppo As String, ByVal NetworkAdd As Integer)
@@ -141,8 +141,8 @@ Public Class CProcessError
         sw = New StreamWriter(StreamLog)
         StreamLog.Seek(0, SeekOrigin.End)
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
-               NetworkAdd, CWelneRelGlobal.ResourcesString("tmEndOKDownloadFiletext")))
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
+               NetworkAdd, CTortalorClassGlobal.ResourcesString("tmEndOKDownloadFiletext")))
         sw.Close()
     End Sub
     Public Shared Sub StepEndErrorDownloadFile(ByVal NomeGruppo As String, ByVal NetworkAdd As Integer)
@@ -152,8 +152,8 @@ Public Class CProcessError
         sw = New StreamWriter(StreamLog)
         StreamLog.Seek(0, SeekOrigin.End)
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
-               NetworkAdd, CWelneRelGlobal.ResourcesString("tmEndErrorDownloadFiletext")))
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
+               NetworkAdd, CTortalorClassGlobal.ResourcesString("tmEndErrorDownloadFiletext")))
         sw.Close()
     End Sub
     Public Shared Sub StepEndCancelDownloadFile(ByVal NomeGruppo As String, ByVal NetworkAdd As Integer)
@@ -164,8 +164,8 @@ Public Class CProcessError
         StreamLog.Seek(0, SeekOrigin.End)
 
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
-               NetworkAdd, CWelneRelGlobal.ResourcesString("tmEndCancelDownloadFiletext")))
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
+               NetworkAdd, CTortalorClassGlobal.ResourcesString("tmEndCancelDownloadFiletext")))
         sw.Close()
     End Sub
 
@@ -177,8 +177,8 @@ Public Class CProcessError
         sw = New StreamWriter(StreamLog)
         StreamLog.Seek(0, SeekOrigin.End)
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
-               NetworkAdd, CWelneRelGlobal.ResourcesString("tmStartResetFiletext")))
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
+               NetworkAdd, CTortalorClassGlobal.ResourcesString("tmStartResetFiletext")))
         sw.Close()
     End Sub
     Public Shared Sub StepEndErrorReset(ByVal NomeGruppo As String, ByVal NetworkAdd As Integer)
@@ -188,8 +188,8 @@ Public Class CProcessError
         sw = New StreamWriter(StreamLog)
         StreamLog.Seek(0, SeekOrigin.End)
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
-               NetworkAdd, CWelneRelGlobal.ResourcesString("tmEndErrorResetFiletext")))
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
+               NetworkAdd, CTortalorClassGlobal.ResourcesString("tmEndErrorResetFiletext")))
         sw.Close()
     End Sub
 
@@ -200,8 +200,8 @@ Public Class CProcessError
         sw = New StreamWriter(StreamLog)
         StreamLog.Seek(0, SeekOrigin.End)
 
-        sw.WriteLine(String.Format(CWelneRelGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
-               NetworkAdd, CWelneRelGlobal.ResourcesString("tmEndOKResetFiletext")))
+        sw.WriteLine(String.Format(CTortalorClassGlobal.ResourcesString("tmHeaderLineError"), NomeGruppo, _
+               NetworkAdd, CTortalorClassGlobal.ResourcesString("tmEndOKResetFiletext")))
         sw.Close()
     End Sub
 End Class

@@ -1,4 +1,4 @@
-Imports MelroNex.CDellaClassGlobal
+Imports MelroNex.CTortalorClassGlobal
 Imports System.Data.OleDb
 Imports System.IO
 

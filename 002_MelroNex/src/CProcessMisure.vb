@@ -41,7 +41,7 @@ Public Class CProcessMisure
     Private m_AdapterVMUS(15) As OleDbDataAdapter
     Private m_DataSetVMUS(15) As DataSet
 
-    Private BaseSheetVMUSName As String = CDellaClassGlobal.ResourcesString("tmSheetNameModulo")
+    Private BaseSheetVMUSName As String = CTortalorClassGlobal.ResourcesString("tmSheetNameModulo")
 
 
 #End Region
@@ -60,18 +60,18 @@ Public Class CProcessMisure
         If nomeGruppo = "" Then
             ' With no group name, the default is built from the network address padded to two
             ' digits; address 5 gives "05".
-            strNomeGruppo = String.Format(CDellaClassGlobal.ResourcesString("tmBaseNomeGruppo"), fi.NetworkAdd.ToString("00"))
+            strNomeGruppo = String.Format(CTortalorClassGlobal.ResourcesString("tmBaseNomeGruppo"), fi.NetworkAdd.ToString("00"))
         Else
             strNomeGruppo = nomeGruppo
         End If
-        strDate = CDellaClassGlobal.GetDateForFileName(Microsoft.VisualBasic.Now.ToShortDateString)
-        strTime = CDellaClassGlobal.GetDateForFileName(Microsoft.VisualBasic.Now.ToLongTimeString)
+        strDate = CTortalorClassGlobal.GetDateForFileName(Microsoft.VisualBasic.Now.ToShortDateString)
+        strTime = CTortalorClassGlobal.GetDateForFileName(Microsoft.VisualBasic.Now.ToLongTimeString)
 
         If bGruppoSingolo Then
             If fdm.DataFileNameMode = 1 Then
                 m_FileDestDatiXLS = fdm.FileNameData
             Else
-                m_FileDestDatiXLS = String.Format(CDellaClassGlobal.ResourcesString("tmBaseNomeFileDati"), strNomeGruppo, strDate)
+                m_FileDestDatiXLS = String.Format(CTortalorClassGlobal.ResourcesString("tmBaseNomeFileDati"), strNomeGruppo, strDate)
             End If
         Else
             If fdm.DataFileNameMode = 1 Then
@@ -80,7 +80,7 @@ Public Class CProcessMisure
                 fdm.FileNameData = System.IO.Path.GetFileNameWithoutExtension(fdm.FileNameData)
                 m_FileDestDatiXLS = String.Format("{0}_{1}_{2}", fdm.FileNameData, strNomeGruppo, strDate)
             Else
-                m_FileDestDatiXLS = String.Format(CDellaClassGlobal.ResourcesString("tmBaseNomeFileDati"), strNomeGruppo, strDate)
+                m_FileDestDatiXLS = String.Format(CTortalorClassGlobal.ResourcesString("tmBaseNomeFileDati"), strNomeGruppo, strDate)
             End If
         End If
 
@@ -90,7 +90,7 @@ Public Class CProcessMisure
 
         ' The binary file name uses date and time, not the group name. Two downloads on the same
         ' day therefore get different files, down to the resolution of the time string.
-        m_FileDestDatiBIN = String.Format(CDellaClassGlobal.ResourcesString("tmBaseNomeFileDati"), strDate, strTime)
+        m_FileDestDatiBIN = String.Format(CTortalorClassGlobal.ResourcesString("tmBaseNomeFileDati"), strDate, strTime)
 
 
         m_FileDestDatiBIN &= BINExt
@@ -116,7 +116,7 @@ Public Class CProcessMisure
         System.Diagnostics.Trace.WriteLine("Nome del file misure:" & m_FileDestDatiXLS)
 
         If fdm.DataDownload And System.IO.File.Exists(m_FileDestDatiXLS) Then
-            If (MsgBox(String.Format(CDellaClassGlobal.ResourcesString("tmDataFileAlreadyExist"), m_FileDestDatiXLS), _
+            If (MsgBox(String.Format(CTortalorClassGlobal.ResourcesString("tmDataFileAlreadyExist"), m_FileDestDatiXLS), _
               MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No) Then
                 ' Declining leaves the status NotStarted, so a later TerminateProcess does
                 ' nothing.
@@ -140,7 +140,7 @@ Public Class CProcessMisure
         System.Diagnostics.Trace.WriteLine("Nome del file misure:" & m_FileDestDatiXLS)
 
         If System.IO.File.Exists(m_FileDestDatiXLS) Then
-            If (MsgBox(String.Format(CDellaClassGlobal.ResourcesString("tmDataFileAlreadyExist"), m_FileDestDatiXLS), _
+            If (MsgBox(String.Format(CTortalorClassGlobal.ResourcesString("tmDataFileAlreadyExist"), m_FileDestDatiXLS), _
               MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No) Then
                 Exit Sub
             Else
@@ -171,7 +171,7 @@ Public Class CProcessMisure
                 ' constructors delete an existing file only after the user agrees.
                 System.IO.File.Copy(System.IO.Path.Combine(My.Application.CurrentCultureFilePath, FileXLSBaseDatiMetriCentigradi), m_FileDestDatiXLS)
             Else
-                MsgBox(String.Format(CDellaClassGlobal.ResourcesString("tmNoSystemFileForNew"), FileXLSBaseDatiMetriCentigradi), _
+                MsgBox(String.Format(CTortalorClassGlobal.ResourcesString("tmNoSystemFileForNew"), FileXLSBaseDatiMetriCentigradi), _
                 MsgBoxStyle.Critical)
                 Exit Sub
             End If
@@ -179,7 +179,7 @@ Public Class CProcessMisure
             If System.IO.File.Exists(System.IO.Path.Combine(My.Application.CurrentCultureFilePath, FileXLSBaseDatiFeetFahrenheit)) Then
                 System.IO.File.Copy(System.IO.Path.Combine(My.Application.CurrentCultureFilePath, FileXLSBaseDatiFeetFahrenheit), m_FileDestDatiXLS)
             Else
-                MsgBox(String.Format(CDellaClassGlobal.ResourcesString("tmNoSystemFileForNew"), FileXLSBaseDatiFeetFahrenheit), _
+                MsgBox(String.Format(CTortalorClassGlobal.ResourcesString("tmNoSystemFileForNew"), FileXLSBaseDatiFeetFahrenheit), _
                 MsgBoxStyle.Critical)
                 Exit Sub
             End If
@@ -221,14 +221,14 @@ Public Class CProcessMisure
         Dim sSQLUpdateCommand As String
 
         sSQLSelectCommand = _
-                String.Format("Select * From [{0}]", CDellaClassGlobal.ResourcesString("tmSheetNameVMU_M_VMU_P"))
+                String.Format("Select * From [{0}]", CTortalorClassGlobal.ResourcesString("tmSheetNameVMU_M_VMU_P"))
 
 
         sSQLInsertCommand = _
-        String.Format("INSERT INTO [{0}] (F1, F2, F3, F4, F5, F6, F7, F8, F9, F10) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", CDellaClassGlobal.ResourcesString("tmSheetNameVMU_M_VMU_P"))
+        String.Format("INSERT INTO [{0}] (F1, F2, F3, F4, F5, F6, F7, F8, F9, F10) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", CTortalorClassGlobal.ResourcesString("tmSheetNameVMU_M_VMU_P"))
 
         sSQLUpdateCommand = _
-        String.Format("UPDATE [{0}] SET F1 = ?, F2 = ?, F3 = ?, F4 = ?, F5 = ?, F6 = ?, F7 = ?, F8 = ?, F9 = ?, F10 = ? WHERE F1 = '#####'", CDellaClassGlobal.ResourcesString("tmSheetNameVMU_M_VMU_P"))
+        String.Format("UPDATE [{0}] SET F1 = ?, F2 = ?, F3 = ?, F4 = ?, F5 = ?, F6 = ?, F7 = ?, F8 = ?, F9 = ?, F10 = ? WHERE F1 = '#####'", CTortalorClassGlobal.ResourcesString("tmSheetNameVMU_M_VMU_P"))
 
         'Creazione data adapter e dataset per il recupero del foglio
         m_AdapterVMUP = New OleDbDataAdapter(sSQLSelectCommand, m_FileXLSConnection)
@@ -327,7 +327,7 @@ Public Class CProcessMisure
         If Not m_OperationTotalStepCallBack Is Nothing Then
             ' The step total is one for the main sheet plus one per module, matching the
             ' increments below.
-            m_OperationTotalStepCallBack(0, CMelroNexConst.MAX_MODULE + 1, CDellaClassGlobal.ResourcesString("tmConvertDataDB"))
+            m_OperationTotalStepCallBack(0, CMelroNexConst.MAX_MODULE + 1, CTortalorClassGlobal.ResourcesString("tmConvertDataDB"))
         End If
 
         intPasoElaborato = 0
@@ -336,7 +336,7 @@ Public Class CProcessMisure
 
         If Not m_OperationCurrentStepCallBack Is Nothing Then
             intPasoElaborato += 1
-            m_OperationCurrentStepCallBack(intPasoElaborato, String.Format(CDellaClassGlobal.ResourcesString("tmExportInProgress"), CDellaClassGlobal.PathCompress(m_FileDestDatiXLS, 60)))
+            m_OperationCurrentStepCallBack(intPasoElaborato, String.Format(CTortalorClassGlobal.ResourcesString("tmExportInProgress"), CTortalorClassGlobal.PathCompress(m_FileDestDatiXLS, 60)))
         End If
 
         For intIndex As Integer = 0 To CMelroNexConst.MAX_MODULE - 1
@@ -344,7 +344,7 @@ Public Class CProcessMisure
 
             If Not m_OperationCurrentStepCallBack Is Nothing Then
                 intPasoElaborato += 1
-                m_OperationCurrentStepCallBack(intPasoElaborato, String.Format(CDellaClassGlobal.ResourcesString("tmExportInProgress"), CDellaClassGlobal.PathCompress(m_FileDestDatiXLS, 60)))
+                m_OperationCurrentStepCallBack(intPasoElaborato, String.Format(CTortalorClassGlobal.ResourcesString("tmExportInProgress"), CTortalorClassGlobal.PathCompress(m_FileDestDatiXLS, 60)))
             End If
         Next
     End Sub
@@ -367,11 +367,11 @@ Public Class CProcessMisure
         wMisureRecord = FileStream.Length \ wSizeFile
 
         If Not m_OperationTotalStepCallBack Is Nothing Then
-            m_OperationTotalStepCallBack(1, wMisureRecord, CDellaClassGlobal.ResourcesString("tmConvertDataDB"))
+            m_OperationTotalStepCallBack(1, wMisureRecord, CTortalorClassGlobal.ResourcesString("tmConvertDataDB"))
         End If
         For intCount As Integer = 0 To wMisureRecord - 1
             If Not m_OperationCurrentStepCallBack Is Nothing Then
-                m_OperationCurrentStepCallBack(intCount + 1, String.Format(CDellaClassGlobal.ResourcesString("tfConvertMeasureInProgress"), String.Format("{0:D}\{1:D}", intCount + 1, wMisureRecord)))
+                m_OperationCurrentStepCallBack(intCount + 1, String.Format(CTortalorClassGlobal.ResourcesString("tfConvertMeasureInProgress"), String.Format("{0:D}\{1:D}", intCount + 1, wMisureRecord)))
             End If
             ConvertRecord(BinaryReader.ReadBytes(wSizeFile))
         Next
@@ -403,7 +403,7 @@ Public Class CProcessMisure
             nOffset = nDispos * 7 * 2 + 8
 
             'identificatore  del dispositivo
-            wIdDisp = CDellaClassGlobal.MakeShort(ab(nOffset), _
+            wIdDisp = CTortalorClassGlobal.MakeShort(ab(nOffset), _
                             ab(nOffset + 1))
 
             ' The first slot holding the main unit wins. If no slot matches, the loop ends with
@@ -438,9 +438,9 @@ Public Class CProcessMisure
 
         schemaRowPREL("F5") = ConvDato(ab(14), ab(15), 10)
 
-        schemaRowPREL("F6") = ((CDellaClassGlobal.MakeDWord( _
-                                            CDellaClassGlobal.MakeUShort(ab(18), ab(19)), _
-                                            CDellaClassGlobal.MakeUShort(ab(20), ab(21))) / 10).ToString) ' SMPP
+        schemaRowPREL("F6") = ((CTortalorClassGlobal.MakeDWord( _
+                                            CTortalorClassGlobal.MakeUShort(ab(18), ab(19)), _
+                                            CTortalorClassGlobal.MakeUShort(ab(20), ab(21))) / 10).ToString) ' SMPP
 
         ' The four bytes from offset 18 are read in machine byte order and divided by 10 as a
         ' Double. A raw value of 12345 is written as 1234.5.
@@ -457,10 +457,10 @@ Public Class CProcessMisure
 
             schemaRowPREL("F10") = ConvDato(ab(nOffset + 8), ab(nOffset + 9), 10)
         Else
-            schemaRowPREL("F7") = CDellaClassGlobal.ResourcesString("tmDatoNonDisponibile")
-            schemaRowPREL("F8") = CDellaClassGlobal.ResourcesString("tmDatoNonDisponibile")
-            schemaRowPREL("F9") = CDellaClassGlobal.ResourcesString("tmDatoNonDisponibile")
-            schemaRowPREL("F10") = CDellaClassGlobal.ResourcesString("tmDatoNonDisponibile")
+            schemaRowPREL("F7") = CTortalorClassGlobal.ResourcesString("tmDatoNonDisponibile")
+            schemaRowPREL("F8") = CTortalorClassGlobal.ResourcesString("tmDatoNonDisponibile")
+            schemaRowPREL("F9") = CTortalorClassGlobal.ResourcesString("tmDatoNonDisponibile")
+            schemaRowPREL("F10") = CTortalorClassGlobal.ResourcesString("tmDatoNonDisponibile")
         End If
 
         ' Every module sheet gets a row for every record, even for empty slots, so row N means the
@@ -470,7 +470,7 @@ Public Class CProcessMisure
             'Offset del dispositivo corrente
             nOffset = nDispos * 7 * 2 + 8
 
-            wIdDisp = CDellaClassGlobal.MakeShort(ab(nOffset), ab(nOffset + 1))
+            wIdDisp = CTortalorClassGlobal.MakeShort(ab(nOffset), ab(nOffset + 1))
 
             Dim schemaRow As DataRow
 
@@ -489,9 +489,9 @@ Public Class CProcessMisure
                 ' value column rather than the not-available text used on the main sheet.
                 schemaRow("F3") = "1"
 
-                schemaRow("F4") = ((CDellaClassGlobal.MakeDWord( _
-                                                    CDellaClassGlobal.MakeUShort(ab(nOffset + 10), ab(nOffset + 11)), _
-                                                    CDellaClassGlobal.MakeUShort(ab(nOffset + 12), ab(nOffset + 13))) / 10).ToString) ' SCAR
+                schemaRow("F4") = ((CTortalorClassGlobal.MakeDWord( _
+                                                    CTortalorClassGlobal.MakeUShort(ab(nOffset + 10), ab(nOffset + 11)), _
+                                                    CTortalorClassGlobal.MakeUShort(ab(nOffset + 12), ab(nOffset + 13))) / 10).ToString) ' SCAR
 
                 ' This is the same 32-bit read as F6 on the main sheet, taken from the last four
                 ' bytes of the device block (offset + 10 to + 13).
@@ -519,16 +519,16 @@ Public Class CProcessMisure
 
     Private Function ConvDato(ByVal bb As Byte, ByVal bh As Byte, ByVal div As Integer) As String
         Dim i As Short
-        i = CDellaClassGlobal.MakeShort(bb, bh)
+        i = CTortalorClassGlobal.MakeShort(bb, bh)
         ' The top three Short values are reserved: 32767 means no data, 32766 over range and 32765
         ' under range. Any other value is scaled; 1234 with div 10 gives "123.4". The separator
         ' follows the current culture.
         If (i = 32767) Then
-            Return CDellaClassGlobal.ResourcesString("tmDatoNonDisponibile")
+            Return CTortalorClassGlobal.ResourcesString("tmDatoNonDisponibile")
         ElseIf (i = 32766) Then
-            Return CDellaClassGlobal.ResourcesString("tmOverRange")
+            Return CTortalorClassGlobal.ResourcesString("tmOverRange")
         ElseIf (i = 32765) Then
-            Return CDellaClassGlobal.ResourcesString("tmUnderRange")
+            Return CTortalorClassGlobal.ResourcesString("tmUnderRange")
         Else
             Return ((i / div).ToString())
         End If

@@ -99,13 +99,13 @@ Public Class CRowVariable
             m_TextCol(0) = ""
             ' Reached only with a known type and position -1. Column 7 is filled only in this
             ' branch and stays empty otherwise.
-            m_TextCol(1) = "#;FC=Black;#" & CWelneRelGlobal.ResourcesString(1826)
-            m_TextCol(2) = "#;FC=Black;#" & CWelneRelGlobal.ResourcesString(1826)
-            m_TextCol(3) = "#;FC=Black;#" & CWelneRelGlobal.ResourcesString(1826)
-            m_TextCol(4) = "#;FC=Black;#" & CWelneRelGlobal.ResourcesString(1826)
+            m_TextCol(1) = "#;FC=Black;#" & CTortalorClassGlobal.ResourcesString(1826)
+            m_TextCol(2) = "#;FC=Black;#" & CTortalorClassGlobal.ResourcesString(1826)
+            m_TextCol(3) = "#;FC=Black;#" & CTortalorClassGlobal.ResourcesString(1826)
+            m_TextCol(4) = "#;FC=Black;#" & CTortalorClassGlobal.ResourcesString(1826)
             m_TextCol(5) = "#;FC=Black;#" & ViewVariableConst.TEXT_NO_VALUE
             m_TextCol(6) = "#;FC=Black;#" & ViewVariableConst.TEXT_NO_VALUE
-            m_TextCol(7) = "#;FC=Black;#" & CWelneRelGlobal.ResourcesString(1821)
+            m_TextCol(7) = "#;FC=Black;#" & CTortalorClassGlobal.ResourcesString(1821)
 
         Else
 
@@ -120,20 +120,20 @@ Public Class CRowVariable
 
             ' Matches on the low word of the type. Types 2, 4, 5, 6 and 7 get a position label;
             ' the unknown type returns early, and any other type leaves column 0 as Nothing.
-            Select Case CWelneRelGlobal.LoWord(m_ModuleType)
+            Select Case CTortalorClassGlobal.LoWord(m_ModuleType)
 
                 Case CVmuXModule.VMU_X_UNKNOWN
                     Exit Sub
                 Case 4
-                    m_TextCol(0) = String.Format(CWelneRelGlobal.ResourcesString(1822), ModulePos.ToString("#0"))
+                    m_TextCol(0) = String.Format(CTortalorClassGlobal.ResourcesString(1822), ModulePos.ToString("#0"))
                 Case 7
-                    m_TextCol(0) = String.Format(CWelneRelGlobal.ResourcesString(1825), ModulePos.ToString("#0"))
+                    m_TextCol(0) = String.Format(CTortalorClassGlobal.ResourcesString(1825), ModulePos.ToString("#0"))
                 Case 6
-                    m_TextCol(0) = String.Format(CWelneRelGlobal.ResourcesString(1833), ModulePos.ToString("#0"))
+                    m_TextCol(0) = String.Format(CTortalorClassGlobal.ResourcesString(1833), ModulePos.ToString("#0"))
                 Case 2
-                    m_TextCol(0) = String.Format(CWelneRelGlobal.ResourcesString(1823), ModulePos.ToString("#0"))
+                    m_TextCol(0) = String.Format(CTortalorClassGlobal.ResourcesString(1823), ModulePos.ToString("#0"))
                 Case 5
-                    m_TextCol(0) = String.Format(CWelneRelGlobal.ResourcesString(1824), ModulePos.ToString("#0"))
+                    m_TextCol(0) = String.Format(CTortalorClassGlobal.ResourcesString(1824), ModulePos.ToString("#0"))
 
             End Select
 
@@ -219,7 +219,7 @@ Public Class CRowVariable
 
             ' Status word from bytes 2 and 3 of the block; both decoding paths take their error
             ' bits from it.
-            wx = CWelneRelGlobal.MakeShort(ab(ix2 + 2), ab(ix2 + 3))
+            wx = CTortalorClassGlobal.MakeShort(ab(ix2 + 2), ab(ix2 + 3))
 
 
             If CVmuXModule.IsVMU_S(m_ModuleType) Then
@@ -237,12 +237,12 @@ Public Class CRowVariable
                 m_ControlloStringa = 0
                 ' Bit 15 overrides bit 8: with both set the value is unknown, not a warning. Bit 8
                 ' also feeds alarm bit 4 below, so a warning is counted as an alarm too.
-                If CWelneRelGlobal.BitTest(wx, 15) Then
+                If CTortalorClassGlobal.BitTest(wx, 15) Then
 
                     'Impossibile stabilire se compare Alarm1 o  Alarm2 Falso Valore
                     m_ControlloStringa = ViewVariableConst.VALUE_NOT_PRESENT
 
-                ElseIf CWelneRelGlobal.BitTest(wx, 8) Then
+                ElseIf CTortalorClassGlobal.BitTest(wx, 8) Then
 
                     m_ControlloStringa = 1
 
@@ -261,52 +261,52 @@ Public Class CRowVariable
                 '
                 ' FLAG COMULATI LE DUE VARIABILI CHE RIMANGONO LO STESSO ERROR BIT  MASA ALARM BIT= A AUTO BIT DI ERRORE
                 '
-                m_ErrorBit = CWelneRelGlobal.BitCopy(m_ErrorBit, 0, CWelneRelGlobal.BitTest(wx, 0))
-                m_ErrorBit = CWelneRelGlobal.BitCopy(m_ErrorBit, 1, CWelneRelGlobal.BitTest(wx, 3))
-                m_ErrorBit = CWelneRelGlobal.BitCopy(m_ErrorBit, 2, CWelneRelGlobal.BitTest(wx, 1))
-                m_ErrorBit = CWelneRelGlobal.BitCopy(m_ErrorBit, 3, CWelneRelGlobal.BitTest(wx, 2))
-                m_ErrorBit = CWelneRelGlobal.BitCopy(m_ErrorBit, 4, CWelneRelGlobal.BitTest(wx, 9))
+                m_ErrorBit = CTortalorClassGlobal.BitCopy(m_ErrorBit, 0, CTortalorClassGlobal.BitTest(wx, 0))
+                m_ErrorBit = CTortalorClassGlobal.BitCopy(m_ErrorBit, 1, CTortalorClassGlobal.BitTest(wx, 3))
+                m_ErrorBit = CTortalorClassGlobal.BitCopy(m_ErrorBit, 2, CTortalorClassGlobal.BitTest(wx, 1))
+                m_ErrorBit = CTortalorClassGlobal.BitCopy(m_ErrorBit, 3, CTortalorClassGlobal.BitTest(wx, 2))
+                m_ErrorBit = CTortalorClassGlobal.BitCopy(m_ErrorBit, 4, CTortalorClassGlobal.BitTest(wx, 9))
 
                 '
                 'Verifica sottostringa fuori asse  o Efficienza non corretta '.
                 '
-                m_AlarmBit = CWelneRelGlobal.BitCopy(m_AlarmBit, 0, CWelneRelGlobal.BitTest(wx, 4))
-                m_AlarmBit = CWelneRelGlobal.BitCopy(m_AlarmBit, 1, CWelneRelGlobal.BitTest(wx, 5))
-                m_AlarmBit = CWelneRelGlobal.BitCopy(m_AlarmBit, 2, CWelneRelGlobal.BitTest(wx, 6))
-                m_AlarmBit = CWelneRelGlobal.BitCopy(m_AlarmBit, 3, CWelneRelGlobal.BitTest(wx, 7))
-                m_AlarmBit = CWelneRelGlobal.BitCopy(m_AlarmBit, 4, CWelneRelGlobal.BitTest(wx, 8))
+                m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 0, CTortalorClassGlobal.BitTest(wx, 4))
+                m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 1, CTortalorClassGlobal.BitTest(wx, 5))
+                m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 2, CTortalorClassGlobal.BitTest(wx, 6))
+                m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 3, CTortalorClassGlobal.BitTest(wx, 7))
+                m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 4, CTortalorClassGlobal.BitTest(wx, 8))
 
             Else
 
-                m_StatusIn1 = CWelneRelGlobal.MakeShort(ab(ix2 + 4), ab(ix2 + 5))
-                m_StatusIn2 = CWelneRelGlobal.MakeShort(ab(ix2 + 6), ab(ix2 + 7))
+                m_StatusIn1 = CTortalorClassGlobal.MakeShort(ab(ix2 + 4), ab(ix2 + 5))
+                m_StatusIn2 = CTortalorClassGlobal.MakeShort(ab(ix2 + 6), ab(ix2 + 7))
                 m_StatusOut1 = ViewVariableConst.VALUE_NOT_PRESENT
                 m_StatusOut2 = ViewVariableConst.VALUE_NOT_PRESENT
 
                 If m_ModuleType = 4 Then
 
                     m_StatusIn3 = ViewVariableConst.VALUE_NOT_PRESENT
-                    m_StatusOut1 = CWelneRelGlobal.MakeShort(ab(ix2 + 8), ab(ix2 + 9))
-                    m_StatusOut2 = CWelneRelGlobal.MakeShort(ab(ix2 + 10), ab(ix2 + 11))
+                    m_StatusOut1 = CTortalorClassGlobal.MakeShort(ab(ix2 + 8), ab(ix2 + 9))
+                    m_StatusOut2 = CTortalorClassGlobal.MakeShort(ab(ix2 + 10), ab(ix2 + 11))
 
                 ElseIf m_ModuleType = 7 Then
 
-                    m_StatusIn3 = CWelneRelGlobal.MakeShort(ab(ix2 + 8), ab(ix2 + 9))
-                    m_StatusOut1 = CWelneRelGlobal.MakeShort(ab(ix2 + 10), ab(ix2 + 11))
+                    m_StatusIn3 = CTortalorClassGlobal.MakeShort(ab(ix2 + 8), ab(ix2 + 9))
+                    m_StatusOut1 = CTortalorClassGlobal.MakeShort(ab(ix2 + 10), ab(ix2 + 11))
                     m_StatusOut2 = ViewVariableConst.VALUE_NOT_PRESENT
 
                     ' An input raises an alarm only when it is marked in use in the link table and
                     ' its status equals 1. m_pLinkAlarm must not be Nothing here.
-                    m_AlarmBit = CWelneRelGlobal.BitCopy(m_AlarmBit, 0, (m_pLinkAlarm.DigInUse(m_ModulePos, 0) = CByte(1)) And CBool(m_StatusIn1 = CInt(1)))
-                    m_AlarmBit = CWelneRelGlobal.BitCopy(m_AlarmBit, 1, (m_pLinkAlarm.DigInUse(m_ModulePos, 1) = CByte(1)) And CBool(m_StatusIn2 = CInt(1)))
-                    m_AlarmBit = CWelneRelGlobal.BitCopy(m_AlarmBit, 2, (m_pLinkAlarm.DigInUse(m_ModulePos, 2) = CByte(1)) And CBool(m_StatusIn3 = CInt(1)))
+                    m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 0, (m_pLinkAlarm.DigInUse(m_ModulePos, 0) = CByte(1)) And CBool(m_StatusIn1 = CInt(1)))
+                    m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 1, (m_pLinkAlarm.DigInUse(m_ModulePos, 1) = CByte(1)) And CBool(m_StatusIn2 = CInt(1)))
+                    m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 2, (m_pLinkAlarm.DigInUse(m_ModulePos, 2) = CByte(1)) And CBool(m_StatusIn3 = CInt(1)))
 
                 End If
 
                 ' Status bit 2 goes to error bit 4, which stops the text update.
-                m_ErrorBit = CWelneRelGlobal.BitCopy(m_ErrorBit, 0, CWelneRelGlobal.BitTest(wx, 0))
-                m_ErrorBit = CWelneRelGlobal.BitCopy(m_ErrorBit, 1, CWelneRelGlobal.BitTest(wx, 1))
-                m_ErrorBit = CWelneRelGlobal.BitCopy(m_ErrorBit, 4, CWelneRelGlobal.BitTest(wx, 2))
+                m_ErrorBit = CTortalorClassGlobal.BitCopy(m_ErrorBit, 0, CTortalorClassGlobal.BitTest(wx, 0))
+                m_ErrorBit = CTortalorClassGlobal.BitCopy(m_ErrorBit, 1, CTortalorClassGlobal.BitTest(wx, 1))
+                m_ErrorBit = CTortalorClassGlobal.BitCopy(m_ErrorBit, 4, CTortalorClassGlobal.BitTest(wx, 2))
 
             End If
             '
@@ -317,10 +317,10 @@ Public Class CRowVariable
             For wx = 0 To 15 Step 1
                 ' wx is reused as the bit index, so the status word is lost from here on. Only
                 ' bits 0 to 4 are ever set, so each count lies between 0 and 5.
-                If CWelneRelGlobal.BitTest(m_ErrorBit, wx) Then
+                If CTortalorClassGlobal.BitTest(m_ErrorBit, wx) Then
                     m_TotalError += 1
                 End If
-                If CWelneRelGlobal.BitTest(m_AlarmBit, wx) Then
+                If CTortalorClassGlobal.BitTest(m_AlarmBit, wx) Then
                     m_TotalAlarm += 1
                 End If
             Next
@@ -354,7 +354,7 @@ Public Class CRowVariable
 
         Trace.WriteLine(String.Format("CRowVariable::CodificaValore({0},{1},{2})", bb, bh, Moltiplicatore))
 
-        wx = CWelneRelGlobal.MakeShort(bb, bh)
+        wx = CTortalorClassGlobal.MakeShort(bb, bh)
 
         ' Sentinel codes pass through unscaled, so CodificaTestoValore can match them exactly. Any
         ' other raw value is scaled: 2345 with 0.1 gives 234.5.
@@ -398,8 +398,8 @@ Public Class CRowVariable
             ab(i + 3) = &H80
 
             For wx = 4 To 11 Step 2
-                ab(i + wx) = CWelneRelGlobal.LoByte(ViewVariableConst.VALUE_NOT_PRESENT)
-                ab(i + wx + 1) = CWelneRelGlobal.HiByte(ViewVariableConst.VALUE_NOT_PRESENT)
+                ab(i + wx) = CTortalorClassGlobal.LoByte(ViewVariableConst.VALUE_NOT_PRESENT)
+                ab(i + wx + 1) = CTortalorClassGlobal.HiByte(ViewVariableConst.VALUE_NOT_PRESENT)
             Next
 
             ' Copy the Dc Energy 
@@ -416,8 +416,8 @@ Public Class CRowVariable
             ab(i + 3) = 0
 
             For wx = 4 To 11 Step 2
-                ab(i + wx) = CWelneRelGlobal.LoByte(ViewVariableConst.VALUE_NOT_PRESENT)
-                ab(i + wx + 1) = CWelneRelGlobal.HiByte(ViewVariableConst.VALUE_NOT_PRESENT)
+                ab(i + wx) = CTortalorClassGlobal.LoByte(ViewVariableConst.VALUE_NOT_PRESENT)
+                ab(i + wx + 1) = CTortalorClassGlobal.HiByte(ViewVariableConst.VALUE_NOT_PRESENT)
             Next
 
         End If
@@ -432,7 +432,7 @@ Public Class CRowVariable
 
         ' Here put the result on the proper string
 
-        If CWelneRelGlobal.BitTest(m_ErrorBit, 4) Then
+        If CTortalorClassGlobal.BitTest(m_ErrorBit, 4) Then
             ' Error bit 4 (status bit 9 for VMU_S types, bit 2 otherwise) leaves every column with
             ' the text of the previous call. The counts and events were already updated.
             Exit Sub
@@ -443,10 +443,10 @@ Public Class CRowVariable
         ' module for connection from a single string both (64..65) or both (96..99)
         If CVmuXModule.IsVMU_S(m_ModuleType) Then
 
-            m_TextCol(6) = CodificaTestoValore(m_Voltage, CWelneRelGlobal.BitTest(m_AlarmBit, 0), "###0.0")
-            m_TextCol(5) = CodificaTestoValore(m_Current, CWelneRelGlobal.BitTest(m_AlarmBit, 1), "#0.00")
-            m_TextCol(4) = CodificaTestoValore(m_Potenza, CWelneRelGlobal.BitTest(m_AlarmBit, 2), "#0.00")
-            m_TextCol(3) = CodificaTestoValore(m_EfficienzaStringa, CWelneRelGlobal.BitTest(m_AlarmBit, 3), "##0.0")
+            m_TextCol(6) = CodificaTestoValore(m_Voltage, CTortalorClassGlobal.BitTest(m_AlarmBit, 0), "###0.0")
+            m_TextCol(5) = CodificaTestoValore(m_Current, CTortalorClassGlobal.BitTest(m_AlarmBit, 1), "#0.00")
+            m_TextCol(4) = CodificaTestoValore(m_Potenza, CTortalorClassGlobal.BitTest(m_AlarmBit, 2), "#0.00")
+            m_TextCol(3) = CodificaTestoValore(m_EfficienzaStringa, CTortalorClassGlobal.BitTest(m_AlarmBit, 3), "##0.0")
 
             ' String Control
             m_TextCol(2) = ViewVariableConst.VARIABLE_NORMAL & ViewVariableConst.TEXT_NO_VALUE
@@ -458,11 +458,11 @@ Public Class CRowVariable
                 ' no value.
                 If m_ControlloStringa > 0 Then
 
-                    m_TextCol(2) = String.Concat(CStr(ViewVariableConst.VARIABLE_ALARM), CWelneRelGlobal.ResourcesString("tmStringControlStatusAlarm"))
+                    m_TextCol(2) = String.Concat(CStr(ViewVariableConst.VARIABLE_ALARM), CTortalorClassGlobal.ResourcesString("tmStringControlStatusAlarm"))
 
                 Else
 
-                    m_TextCol(2) = String.Concat(ViewVariableConst.VARIABLE_NORMAL, CWelneRelGlobal.ResourcesString("tmStringControlStatusOK"))
+                    m_TextCol(2) = String.Concat(ViewVariableConst.VARIABLE_NORMAL, CTortalorClassGlobal.ResourcesString("tmStringControlStatusOK"))
 
                 End If
 
@@ -484,14 +484,14 @@ Public Class CRowVariable
 
             If m_ModuleType = 4 Then
 
-                m_TextCol(3) = GetTextOutStatus(String.Format(CWelneRelGlobal.ResourcesString(1828), "1"), m_StatusOut1, m_pLinkAlarm.UseModeDigOut(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.InitialOutState(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.TotalLinkAlarm(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.TotalLinkError(CShort(m_ModulePos - 1), 0))
-                m_TextCol(4) = GetTextOutStatus(String.Format(CWelneRelGlobal.ResourcesString(1828), "2"), m_StatusOut2, m_pLinkAlarm.UseModeDigOut(CShort(m_ModulePos - 1), 1), m_pLinkAlarm.InitialOutState(CShort(m_ModulePos - 1), 1), m_pLinkAlarm.TotalLinkAlarm(CShort(m_ModulePos - 1), 1), m_pLinkAlarm.TotalLinkError(CShort(m_ModulePos - 1), 1))
+                m_TextCol(3) = GetTextOutStatus(String.Format(CTortalorClassGlobal.ResourcesString(1828), "1"), m_StatusOut1, m_pLinkAlarm.UseModeDigOut(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.InitialOutState(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.TotalLinkAlarm(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.TotalLinkError(CShort(m_ModulePos - 1), 0))
+                m_TextCol(4) = GetTextOutStatus(String.Format(CTortalorClassGlobal.ResourcesString(1828), "2"), m_StatusOut2, m_pLinkAlarm.UseModeDigOut(CShort(m_ModulePos - 1), 1), m_pLinkAlarm.InitialOutState(CShort(m_ModulePos - 1), 1), m_pLinkAlarm.TotalLinkAlarm(CShort(m_ModulePos - 1), 1), m_pLinkAlarm.TotalLinkError(CShort(m_ModulePos - 1), 1))
 
 
             ElseIf m_ModuleType = 7 Then
 
                 m_TextCol(3) = GetTextInStatus(3, m_StatusIn3, m_pLinkAlarm.DigInUse(m_ModulePos, 2))
-                m_TextCol(4) = GetTextOutStatus(String.Format(CWelneRelGlobal.ResourcesString(1828), "1"), m_StatusOut1, m_pLinkAlarm.UseModeDigOut(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.InitialOutState(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.TotalLinkAlarm(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.TotalLinkError(CShort(m_ModulePos - 1), 0))
+                m_TextCol(4) = GetTextOutStatus(String.Format(CTortalorClassGlobal.ResourcesString(1828), "1"), m_StatusOut1, m_pLinkAlarm.UseModeDigOut(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.InitialOutState(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.TotalLinkAlarm(CShort(m_ModulePos - 1), 0), m_pLinkAlarm.TotalLinkError(CShort(m_ModulePos - 1), 0))
 
             End If
 
@@ -546,7 +546,7 @@ Public Class CRowVariable
         ElseIf UseDigOut <> CInt(1) Then
 
             ' Outputs not in mode 1 get no colour prefix and no link marker.
-            Return Label & String.Format(CWelneRelGlobal.ResourcesString("tmOutStatus", StatusOut), String.Empty)
+            Return Label & String.Format(CTortalorClassGlobal.ResourcesString("tmOutStatus", StatusOut), String.Empty)
         Else
 
 
@@ -578,9 +578,9 @@ Public Class CRowVariable
 
 
             If StatusOut = CInt(1) Then
-                Return ViewVariableConst.VARIABLE_ALARM & Label & String.Format(CWelneRelGlobal.ResourcesString("tmOutStatus", StatusOut), mode)
+                Return ViewVariableConst.VARIABLE_ALARM & Label & String.Format(CTortalorClassGlobal.ResourcesString("tmOutStatus", StatusOut), mode)
             Else
-                Return ViewVariableConst.VARIABLE_NORMAL & Label & String.Format(CWelneRelGlobal.ResourcesString("tmOutStatus", StatusOut), mode)
+                Return ViewVariableConst.VARIABLE_NORMAL & Label & String.Format(CTortalorClassGlobal.ResourcesString("tmOutStatus", StatusOut), mode)
 
             End If
 
@@ -594,29 +594,29 @@ Public Class CRowVariable
 
         Trace.WriteLine("CRowVariable::GetTextInStatus(...)")
 
-        label = String.Format(CWelneRelGlobal.ResourcesString(1827), Channel.ToString("0"))
+        label = String.Format(CTortalorClassGlobal.ResourcesString(1827), Channel.ToString("0"))
 
         If StatusIn = CInt(ViewVariableConst.VALUE_NOT_PRESENT) Then
             Return ViewVariableConst.VARIABLE_NORMAL & ViewVariableConst.TEXT_NO_VALUE
         Else
             If DigInUse = 0 Then
 
-                text = ViewVariableConst.VARIABLE_NORMAL & label & String.Format(CWelneRelGlobal.ResourcesString("tmInStatus", StatusIn))
+                text = ViewVariableConst.VARIABLE_NORMAL & label & String.Format(CTortalorClassGlobal.ResourcesString("tmInStatus", StatusIn))
 
             Else
 
                 Dim modeL As String
                 modeL = " ( L )"
-                label = String.Format(CWelneRelGlobal.ResourcesString(1832), Channel.ToString("0"))
+                label = String.Format(CTortalorClassGlobal.ResourcesString(1832), Channel.ToString("0"))
 
                 ' For an input in use, status 0 is shown as normal and any other value as alarm.
                 ' Both use the label from resource 1832 and the " ( L )" suffix.
                 If StatusIn = 0 Then
 
-                    Return ViewVariableConst.VARIABLE_NORMAL & label & CWelneRelGlobal.ResourcesString("tmInStatus001") & modeL
+                    Return ViewVariableConst.VARIABLE_NORMAL & label & CTortalorClassGlobal.ResourcesString("tmInStatus001") & modeL
 
                 Else
-                    Return ViewVariableConst.VARIABLE_ALARM & label & CWelneRelGlobal.ResourcesString("tmInStatus000") & modeL
+                    Return ViewVariableConst.VARIABLE_ALARM & label & CTortalorClassGlobal.ResourcesString("tmInStatus000") & modeL
 
                 End If
 

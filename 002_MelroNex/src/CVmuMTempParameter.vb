@@ -246,14 +246,14 @@ Public Class CVmuMTempParameter
             ' The column packs two values: the high byte is ProbeConnect - 1 and the low byte is
             ' ProbeTempType. For example, &H0203 gives ProbeConnect 3 and ProbeTempType 3.
             val = .m_ProbeTempType
-            ProbeConnect = CWelneRelGlobal.HiByte(val) + 1
-            ProbeTempType = CWelneRelGlobal.LoByte(val)
+            ProbeConnect = CTortalorClassGlobal.HiByte(val) + 1
+            ProbeTempType = CTortalorClassGlobal.LoByte(val)
             ' Channel 1's link column also carries the input state in its high byte, inverted.
             ' High byte 0 means FunctInputChannel 1 and nonzero means 0. For example, &H0105 gives
             ' FunctInputChannel 0 and AlarmLink(0) 5.
             val = .m_Ch1AlarmLink
-            FunctInputChannel = IIf(CWelneRelGlobal.HiByte(val) = 0, 1, 0)
-            AlarmLink(0) = CWelneRelGlobal.LoByte(val)
+            FunctInputChannel = IIf(CTortalorClassGlobal.HiByte(val) = 0, 1, 0)
+            AlarmLink(0) = CTortalorClassGlobal.LoByte(val)
             SetPoint1(0) = .m_Ch1SetPoint1
             SetPoint2(0) = .m_Ch1SetPoint2
             Delay(0) = .m_Ch1Delay
@@ -286,14 +286,14 @@ Public Class CVmuMTempParameter
         With row
             Dim val As Short
             ' Mirrors LoadDataFromDBInstr, so only the low byte of each value is kept.
-            val = CWelneRelGlobal.MakeShort(CWelneRelGlobal.LoByte(ProbeTempType), CWelneRelGlobal.LoByte(ProbeConnect) - 1)
+            val = CTortalorClassGlobal.MakeShort(CTortalorClassGlobal.LoByte(ProbeTempType), CTortalorClassGlobal.LoByte(ProbeConnect) - 1)
             .m_ProbeTempType = val
             ' FunctInputChannel 0 is stored as 1 and any other value as 0, so every nonzero
             ' FunctInputChannel reloads as 1.
             val = If(FunctInputChannel = 0, 1, 0)
             ' Only the low byte of AlarmLink(0) is kept, because the high byte holds the input
             ' flag.
-            val = CWelneRelGlobal.MakeShort(CWelneRelGlobal.LoByte(AlarmLink(0)), CWelneRelGlobal.LoByte(val))
+            val = CTortalorClassGlobal.MakeShort(CTortalorClassGlobal.LoByte(AlarmLink(0)), CTortalorClassGlobal.LoByte(val))
             .m_Ch1AlarmLink = val
             .m_Ch1SetPoint1 = SetPoint1(0)
             .m_Ch1SetPoint2 = SetPoint2(0)
@@ -440,48 +440,48 @@ Public Class CVmuMTempParameter
 
         Dim ss As List(Of String) = MyBase.GetTableToPrint()
         With ss
-            .Add(CWelneRelGlobal.ResourcesString("tmModuleTypeVMU_M") + " " + String.Format(CWelneRelGlobal.ResourcesString("tmModuloX"), 0))
-            .Add(CWelneRelGlobal.ResourcesString("tmPrintTableCol0"))
-            .Add(CWelneRelGlobal.ResourcesString("tmPrintTableCol1"))
+            .Add(CTortalorClassGlobal.ResourcesString("tmModuleTypeVMU_M") + " " + String.Format(CTortalorClassGlobal.ResourcesString("tmModuloX"), 0))
+            .Add(CTortalorClassGlobal.ResourcesString("tmPrintTableCol0"))
+            .Add(CTortalorClassGlobal.ResourcesString("tmPrintTableCol1"))
 
-            Dim unitaIng As String = CWelneRelGlobal.ResourcesString("tmUITemperaturaCentigradi")
+            Dim unitaIng As String = CTortalorClassGlobal.ResourcesString("tmUITemperaturaCentigradi")
             ' UnitaIngFormat 1 prints Fahrenheit and any other value Celsius. Throws
             ' NullReferenceException if VmuMMainParameter is Nothing.
             If m_VmuMMainParameter.UnitaIngFormat = 1 Then
-                unitaIng = CWelneRelGlobal.ResourcesString("tmUITemperaturaFahrenheit")
+                unitaIng = CTortalorClassGlobal.ResourcesString("tmUITemperaturaFahrenheit")
             End If
 
-            .Add(CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.frmFunctInputChannel.Text"))
-            .Add(CWelneRelGlobal.ResourcesToControlItem("optFunctInputChannel", m_FunctInputChannel).ItemTextNoID)
+            .Add(CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.frmFunctInputChannel.Text"))
+            .Add(CTortalorClassGlobal.ResourcesToControlItem("optFunctInputChannel", m_FunctInputChannel).ItemTextNoID)
 
             If m_FunctInputChannel = 1 Then
-                Dim listProbeConnect() As CListControlItem = CWelneRelGlobal.ResourcesToControlItem("optProbeConnect", 0, 3)
-                .Add(CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.frmProbeConnect.Text"))
+                Dim listProbeConnect() As CListControlItem = CTortalorClassGlobal.ResourcesToControlItem("optProbeConnect", 0, 3)
+                .Add(CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.frmProbeConnect.Text"))
                 ' Array.IndexOf returns -1 when no item matches, and indexing with -1 then throws
                 ' IndexOutOfRangeException.
                 .Add(listProbeConnect(Array.IndexOf(listProbeConnect, New CListControlItem("", m_ProbeConnect))).ItemTextNoID)
 
                 If m_ProbeConnect <> 4 Then
-                    Dim listTempType() As CListControlItem = CWelneRelGlobal.ResourcesToControlItem("optProbeTempType", 0, 3)
-                    .Add(CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.frmProbeType.Text"))
+                    Dim listTempType() As CListControlItem = CTortalorClassGlobal.ResourcesToControlItem("optProbeTempType", 0, 3)
+                    .Add(CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.frmProbeType.Text"))
                     .Add(listTempType(Array.IndexOf(listTempType, New CListControlItem("", m_ProbeTempType))).ItemTextNoID)
 
                     ' Channel 1 prints for ProbeConnect 1 or 2.
                     If m_ProbeConnect = 1 Or m_ProbeConnect = 2 Then
-                        .Add(String.Format(CWelneRelGlobal.ResourcesString(5200), CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.Label13.Text")))
+                        .Add(String.Format(CTortalorClassGlobal.ResourcesString(5200), CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.Label13.Text")))
                         n = Array.IndexOf(listAlarmLink, New CListControlItem("", m_AlarmLink(0)))
                         ' Trace.Assert only reports the failure. Execution goes on to the indexing
                         ' below.
                         Trace.Assert(n <> -1, "Allame m_AlarmLink(0) non trovato nella lista")
                         .Add(listAlarmLink(n).ItemTextNoID)
                         If m_AlarmLink(0) <> 0 Then
-                            .Add(String.Format(CWelneRelGlobal.ResourcesString(5200), CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.Label12.Text")))
+                            .Add(String.Format(CTortalorClassGlobal.ResourcesString(5200), CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.Label12.Text")))
                             ' Set points are kept in tenths, so 235 prints as "23.5" and -50 as
                             ' "-5.0".
                             .Add(((m_SetPoint1(0)) * 0.1).ToString("##0.0") & " " & unitaIng)
-                            .Add(String.Format(CWelneRelGlobal.ResourcesString(5200), CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.Label11.Text")))
+                            .Add(String.Format(CTortalorClassGlobal.ResourcesString(5200), CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.Label11.Text")))
                             .Add(((m_SetPoint2(0)) * 0.1).ToString("##0.0") & " " & unitaIng)
-                            .Add(String.Format(CWelneRelGlobal.ResourcesString(5200), CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.Label10.Text")))
+                            .Add(String.Format(CTortalorClassGlobal.ResourcesString(5200), CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.Label10.Text")))
                             ' Delay is in whole seconds.
                             .Add((m_Delay(0)).ToString("##0") & " s.")
                         End If
@@ -489,22 +489,22 @@ Public Class CVmuMTempParameter
 
                     ' Channel 2 prints for ProbeConnect 1 or 3.
                     If m_ProbeConnect = 1 Or m_ProbeConnect = 3 Then
-                        .Add(String.Format(CWelneRelGlobal.ResourcesString(5200), CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.Label13.Text")))
+                        .Add(String.Format(CTortalorClassGlobal.ResourcesString(5200), CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.Label13.Text")))
                         n = Array.IndexOf(listAlarmLink, New CListControlItem("", m_AlarmLink(1)))
                         Trace.Assert(n <> -1, "Allame m_AlarmLink(1) non trovato nella lista")
                         .Add(listAlarmLink(n).ItemTextNoID)
                         If m_AlarmLink(1) <> 0 Then
-                            .Add(String.Format(CWelneRelGlobal.ResourcesString(5200), CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.Label12.Text")))
+                            .Add(String.Format(CTortalorClassGlobal.ResourcesString(5200), CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.Label12.Text")))
                             .Add(((m_SetPoint1(1)) * 0.1).ToString("##0.0") & " " & unitaIng)
-                            .Add(String.Format(CWelneRelGlobal.ResourcesString(5200), CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.Label11.Text")))
+                            .Add(String.Format(CTortalorClassGlobal.ResourcesString(5200), CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.Label11.Text")))
                             .Add(((m_SetPoint2(1)) * 0.1).ToString("##0.0") & " " & unitaIng)
-                            .Add(String.Format(CWelneRelGlobal.ResourcesString(5200), CWelneRelGlobal.ResourcesString("FWVmuMTempParameter.Label10.Text")))
+                            .Add(String.Format(CTortalorClassGlobal.ResourcesString(5200), CTortalorClassGlobal.ResourcesString("FWVmuMTempParameter.Label10.Text")))
                             .Add((m_Delay(1)).ToString("##0") & " s.")
                         End If
                     End If
 
                     ' The module error link prints once, after the channels.
-                    .Add(CWelneRelGlobal.ResourcesString(5061))
+                    .Add(CTortalorClassGlobal.ResourcesString(5061))
                     n = Array.IndexOf(listAlarmLink, New CListControlItem("", AlarmLinkModuleError))
                     Trace.Assert(n <> -1, "Allame  Me.AlarmLinkModuleError non trovato nella lista")
                     .Add(listAlarmLink(n).ItemTextNoID)

@@ -68,8 +68,8 @@ Public Class CDBInfo
             '----------------------------------------------------------------------
             '2E0-2E3	Ref.A e Ref.B del DB Dati e del DB Eventi
             '----------------------------------------------------------------------
-            m_DBData_RefA = CWelneRelGlobal.MakeShort(.MemoryMap(0), .MemoryMap(1))
-            m_DBData_RefB = CWelneRelGlobal.MakeShort(.MemoryMap(2), .MemoryMap(3))
+            m_DBData_RefA = CTortalorClassGlobal.MakeShort(.MemoryMap(0), .MemoryMap(1))
+            m_DBData_RefB = CTortalorClassGlobal.MakeShort(.MemoryMap(2), .MemoryMap(3))
             ' Equal pointers mean an empty DB. IDFile -1 marks it, and DownloadRecInterval stays
             ' False, so Add, FillMap and the download manager all skip this file.
             If m_DBData_RefA = m_DBData_RefB Then
@@ -91,8 +91,8 @@ Public Class CDBInfo
 
             ' Bytes 4-7 hold the event pointers; bytes 4-5 line up with the &H2E2 address written
             ' back through m_MapInfoDB_RefA_Event.
-            m_DBEvent_RefA = CWelneRelGlobal.MakeShort(.MemoryMap(4), .MemoryMap(5))
-            m_DBEvent_RefB = CWelneRelGlobal.MakeShort(.MemoryMap(6), .MemoryMap(7))
+            m_DBEvent_RefA = CTortalorClassGlobal.MakeShort(.MemoryMap(4), .MemoryMap(5))
+            m_DBEvent_RefB = CTortalorClassGlobal.MakeShort(.MemoryMap(6), .MemoryMap(7))
             If m_DBEvent_RefA = m_DBEvent_RefB Then
                 Trace.WriteLine("DBEventi vuoto. Impostato IDFile di CFileInfo a -1.")
                 m_FileInfoEvent = New CFileInfo(m_NetworkAdd, -1, m_DBEvent_RefA, m_DBEvent_RefB, 11, 0)
@@ -108,7 +108,7 @@ Public Class CDBInfo
         End With
 
         'Unità Ingegneristica
-        m_UnitaIngegneristicaFormat = CWelneRelGlobal.MakeShort(m_MapInfoDB_UnitaIng.MemoryMap(0), _
+        m_UnitaIngegneristicaFormat = CTortalorClassGlobal.MakeShort(m_MapInfoDB_UnitaIng.MemoryMap(0), _
             m_MapInfoDB_UnitaIng.MemoryMap(1))
     End Sub
 

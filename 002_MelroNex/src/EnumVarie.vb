@@ -1,4 +1,4 @@
-Module EnumVarie
+Public Module EnumVarie
 
     ''' <summary>
     ''' Values are implicit, starting at 0 in declaration order. Inserting a member shifts the value

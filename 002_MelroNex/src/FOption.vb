@@ -8,14 +8,14 @@ Public Class FOption
     Inherits MelroNex.FWizardBase
 
     Private m_Option As COption = Nothing
-    Private WithEvents m_DataFormat As MelroNex.CDellaComboBox
-    Private m_UnitaIngFormat As MelroNex.CDellaComboBox
-    Private m_MonthSolarToLegal As MelroNex.CDellaComboBox
-    Private m_SundaySolarToLegal As MelroNex.CDellaComboBox
-    Private m_HourSolarToLegal As MelroNex.CDellaComboBox
-    Private m_MonthLegalToSolar As MelroNex.CDellaComboBox
-    Private m_SundayLegalToSolar As MelroNex.CDellaComboBox
-    Private m_HourLegalToSolar As MelroNex.CDellaComboBox
+    Private WithEvents m_DataFormat As MelroNex.CTortalorComboBox
+    Private m_UnitaIngFormat As MelroNex.CTortalorComboBox
+    Private m_MonthSolarToLegal As MelroNex.CTortalorComboBox
+    Private m_SundaySolarToLegal As MelroNex.CTortalorComboBox
+    Private m_HourSolarToLegal As MelroNex.CTortalorComboBox
+    Private m_MonthLegalToSolar As MelroNex.CTortalorComboBox
+    Private m_SundayLegalToSolar As MelroNex.CTortalorComboBox
+    Private m_HourLegalToSolar As MelroNex.CTortalorComboBox
 
 
     Public Sub New()
@@ -37,25 +37,25 @@ Public Class FOption
 
         'Inserisco l'icona
         Me.Icon = My.Resources.InternationalPrintOptionIco
-        Me.Text = MelroNex.CDellaClassGlobal.ResourcesString(426)
+        Me.Text = MelroNex.CTortalorClassGlobal.ResourcesString(426)
 
-        m_DataFormat = New MelroNex.CDellaComboBox(cmbDataFormat)
+        m_DataFormat = New MelroNex.CTortalorComboBox(cmbDataFormat)
         call m_DataFormat.AddRange("optDataFormat", 0, 1)
-        m_UnitaIngFormat = New MelroNex.CDellaComboBox(cmbUnitaIngFormat)
+        m_UnitaIngFormat = New MelroNex.CTortalorComboBox(cmbUnitaIngFormat)
         call m_UnitaIngFormat.AddRange("optUnitaIngFormat", 0, 1)
 
-        m_MonthSolarToLegal = new MelroNex.CDellaComboBox(cmbMonthSolLeg)
+        m_MonthSolarToLegal = new MelroNex.CTortalorComboBox(cmbMonthSolLeg)
         ' 4097..4108 is 12 entries. The hour combos get no items here; they are filled only by
         ' m_DataFormat_ChangedItem.
         m_MonthSolarToLegal.AddRange("", 4097, 4108, 3)
-        m_SundaySolarToLegal = new MelroNex.CDellaComboBox(cmbSundaySolLeg)
+        m_SundaySolarToLegal = new MelroNex.CTortalorComboBox(cmbSundaySolLeg)
         m_SundaySolarToLegal.AddRange("", 4250, 4254, 0)
-        m_HourSolarToLegal = new MelroNex.CDellaComboBox(cmbHourSolLeg)
-        m_MonthLegalToSolar = new MelroNex.CDellaComboBox(cmbMonthLegSol)
+        m_HourSolarToLegal = new MelroNex.CTortalorComboBox(cmbHourSolLeg)
+        m_MonthLegalToSolar = new MelroNex.CTortalorComboBox(cmbMonthLegSol)
         m_MonthLegalToSolar.AddRange("", 4097, 4108, 10)
-        m_SundayLegalToSolar = new MelroNex.CDellaComboBox(cmbSundayLegSol)
+        m_SundayLegalToSolar = new MelroNex.CTortalorComboBox(cmbSundayLegSol)
         m_SundayLegalToSolar.AddRange("", 4250, 4254, 0)
-        m_HourLegalToSolar = new MelroNex.CDellaComboBox(cmbHourLegSol)
+        m_HourLegalToSolar = new MelroNex.CTortalorComboBox(cmbHourLegSol)
     End Sub
 
     ''' <summary>
@@ -117,9 +117,9 @@ Public Class FOption
 
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         ' Indexes 0..2 follow the order in which the designer added the pages.
-        tsPrintOption.TabPages(0).Text = MelroNex.CDellaClassGlobal.ResourcesString("tmPrintOptionTab0")
-        tsPrintOption.TabPages(1).Text = MelroNex.CDellaClassGlobal.ResourcesString("tmPrintOptionTab1")
-        tsPrintOption.TabPages(2).Text = MelroNex.CDellaClassGlobal.ResourcesString("tmPrintOptionTab2")
+        tsPrintOption.TabPages(0).Text = MelroNex.CTortalorClassGlobal.ResourcesString("tmPrintOptionTab0")
+        tsPrintOption.TabPages(1).Text = MelroNex.CTortalorClassGlobal.ResourcesString("tmPrintOptionTab1")
+        tsPrintOption.TabPages(2).Text = MelroNex.CTortalorClassGlobal.ResourcesString("tmPrintOptionTab2")
         MyBase.OnLoad(e)
     End Sub
 
@@ -196,7 +196,7 @@ Public Class FOption
         Else
             'File dialog window
             Dim ofd As FileDialog = New OpenFileDialog()
-            ofd.Filter = MelroNex.CDellaClassGlobal.ResourcesString("tfFilterHeaderPage")
+            ofd.Filter = MelroNex.CTortalorClassGlobal.ResourcesString("tfFilterHeaderPage")
             ofd.CheckPathExists = True
             ofd.AddExtension = True
             ofd.InitialDirectory = folderName

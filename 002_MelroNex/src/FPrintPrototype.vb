@@ -6,13 +6,13 @@ Public Class FPrintPrototype
         InitializeComponent()
 
         ' Aggiungere le eventuali istruzioni di inizializzazione dopo la chiamata a InitializeComponent().
-        Me.Label2.Text = CDellaClassGlobal.ResourcesString("FWGruppoMaster.Label1.Text")
+        Me.Label2.Text = CTortalorClassGlobal.ResourcesString("FWGruppoMaster.Label1.Text")
         Me.lblNomeImpianto.Text = NomeImpianto
         ' Type names are consecutive resources from 5021, e.g. TipoImpianto 2 reads 5023.
-        Me.lblTipoImpianto.Text = CDellaClassGlobal.ResourcesString(5021 + TipoImpianto)
-        Me.Label5.Text = CDellaClassGlobal.ResourcesString(5020)
+        Me.lblTipoImpianto.Text = CTortalorClassGlobal.ResourcesString(5021 + TipoImpianto)
+        Me.Label5.Text = CTortalorClassGlobal.ResourcesString(5020)
 
-        Me.Label4.Text = CDellaClassGlobal.ResourcesString("tmNote")
+        Me.Label4.Text = CTortalorClassGlobal.ResourcesString("tmNote")
     End Sub
 
     Sub CreateHeaderDoc(ByVal HeaderDoc As CCellStyle, ByVal FieldHeaderDoc As List(Of CCellStyle))

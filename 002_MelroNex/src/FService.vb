@@ -2,7 +2,7 @@ Option Explicit On
 Option Strict On
 
 Imports System.Math
-Imports MelroNex.CWelneRelGlobal
+Imports MelroNex.CTortalorClassGlobal
 Imports MelroNex.My.DataBase.DBInstrConfig
 
 Imports MelroNex.CDateTimeHeader
@@ -88,8 +88,8 @@ Friend Class FService
         'Carica l'icona della form
         Me.Icon = My.Resources.ServiceIco
 
-        Me.cmdCancel.Text = Global.MelroNex.CWelneRelGlobal.ResourcesString("tfCancelButton")
-        Me.cmdClose.Text = Global.MelroNex.CWelneRelGlobal.ResourcesString("tfCloseButton")
+        Me.cmdCancel.Text = Global.MelroNex.CTortalorClassGlobal.ResourcesString("tfCancelButton")
+        Me.cmdClose.Text = Global.MelroNex.CTortalorClassGlobal.ResourcesString("tfCloseButton")
     End Sub
 
     '***************************************************************************

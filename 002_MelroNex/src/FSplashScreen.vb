@@ -6,15 +6,15 @@ Public NotInheritable Class FSplashScreen
 
         With Me
             ' Localised texts replace the designer ones, and all but Label8 reuse about box keys.
-            .Label1.Text = MelroNex.CDellaClassGlobal.ResourcesString("FAboutBox.Label1.Text")
-            .Label2.Text = MelroNex.CDellaClassGlobal.ResourcesString("FAboutBox.Label2.Text")
+            .Label1.Text = MelroNex.CTortalorClassGlobal.ResourcesString("FAboutBox.Label1.Text")
+            .Label2.Text = MelroNex.CTortalorClassGlobal.ResourcesString("FAboutBox.Label2.Text")
             ' The "tmVersion" text needs a {0} placeholder for the assembly version.
-            .Label3.Text = String.Format(MelroNex.CDellaClassGlobal.ResourcesString("tmVersion"), My.Application.Info.Version.ToString)
-            .Label4.Text = MelroNex.CDellaClassGlobal.ResourcesString("FAboutBox.Label4.Text")
-            .Label6.Text = MelroNex.CDellaClassGlobal.ResourcesString("FAboutBox.Label6.Text")
-            .Label5.Text = MelroNex.CDellaClassGlobal.ResourcesString("FAboutBox.Label5.Text")
-            .Label7.Text = MelroNex.CDellaClassGlobal.ResourcesString("FAboutBox.Label7.Text")
-            .Label8.Text = MelroNex.CDellaClassGlobal.ResourcesString("FSplashScreen.Label8.Text")
+            .Label3.Text = String.Format(MelroNex.CTortalorClassGlobal.ResourcesString("tmVersion"), My.Application.Info.Version.ToString)
+            .Label4.Text = MelroNex.CTortalorClassGlobal.ResourcesString("FAboutBox.Label4.Text")
+            .Label6.Text = MelroNex.CTortalorClassGlobal.ResourcesString("FAboutBox.Label6.Text")
+            .Label5.Text = MelroNex.CTortalorClassGlobal.ResourcesString("FAboutBox.Label5.Text")
+            .Label7.Text = MelroNex.CTortalorClassGlobal.ResourcesString("FAboutBox.Label7.Text")
+            .Label8.Text = MelroNex.CTortalorClassGlobal.ResourcesString("FSplashScreen.Label8.Text")
         End With
 
         ' Images

@@ -22,32 +22,32 @@ Partial Class FWCalcolaFuse
         Me.frmDatiSTC = New System.Windows.Forms.GroupBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
-        Me.m_Voc = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_Isc = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_Impp = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_Voc = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_Isc = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_Impp = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
-        Me.m_Vmpp = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_Vmpp = New MelroNex.TortalorNumericBoxDPScale()
         Me.frmDatiImpianto = New System.Windows.Forms.GroupBox()
         Me.lblVmpp = New System.Windows.Forms.Label()
         Me.lblVoc = New System.Windows.Forms.Label()
-        Me.m_m = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_m = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.frmCaratteristicheTermiche = New System.Windows.Forms.GroupBox()
-        Me.m_Beta_Voc = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_Alfa_Isc = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_Beta_Voc = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_Alfa_Isc = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.frmCondizioniEsercizio = New System.Windows.Forms.GroupBox()
         Me.chkCalcutateIr = New System.Windows.Forms.CheckBox()
-        Me.m_Tbox_max = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_Irr = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_Tmin_mod = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_Tamb_est_max = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_Ir = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_Tbox_max = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_Irr = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_Tmin_mod = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_Tamb_est_max = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_Ir = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
@@ -76,12 +76,12 @@ Partial Class FWCalcolaFuse
         Me.cmbSelectFuse = New System.Windows.Forms.ComboBox()
         Me.frmTestCustomFuse = New System.Windows.Forms.GroupBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.m_Upmin_CustomFuse = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_Upmin_CustomFuse = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label32 = New System.Windows.Forms.Label()
         Me.cmdTestCustomFuse = New System.Windows.Forms.Button()
-        Me.m_In_Chosen_CustomFuse = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_Kth_CustomFuse = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_PW_Impp_CustomFuse = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_In_Chosen_CustomFuse = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_Kth_CustomFuse = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_PW_Impp_CustomFuse = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Label30 = New System.Windows.Forms.Label()
@@ -1053,10 +1053,10 @@ Partial Class FWCalcolaFuse
 
     End Sub
     Friend WithEvents frmDatiSTC As System.Windows.Forms.GroupBox
-    Friend WithEvents m_Vmpp As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_Voc As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_Isc As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_Impp As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_Vmpp As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_Voc As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_Isc As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_Impp As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -1065,7 +1065,7 @@ Partial Class FWCalcolaFuse
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents m_m As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_m As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents lblVmpp As System.Windows.Forms.Label
     Friend WithEvents lblVoc As System.Windows.Forms.Label
     Friend WithEvents frmCaratteristicheTermiche As System.Windows.Forms.GroupBox
@@ -1077,11 +1077,11 @@ Partial Class FWCalcolaFuse
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents m_Tbox_max As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_Irr As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_Tmin_mod As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_Tamb_est_max As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_Ir As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_Tbox_max As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_Irr As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_Tmin_mod As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_Tamb_est_max As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_Ir As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents frmModuloVMU As System.Windows.Forms.GroupBox
     Friend WithEvents cmbFindTestFuseType As System.Windows.Forms.ComboBox
     Friend WithEvents frmFindFuseDB As System.Windows.Forms.GroupBox
@@ -1093,9 +1093,9 @@ Partial Class FWCalcolaFuse
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents cmdTestCustomFuse As System.Windows.Forms.Button
-    Friend WithEvents m_In_Chosen_CustomFuse As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_Kth_CustomFuse As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_PW_Impp_CustomFuse As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_In_Chosen_CustomFuse As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_Kth_CustomFuse As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_PW_Impp_CustomFuse As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents Label30 As System.Windows.Forms.Label
@@ -1114,10 +1114,10 @@ Partial Class FWCalcolaFuse
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents Label24 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents m_Upmin_CustomFuse As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_Upmin_CustomFuse As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents Label32 As System.Windows.Forms.Label
     Friend WithEvents lblUpmin As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label
-    Friend WithEvents m_Beta_Voc As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_Alfa_Isc As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_Beta_Voc As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_Alfa_Isc As MelroNex.TortalorNumericBoxDPScale
 End Class

@@ -2,8 +2,8 @@ Imports System.Windows.Forms
 Public Class FWCalcolaFuse
     Inherits MelroNex.FWizardBase
     Private WithEvents m_CalcolaFuse As CCalcolaFuse = Nothing
-    Private WithEvents m_FindTestFuseType As CDellaComboBox
-    Private WithEvents m_SelectFuse As CDellaComboBox
+    Private WithEvents m_FindTestFuseType As CTortalorComboBox
+    Private WithEvents m_SelectFuse As CTortalorComboBox
     Private m_ToolTip As ToolTip
 
     Public Sub New(ByVal Caption As String)
@@ -13,11 +13,11 @@ Public Class FWCalcolaFuse
         Me.Text = Caption
         m_ToolTip = New ToolTip
         m_ToolTip.AutoPopDelay = 8000
-        m_SelectFuse = New CDellaComboBox(Me.cmbSelectFuse)
-        m_FindTestFuseType = New CDellaComboBox(Me.cmbFindTestFuseType)
+        m_SelectFuse = New CTortalorComboBox(Me.cmbSelectFuse)
+        m_FindTestFuseType = New CTortalorComboBox(Me.cmbFindTestFuseType)
         m_FindTestFuseType.AddRange("optFindTestFuseType", 0, 2)
         ' This entry lasts only until SetLocalData refills the list, which clears it first.
-        m_SelectFuse.ctrl.Items.Add(New CListControlItem(CDellaClassGlobal.ResourcesString("optSelectFuseListDB"), -1))
+        m_SelectFuse.ctrl.Items.Add(New CListControlItem(CTortalorClassGlobal.ResourcesString("optSelectFuseListDB"), -1))
     End Sub
 
     Protected Overrides Sub SetLocalData(ByVal value As CDataWizardBase)
@@ -29,8 +29,8 @@ Public Class FWCalcolaFuse
     End Sub
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         MyBase.OnLoad(e)
-        cmdModifyDatiImpianto.Text = CDellaClassGlobal.ResourcesString("cmdModifyDatiImpianto")
-        cmdTestCustomFuse.Text = CDellaClassGlobal.ResourcesString("cmdTestCustomFuse")
+        cmdModifyDatiImpianto.Text = CTortalorClassGlobal.ResourcesString("cmdModifyDatiImpianto")
+        cmdTestCustomFuse.Text = CTortalorClassGlobal.ResourcesString("cmdTestCustomFuse")
         Me.m_FindTestFuseType.SelectedItem = 0
 
         ' The handlers ignore sender and e, so Nothing is accepted. With the defaults, string Voc
@@ -75,7 +75,7 @@ Public Class FWCalcolaFuse
             .IDFuse = Me.m_SelectFuse.SelectedItem
             .DenominazioneFuse = Me.m_SelectFuse.SelectedText
             ' Mode 2 has no catalogue fuse, so the name comes from resources.
-            If .FindTestFuseType = 2 Then .DenominazioneFuse = CDellaClassGlobal.ResourcesString("tmCustomFuse")
+            If .FindTestFuseType = 2 Then .DenominazioneFuse = CTortalorClassGlobal.ResourcesString("tmCustomFuse")
         End With
     End Sub
     Public Overrides Sub SetControlData()
@@ -171,10 +171,10 @@ Public Class FWCalcolaFuse
         ' And is not short-circuit, so all five are always read.
         If m_CalcolaFuse(39) = 1 And m_CalcolaFuse(41) = 1 And m_CalcolaFuse(49) = 1 And m_CalcolaFuse(51) = 1 And m_CalcolaFuse(54) = 1 Then
             lblFinalCheck.BackColor = Color.Green
-            lblFinalCheck.Text = CDellaClassGlobal.ResourcesString("tmFuseOK")
+            lblFinalCheck.Text = CTortalorClassGlobal.ResourcesString("tmFuseOK")
         Else
             lblFinalCheck.BackColor = Color.Red
-            lblFinalCheck.Text = CDellaClassGlobal.ResourcesString("tmFuseNO_OK")
+            lblFinalCheck.Text = CTortalorClassGlobal.ResourcesString("tmFuseNO_OK")
         End If
         ' These indices must stay in step with the calculator's indexer; each one feeds the label
         ' named beside it.
@@ -193,10 +193,10 @@ Public Class FWCalcolaFuse
     Private Sub ViewResultCustomCalcolaFuse()
         If m_CalcolaFuse(39) = 1 And m_CalcolaFuse(41) = 1 And m_CalcolaFuse(49) = 1 And m_CalcolaFuse(51) = 1 And m_CalcolaFuse(54) = 1 Then
             lblCustomFinalCheck.BackColor = Color.Green
-            lblCustomFinalCheck.Text = CDellaClassGlobal.ResourcesString("tmFuseOK")
+            lblCustomFinalCheck.Text = CTortalorClassGlobal.ResourcesString("tmFuseOK")
         Else
             lblCustomFinalCheck.BackColor = Color.Red
-            lblCustomFinalCheck.Text = CDellaClassGlobal.ResourcesString("tmFuseNO_OK")
+            lblCustomFinalCheck.Text = CTortalorClassGlobal.ResourcesString("tmFuseNO_OK")
         End If
         m_ToolTip.SetToolTip(lblCustomFinalCheck, m_CalcolaFuse.GetToolTipText())
         m_CalcolaFuse_TraceMsg(Color.Black, m_ToolTip.GetToolTip(lblCustomFinalCheck))
@@ -292,19 +292,19 @@ Public Class FWCalcolaFuse
     Private Sub ImpostaUnitaIng()
 
         If m_CalcolaFuse.UnitaIngFormat = CDataGlobal.EFormatUI.NDF Then
-            Me.Label11.Text = CDellaClassGlobal.ResourcesString("tmLabel11TextEURO")
-            Me.m_Tmin_mod.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmUITemperaturaCentigradi")
-            Me.m_Tbox_max.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmUITemperaturaCentigradi")
-            Me.m_Tamb_est_max.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmUITemperaturaCentigradi")
-            Me.m_Irr.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmWMetri2")
+            Me.Label11.Text = CTortalorClassGlobal.ResourcesString("tmLabel11TextEURO")
+            Me.m_Tmin_mod.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmUITemperaturaCentigradi")
+            Me.m_Tbox_max.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmUITemperaturaCentigradi")
+            Me.m_Tamb_est_max.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmUITemperaturaCentigradi")
+            Me.m_Irr.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmWMetri2")
             ' The scale is fixed per unit system: 5 for metric, 4 otherwise.
             Me.m_Irr.DPScaleFixed = 5
         Else
-            Me.Label11.Text = CDellaClassGlobal.ResourcesString("tmLabel11TextANGL")
-            Me.m_Tmin_mod.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmUITemperaturaFahrenheit")
-            Me.m_Tbox_max.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmUITemperaturaFahrenheit")
-            Me.m_Tamb_est_max.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmUITemperaturaFahrenheit")
-            Me.m_Irr.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmWFeet2")
+            Me.Label11.Text = CTortalorClassGlobal.ResourcesString("tmLabel11TextANGL")
+            Me.m_Tmin_mod.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmUITemperaturaFahrenheit")
+            Me.m_Tbox_max.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmUITemperaturaFahrenheit")
+            Me.m_Tamb_est_max.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmUITemperaturaFahrenheit")
+            Me.m_Irr.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmWFeet2")
             Me.m_Irr.DPScaleFixed = 4
         End If
     End Sub

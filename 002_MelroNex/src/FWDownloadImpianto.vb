@@ -7,9 +7,9 @@ Public Class FWDownloadImpianto
 	Inherits FWizardBase
 
 	Private m_DownloadImpianto As CDownloadImpianto = Nothing
-	Private WithEvents m_IDImpianto As CDellaComboBox
-	Private WithEvents m_SelectGruppo As CDellaRadioButtonsGroup
-	Private m_IDGruppo As CDellaComboBox
+	Private WithEvents m_IDImpianto As CTortalorComboBox
+	Private WithEvents m_SelectGruppo As CTortalorRadioButtonsGroup
+	Private m_IDGruppo As CTortalorComboBox
 	Private m_Action As eAction
 
 	Friend Sub New(ByVal action As eAction)
@@ -18,9 +18,9 @@ Public Class FWDownloadImpianto
 		Me.InitializeComponent()
 
 		m_Action = action
-		m_IDImpianto = New CDellaComboBox(Me.cmbImpianto)
-		m_IDGruppo = New CDellaComboBox(Me.cmbGruppo)
-		m_SelectGruppo = New CDellaRadioButtonsGroup(Me.frmSelectGruppo, "optSelectGruppo")
+		m_IDImpianto = New CTortalorComboBox(Me.cmbImpianto)
+		m_IDGruppo = New CTortalorComboBox(Me.cmbGruppo)
+		m_SelectGruppo = New CTortalorRadioButtonsGroup(Me.frmSelectGruppo, "optSelectGruppo")
 
 		' Option 0 is disabled for the service data event action.
 		m_SelectGruppo.EnableItem(0, action <> eAction.ServiceDownloadDataEvent)

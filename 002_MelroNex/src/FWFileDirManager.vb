@@ -7,9 +7,9 @@ Imports System.IO
 Public Class FWFileDirManager
     Inherits FWizardBase
 
-    Private WithEvents m_DataFileNameMode As CDellaComboBox
-    Private WithEvents m_EventFileNameMode As CDellaComboBox
-    Private WithEvents m_DownloadMode As CDellaRadioButtonsGroup
+    Private WithEvents m_DataFileNameMode As CTortalorComboBox
+    Private WithEvents m_EventFileNameMode As CTortalorComboBox
+    Private WithEvents m_DownloadMode As CTortalorRadioButtonsGroup
 
     Private m_DirDataFilesXLS As String
     Private m_DirEventFilesXLS As String
@@ -21,11 +21,11 @@ Public Class FWFileDirManager
         InitializeComponent()
 
         m_Action = action
-        m_DataFileNameMode = New CDellaComboBox(cmbDataFileNameMode)
-        m_EventFileNameMode = New CDellaComboBox(cmbEventFileNameMode)
+        m_DataFileNameMode = New CTortalorComboBox(cmbDataFileNameMode)
+        m_EventFileNameMode = New CTortalorComboBox(cmbEventFileNameMode)
         ' The prefix matches the names optDownloadMode000 and optDownloadMode001 of the two radio
         ' buttons.
-        m_DownloadMode = New CDellaRadioButtonsGroup(frmDownloadMode, "optDownloadMode")
+        m_DownloadMode = New CTortalorRadioButtonsGroup(frmDownloadMode, "optDownloadMode")
 
         ' This matches the panels to the checkbox state before any CheckedChanged event has fired.
         pnlDownloadData.Enabled = chkDataDownload.Checked

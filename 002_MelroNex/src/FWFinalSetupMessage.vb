@@ -12,9 +12,9 @@ Public Class FWFinalSetupMessage
 
         ' Any action other than NewEditGruppo gets the communication title.
         If Me.m_Action = EnumVarie.eAction.NewEditGruppo Then
-            Me.lblTitle.Text = MelroNex.CWelneRelGlobal.ResourcesString("tmCaptionEndSetupMessage")
+            Me.lblTitle.Text = MelroNex.CTortalorClassGlobal.ResourcesString("tmCaptionEndSetupMessage")
         Else
-            Me.lblTitle.Text = MelroNex.CWelneRelGlobal.ResourcesString("tmCaptionEndSetupComunication")
+            Me.lblTitle.Text = MelroNex.CTortalorClassGlobal.ResourcesString("tmCaptionEndSetupComunication")
         End If
 
         Dim bm As Bitmap

@@ -20,19 +20,19 @@ Partial Class FWVmuPParameter
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.frmWindSpeed = New System.Windows.Forms.GroupBox()
-        Me.m_ScaleWindSpeed = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_SignalWindSpeed = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_ScaleWindSpeed = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_SignalWindSpeed = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.frmIrradiation = New System.Windows.Forms.GroupBox()
         Me.frmMeasureScale = New System.Windows.Forms.GroupBox()
-        Me.m_MaxMeasureScale = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_MinMeasureScale = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_MaxMeasureScale = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_MinMeasureScale = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.frmElettricScale = New System.Windows.Forms.GroupBox()
-        Me.m_MaxElectricScale = New MelroNex.DellaNumericBoxDPScale()
-        Me.m_MinElectricScale = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_MaxElectricScale = New MelroNex.TortalorNumericBoxDPScale()
+        Me.m_MinElectricScale = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.frmProbeType = New System.Windows.Forms.GroupBox()
@@ -50,11 +50,11 @@ Partial Class FWVmuPParameter
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.frmVmuPAlarm = New System.Windows.Forms.GroupBox()
         Me.pnlParmetriVmuPAlarm = New System.Windows.Forms.Panel()
-        Me.m_SetPoint2 = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_SetPoint2 = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label12 = New System.Windows.Forms.Label()
-        Me.m_Delay = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_Delay = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label11 = New System.Windows.Forms.Label()
-        Me.m_SetPoint1 = New MelroNex.DellaNumericBoxDPScale()
+        Me.m_SetPoint1 = New MelroNex.TortalorNumericBoxDPScale()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.cmbAlarmLink = New System.Windows.Forms.ComboBox()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
@@ -688,19 +688,19 @@ Partial Class FWVmuPParameter
 
     End Sub
     Friend WithEvents frmWindSpeed As System.Windows.Forms.GroupBox
-    Friend WithEvents m_ScaleWindSpeed As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_SignalWindSpeed As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_ScaleWindSpeed As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_SignalWindSpeed As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents frmIrradiation As System.Windows.Forms.GroupBox
     Friend WithEvents frmMeasureScale As System.Windows.Forms.GroupBox
-    Friend WithEvents m_MaxMeasureScale As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_MinMeasureScale As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_MaxMeasureScale As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_MinMeasureScale As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents frmElettricScale As System.Windows.Forms.GroupBox
-    Friend WithEvents m_MaxElectricScale As MelroNex.DellaNumericBoxDPScale
-    Friend WithEvents m_MinElectricScale As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_MaxElectricScale As MelroNex.TortalorNumericBoxDPScale
+    Friend WithEvents m_MinElectricScale As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents frmProbeType As System.Windows.Forms.GroupBox
@@ -718,11 +718,11 @@ Partial Class FWVmuPParameter
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents frmVmuPAlarm As System.Windows.Forms.GroupBox
     Friend WithEvents pnlParmetriVmuPAlarm As System.Windows.Forms.Panel
-    Friend WithEvents m_SetPoint2 As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_SetPoint2 As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents m_Delay As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_Delay As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents m_SetPoint1 As MelroNex.DellaNumericBoxDPScale
+    Friend WithEvents m_SetPoint1 As MelroNex.TortalorNumericBoxDPScale
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents cmbAlarmLink As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox

@@ -7,31 +7,31 @@ Public Class FWVmuPParameter
         InitializeComponent()
 
         ' Aggiungere le eventuali istruzioni di inizializzazione dopo la chiamata a InitializeComponent().
-        m_ProbeConnect = New CDellaComboBox(cmbProbeConnect)
+        m_ProbeConnect = New CTortalorComboBox(cmbProbeConnect)
         ' Fills the probe connection combo over the range 0 to 3.
         m_ProbeConnect.AddRange("optProbeConnectVmuP", 0, 3)
-        m_ProbeTempType = New CDellaComboBox(cmbProbeTempType)
+        m_ProbeTempType = New CTortalorComboBox(cmbProbeTempType)
         m_ProbeTempType.AddRange("optProbeTempTypeVmuP", 0, 3)
         'Setup Vmup parameter
-        tsVmuPAlarm.TabPages.Item(0).Text = CDellaClassGlobal.ResourcesString("tmTabVmuPAlarmCella")
+        tsVmuPAlarm.TabPages.Item(0).Text = CTortalorClassGlobal.ResourcesString("tmTabVmuPAlarmCella")
         ' Assumes the designer's four alarm pages, in this order.
-        tsVmuPAlarm.TabPages.Item(1).Text = CDellaClassGlobal.ResourcesString("tmTabVmuPAlarmAria")
-        tsVmuPAlarm.TabPages.Item(2).Text = CDellaClassGlobal.ResourcesString("tmTabVmuPAlarmIrrag")
-        tsVmuPAlarm.TabPages.Item(3).Text = CDellaClassGlobal.ResourcesString("tmTabVmuPAlarmSpeed")
+        tsVmuPAlarm.TabPages.Item(1).Text = CTortalorClassGlobal.ResourcesString("tmTabVmuPAlarmAria")
+        tsVmuPAlarm.TabPages.Item(2).Text = CTortalorClassGlobal.ResourcesString("tmTabVmuPAlarmIrrag")
+        tsVmuPAlarm.TabPages.Item(3).Text = CTortalorClassGlobal.ResourcesString("tmTabVmuPAlarmSpeed")
 
-        m_AlarmLink = New CDellaComboBox(cmbAlarmLink)
-        m_VmuPParameterLinkModuleError = New CDellaComboBox(cmbErrorTypeAlarmLink)
+        m_AlarmLink = New CTortalorComboBox(cmbAlarmLink)
+        m_VmuPParameterLinkModuleError = New CTortalorComboBox(cmbErrorTypeAlarmLink)
         '
         'Setup tab alarm type
         '
-        tsAlarmType.TabPages.Item(0).Text = String.Format(CDellaClassGlobal.ResourcesString("tmTabAlarmType"), 1)
+        tsAlarmType.TabPages.Item(0).Text = String.Format(CTortalorClassGlobal.ResourcesString("tmTabAlarmType"), 1)
         ' Assumes the designer's two error pages.
-        tsAlarmType.TabPages.Item(1).Text = String.Format(CDellaClassGlobal.ResourcesString("tmTabAlarmType"), 2)
+        tsAlarmType.TabPages.Item(1).Text = String.Format(CTortalorClassGlobal.ResourcesString("tmTabAlarmType"), 2)
         'Setup frameError
-        frmErrorType.Text = CDellaClassGlobal.ResourcesString(1370)
-        Label2.Text = CDellaClassGlobal.ResourcesString(1372)
-        lblError.Text = CDellaClassGlobal.ResourcesString("tmModuleErrorTextVmuP000")
-        Label3.Text = CDellaClassGlobal.ResourcesString(1373)
+        frmErrorType.Text = CTortalorClassGlobal.ResourcesString(1370)
+        Label2.Text = CTortalorClassGlobal.ResourcesString(1372)
+        lblError.Text = CTortalorClassGlobal.ResourcesString("tmModuleErrorTextVmuP000")
+        Label3.Text = CTortalorClassGlobal.ResourcesString(1373)
     End Sub
 
     Protected Overrides Sub SetLocalData(ByVal value As CDataWizardBase)
@@ -157,7 +157,7 @@ Public Class FWVmuPParameter
         SetControlDataVmuPAlarm(e.TabPageIndex)
     End Sub
     Private Sub SelectTabAlarm(ByVal TabPageIndex As Integer)
-        frmVmuPAlarm.Text = String.Format(CDellaClassGlobal.ResourcesString("tmImpostazioneAllarme"), _
+        frmVmuPAlarm.Text = String.Format(CTortalorClassGlobal.ResourcesString("tmImpostazioneAllarme"), _
                                           tsVmuPAlarm.TabPages.Item(TabPageIndex).Text)
         ' The first alarm tab is locked when the probe connection is 0 or 2, and the second when
         ' it is 1 or 0. The link is then forced to 0.
@@ -194,7 +194,7 @@ Public Class FWVmuPParameter
         Trace.WriteLine("Aggiungo controlli alla pagina:" & tabControl.SelectedIndex.ToString())
         e.TabPage.Controls.Add(frmErrorType)
         ' The error description text follows the selected error tab index.
-        lblError.Text = CDellaClassGlobal.ResourcesString("tmModuleErrorTextVmuP", e.TabPageIndex)
+        lblError.Text = CTortalorClassGlobal.ResourcesString("tmModuleErrorTextVmuP", e.TabPageIndex)
 
         SetControlDataAlarmError(e.TabPageIndex)
     End Sub
@@ -202,41 +202,41 @@ Public Class FWVmuPParameter
 #End Region
 
     Private Sub ImpostaControlli()
-        lblTitle.Text = String.Format(CDellaClassGlobal.ResourcesString("tmCaptionFWVmuPParameter"), _
+        lblTitle.Text = String.Format(CTortalorClassGlobal.ResourcesString("tmCaptionFWVmuPParameter"), _
                                        m_VmuPParameter.ModuleName, m_VmuPParameter.ModuloPos)
-        m_SignalWindSpeed.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmHz")
+        m_SignalWindSpeed.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmHz")
 
         ' eVmuP uses millivolts from 0 to 1500 with scale 4. eVmuPV uses milliamperes from 0 to
         ' 2200 with scale 3. Any other module type keeps the designer limits.
         If m_VmuPParameter.ModuleType = EModule.eVmuP Then
             m_MinElectricScale.Min = 0
             m_MinElectricScale.Max = 1500
-            m_MinElectricScale.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmMilliVolt")
+            m_MinElectricScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmMilliVolt")
             m_MinElectricScale.DPScaleFixed = 4
             m_MaxElectricScale.Min = 0
             m_MaxElectricScale.Max = 1500
-            m_MaxElectricScale.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmMilliVolt")
+            m_MaxElectricScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmMilliVolt")
             m_MaxElectricScale.DPScaleFixed = 4
         ElseIf m_VmuPParameter.ModuleType = EModule.eVmuPV Then
             m_MinElectricScale.Min = 0
             m_MinElectricScale.Max = 2200
-            m_MinElectricScale.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmMilliAmpere")
+            m_MinElectricScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmMilliAmpere")
             m_MinElectricScale.DPScaleFixed = 3
             m_MaxElectricScale.Min = 0
             m_MaxElectricScale.Max = 2200
-            m_MaxElectricScale.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmMilliAmpere")
+            m_MaxElectricScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmMilliAmpere")
             m_MaxElectricScale.DPScaleFixed = 3
         End If
 
         ' PVUnitaIng 0 selects metric units. Any other value selects feet.
         If m_VmuPParameter.PVUnitaIng = 0 Then
-            m_ScaleWindSpeed.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmMetriSecondo")
-            m_MinMeasureScale.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmWMetri2")
-            m_MaxMeasureScale.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmWMetri2")
+            m_ScaleWindSpeed.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmMetriSecondo")
+            m_MinMeasureScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmWMetri2")
+            m_MaxMeasureScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmWMetri2")
         Else
-            m_ScaleWindSpeed.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmFeetSecondo")
-            m_MinMeasureScale.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmWFeet2")
-            m_MaxMeasureScale.UnitaIngegneristica = CDellaClassGlobal.ResourcesString("tmWFeet2")
+            m_ScaleWindSpeed.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmFeetSecondo")
+            m_MinMeasureScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmWFeet2")
+            m_MaxMeasureScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmWFeet2")
         End If
     End Sub
 
@@ -251,7 +251,7 @@ Public Class FWVmuPParameter
         m_VmuPParameterLinkModuleError.ctrl.Items.AddRange(CType(listLinkForAlarmModuleError, Object()))
     End Sub
 
-    Private Sub DefineLimitSetPoint(ByVal TabPageIndex As Integer, ByVal s1 As DellaNumericBoxDPScale, ByVal s2 As DellaNumericBoxDPScale)
+    Private Sub DefineLimitSetPoint(ByVal TabPageIndex As Integer, ByVal s1 As TortalorNumericBoxDPScale, ByVal s2 As TortalorNumericBoxDPScale)
         Dim min, max, DpFixed As Integer
         Dim UnitaIng As String
         UnitaIng = ""
@@ -269,16 +269,16 @@ Public Class FWVmuPParameter
 
     End Sub
 
-    Dim WithEvents m_ProbeConnect As CDellaComboBox
+    Dim WithEvents m_ProbeConnect As CTortalorComboBox
     Private Sub m_ProbeConnect_ChangedItem() Handles m_ProbeConnect.ChangedItem
         ' Changing the probe connection re-evaluates which alarm links are locked on the current
         ' tab.
         SelectTabAlarm(tsVmuPAlarm.SelectedIndex)
     End Sub
 
-    Private m_ProbeTempType As CDellaComboBox
-    Private WithEvents m_AlarmLink As CDellaComboBox
-    Private m_VmuPParameterLinkModuleError As CDellaComboBox
+    Private m_ProbeTempType As CTortalorComboBox
+    Private WithEvents m_AlarmLink As CTortalorComboBox
+    Private m_VmuPParameterLinkModuleError As CTortalorComboBox
 
 
     Private Sub m_AlarmLink_ChangedItem() Handles m_AlarmLink.ChangedItem

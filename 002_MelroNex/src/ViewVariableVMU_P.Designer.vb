@@ -23,16 +23,16 @@ Partial Class ViewVariableVMU_P
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.frmVMU_P = New System.Windows.Forms.GroupBox
-        Me.lblWindSpeed = New MelroNex.LabelExBriraria
+        Me.lblWindSpeed = New MelroNex.LabelExEos
         Me.lblCaptionWindSpeed = New System.Windows.Forms.Label
-        Me.lblSolarIrradiation = New MelroNex.LabelExBriraria
-        Me.lblTempAir = New MelroNex.LabelExBriraria
+        Me.lblSolarIrradiation = New MelroNex.LabelExEos
+        Me.lblTempAir = New MelroNex.LabelExEos
         Me.m_LedStatus = New MelroNex.LedBar
         Me.lblCaptionSolarIrradiation = New System.Windows.Forms.Label
         Me.lblCaptionTempAir = New System.Windows.Forms.Label
         Me.lblCaptionTempModulePV = New System.Windows.Forms.Label
         Me.lblCaptionErrorStatus = New System.Windows.Forms.Label
-        Me.lblTempModulePV = New MelroNex.LabelExBriraria
+        Me.lblTempModulePV = New MelroNex.LabelExEos
         Me.frmVMU_P.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -184,10 +184,10 @@ Partial Class ViewVariableVMU_P
     Friend WithEvents lblCaptionTempModulePV As System.Windows.Forms.Label
     Friend WithEvents lblCaptionErrorStatus As System.Windows.Forms.Label
     Friend WithEvents m_LedStatus As MelroNex.LedBar
-    Friend WithEvents lblTempAir As MelroNex.LabelExBriraria
-    Friend WithEvents lblSolarIrradiation As MelroNex.LabelExBriraria
-    Friend WithEvents lblTempModulePV As MelroNex.LabelExBriraria
-    Friend WithEvents lblWindSpeed As MelroNex.LabelExBriraria
+    Friend WithEvents lblTempAir As MelroNex.LabelExEos
+    Friend WithEvents lblSolarIrradiation As MelroNex.LabelExEos
+    Friend WithEvents lblTempModulePV As MelroNex.LabelExEos
+    Friend WithEvents lblWindSpeed As MelroNex.LabelExEos
     Friend WithEvents lblCaptionWindSpeed As System.Windows.Forms.Label
 
 End Class
