@@ -1,0 +1,18 @@
+#!/usr/bin/env bash
+# Builds the program and its tests and runs them under Mono, with a virtual display for the
+# windows and the serial-line shim for the instrument stand-in.
+set -euo pipefail
+root="$(cd "$(dirname "$0")/.." && pwd)"
+if [ -f "$root/stubs/ptyfix/ptyfix.c" ]; then
+  gcc -shared -fPIC -o "$root/stubs/ptyfix/libptyfix.so" "$root/stubs/ptyfix/ptyfix.c" -ldl
+  export LD_PRELOAD="$root/stubs/ptyfix/libptyfix.so"
+fi
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :91 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  xvfb=$!
+  trap 'kill $xvfb 2>/dev/null || true' EXIT
+  export DISPLAY=:91
+  sleep 1
+fi
+export MONO_IOMAP=all
+dotnet test "$root/tests/MelroNex.Tests" "$@"
