@@ -247,7 +247,7 @@ Public Class CVmuOParameter
         Dim drInstr As DataRow
 
         MyBase.LoadDataFromDBInstr(IDGruppo)
-        drInstr = My.DataBase.DBInstrConfig.DrECA1(ModuloPos, IDGruppo)
+        drInstr = My.DataBase.DBInstrConfig.GenericRowModuleXX(ModuloPos, IDGruppo)
         ' A stored row is used only when its module type matches this object's. Otherwise every
         ' setting falls back to the defaults, which also resets the LinkAlarm copies.
         If (Me.m_ModuleType = CShort(drInstr("m_Base00"))) Then
@@ -285,7 +285,7 @@ Public Class CVmuOParameter
             drInstr = My.DataBase.DBInstrConfig.NewGenericRowModuleXX(ModuloPos)
             drInstr("IDGruppo") = IDGruppo
         Else
-            drInstr = My.DataBase.DBInstrConfig.DrECA1(ModuloPos, IDGruppo)
+            drInstr = My.DataBase.DBInstrConfig.GenericRowModuleXX(ModuloPos, IDGruppo)
         End If
 
         With drInstr

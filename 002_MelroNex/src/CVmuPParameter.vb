@@ -447,7 +447,7 @@ Public Class CVmuPParameter
     Public Overrides Sub LoadDataFromDBInstr(ByVal IDGruppo As Integer)
         MyBase.LoadDataFromDBInstr(IDGruppo)
 
-        Dim R As DataRow = My.DataBase.DBInstrConfig(ModuloPos, IDGruppo)
+        Dim R As DataRow = My.DataBase.DBInstrConfig.GenericRowModuleXX(ModuloPos, IDGruppo)
         ' A row written for another module type is ignored, and the defaults are loaded
         ' instead.
         Dim ModuType As Short = R("m_Base00")
@@ -497,7 +497,7 @@ Public Class CVmuPParameter
             R = My.DataBase.DBInstrConfig.NewGenericRowModuleXX(ModuloPos)
             R("IDGruppo") = IDGruppo
         Else
-            R = My.DataBase.DBInstrConfig(ModuloPos, IDGruppo)
+            R = My.DataBase.DBInstrConfig.GenericRowModuleXX(ModuloPos, IDGruppo)
         End If
 
         Dim offset As Int32

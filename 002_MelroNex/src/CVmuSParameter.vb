@@ -365,7 +365,7 @@ Public Class CVmuSParameter
 
     Public Overrides Sub LoadDataFromDBInstr(ByVal IDGruppo As Integer)
         MyBase.LoadDataFromDBInstr(IDGruppo)
-        Dim drM As DataRow = My.DataBase.DBInstrConfig.ModuleXX(Me.ModuloPos, IDGruppo)
+        Dim drM As DataRow = My.DataBase.DBInstrConfig.GenericRowModuleXX(Me.ModuloPos, IDGruppo)
         Dim tModule As Short = CType(drM.Item("m_Base00"), Short)
         ' A row stored for another module type is ignored and defaults are loaded instead.
         ' ModuleType itself is not changed.
@@ -425,7 +425,7 @@ Public Class CVmuSParameter
             drM = My.DataBase.DBInstrConfig.NewGenericRowModuleXX(ModuloPos)
             drM.Item("IDGruppo") = IDGruppo
         Else
-            drM = My.DataBase.DBInstrConfig.ModuleXX(Me.ModuloPos, IDGruppo)
+            drM = My.DataBase.DBInstrConfig.GenericRowModuleXX(Me.ModuloPos, IDGruppo)
         End If
 
         With drM

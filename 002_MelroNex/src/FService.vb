@@ -654,7 +654,7 @@ skipdbimpianto:
 
         'Seleziona in base al fatto se il download è da singolo gruppo o da impianto
         If di.SelectGruppo = EnumVarie.eSelGruppoDownload.Impianto Then
-            GruppoMasterDim = AdapterManager.CGruppoMasterTableAdapter.GetDataByGruppiPerImpianto(New Integer?(di.IDImpianto))
+            GruppoMasterDim = My.DataBase.DBInstrConfig.AdapterManager.CGruppoMasterTableAdapter.GetDataByGruppiPerImpianto(New Integer?(di.IDImpianto))
             Debug.Assert(GruppoMasterDim.Rows.Count <> 0, "Non ci sono gruppi per questo impianto!!!")
             GruppoMaster = GruppoMasterDim(0)
 

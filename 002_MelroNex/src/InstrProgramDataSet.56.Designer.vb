@@ -7,7 +7,6 @@ Partial Public Class InstrProgramDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class CVmuModulo12Row
         Inherits Global.System.Data.DataRow
         

@@ -138,9 +138,9 @@ Partial Public Class InstrProgramDataSet
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
-    Private m_TableAdapterManager As InstrProgramDataSetTableAdapters.TableAdapterManager
+    Private m_TableAdapterManager As New InstrProgramDataSetTableAdapters.TableAdapterManager
     
-    Private m_ListaImpiantiTableAdapter As InstrProgramDataSetTableAdapters.ListaImpiantiTableAdapter
+    Private m_ListaImpiantiTableAdapter As New InstrProgramDataSetTableAdapters.ListaImpiantiTableAdapter
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
