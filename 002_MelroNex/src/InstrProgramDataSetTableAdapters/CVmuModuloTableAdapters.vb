@@ -9,7 +9,7 @@ Namespace InstrProgramDataSetTableAdapters
         Function Update(ByVal dataTable As Global.System.Data.DataTable) As Integer
     End Interface
 
-    ''' <summary>The adapter of the module tables, which have the same columns (CVmuModulo12TableAdapter written out).</summary>
+    ''' <summary>The adapter of a module table; the tables have the same columns, and CVmuModulo12TableAdapter is this shape written out.</summary>
     Public MustInherit Class CVmuModuloTableAdapter(Of TTable As {Global.System.Data.DataTable, New})
         Inherits InstrProgramTableAdapter(Of TTable)
         Implements IModuloTableAdapter
