@@ -14,6 +14,7 @@ Namespace Global.System.Data.OleDb
         Inherits DbCommand
 
         Private Shared ReadOnly DeleteStarRx As New Regex("^\s*DELETE\s+\*\s+FROM\b", RegexOptions.IgnoreCase)
+        Private Shared ReadOnly CounterRx As New Regex("\bCOUNTER\s+PRIMARY\s+KEY\b", RegexOptions.IgnoreCase)
         Private Shared ReadOnly AddForeignKeyRx As New Regex("^\s*ALTER\s+TABLE\s+\[?(?<t>\w+)\]?\s+ADD\s+(?:CONSTRAINT\s+\[?\w+\]?\s+)?(?<fk>FOREIGN\s+KEY\s*\(.+?\)\s*REFERENCES\s+.+?)\s*;?\s*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
 
         Private m_CommandText As String = ""
@@ -189,9 +190,10 @@ Namespace Global.System.Data.OleDb
             Return values
         End Function
 
-        ''' <summary>The SQLite form of the text (DELETE * FROM, @@IDENTITY) with the values bound in order.</summary>
+        ''' <summary>The SQLite form of the text (DELETE * FROM, @@IDENTITY, COUNTER) with the values bound in order.</summary>
         Private Function ToSqlite() As SqliteCommand
             Dim sql As String = DeleteStarRx.Replace(m_CommandText, "DELETE FROM").Replace("@@IDENTITY", "last_insert_rowid()")
+            sql = CounterRx.Replace(sql, "INTEGER PRIMARY KEY AUTOINCREMENT")
             Dim cmd As New SqliteCommand(sql, m_Connection.Sqlite)
             If m_Transaction IsNot Nothing Then cmd.Transaction = m_Transaction.Inner
             cmd.CommandTimeout = m_CommandTimeout
