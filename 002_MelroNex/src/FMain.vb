@@ -52,6 +52,7 @@ Public Class FMain
         lnkViewHideLog.Enabled = CProcessError.Exist
 
         Dim objDownloadSchedule As New CDownloadSchedule
+        objDownloadSchedule.LoadData()
         ' Activating is allowed only when the saved schedule has PeriodEvent >= 0. Saving the
         ' configuration wizard enables it as well.
         tsbActiveAutomaticDownload.Enabled = objDownloadSchedule.PeriodEvent >= 0
@@ -479,7 +480,7 @@ Public Class FMain
 
         ' RunAutomaticDownload switches the timer off for its whole duration, so it is switched
         ' back on here.
-        m_ScheduleTest.Enabled = True
+        m_ScheduleTest.Enabled = m_ScheduleAutoStart
     End Sub
 
     Private Sub RunAutomaticDownload()
