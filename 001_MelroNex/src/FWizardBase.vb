@@ -70,7 +70,7 @@ Public Class FWizardBase
 
         OnLoad(sender, e)
     End Sub
-    Protected Sub OnLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Protected Overloads Sub OnLoad(ByVal sender As Object, ByVal e As System.EventArgs)
         FormType = m_FormType
         ' And does not short-circuit. A -1 in either coordinate keeps the current position.
         ' Otherwise the stored point is taken as the bottom edge: with Y = 500 and Height = 399,
@@ -91,7 +91,7 @@ Public Class FWizardBase
         m_LockSetPropertyShortCutToEnd = False
         SetWizardButtons()
     End Sub
-    Protected Sub OnShown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Protected Overloads Sub OnShown(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Closing through the title bar leaves Cancel as the result, because only button clicks
         ' change it.
         m_ButtonRet = EButtonRet.ButtonCancel
@@ -149,7 +149,7 @@ Public Class FWizardBase
     Private Shared m_ShortCutToEnd As Boolean
     Private Shared m_LockSetPropertyShortCutToEnd As Boolean
     Private Shared m_HelpFilePath As String
-    Private Shared m_PointDesktopLocation As Point
+    Private Shared m_PointDesktopLocation As Point = New Point(-1, -1)
 #End Region
     Public Shared ReadOnly Property PointDesktopLocation() As Point
         Get

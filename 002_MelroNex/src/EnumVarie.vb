@@ -62,6 +62,11 @@ Public Module EnumVarie
     Public Enum EFormType
         ftDialog
         ftWizard
+        ' The forms set to these show the dialog buttons (OK, Cancel).
+        ntEmpty = ftDialog
+        Login = ftDialog
+        SingleInstance = ftDialog
+        NDF = ftDialog
     End Enum
 
     Public Enum EButtonRet

@@ -164,7 +164,7 @@ Public Class FMain
 
             ' Settings are saved only when the wizard ends with bPremuto. Any other ending
             ' discards the edits made in the tabs.
-            If objWizardTabs.Start() = EButtonRet.bPremuto Then
+            If objWizardTabs.Start() = EButtonRet.ButtonOk Then
                 objCommConfig.SaveData("Manual")
                 objDownloadImpianto.SaveData("Manual")
                 objFileDirManager.SaveData("Manual")
@@ -217,7 +217,7 @@ Public Class FMain
             objWizardTabs.Add(objTab3, objFileDirManager)
             objWizardTabs.Add(objTab4, New CDataWizardBase("CFinalMessage"))
 
-            If objWizardTabs.Start() = EButtonRet.bPremuto Then
+            If objWizardTabs.Start() = EButtonRet.ButtonOk Then
                 ObjCCommConfig.SaveData("Manual")
                 objDownloadImpianto.SaveData("Manual")
                 objFileDirManager.SaveData("Manual")
@@ -257,7 +257,7 @@ Public Class FMain
             objWizardTabs.Add(objTab, ObjCCommConfig)
             objWizardTabs.Add(objTab2, New CDataWizardBase("CFinalMessage"))
 
-            If objWizardTabs.Start() = EButtonRet.bPremuto Then
+            If objWizardTabs.Start() = EButtonRet.ButtonOk Then
                 ObjCCommConfig.SaveData("Manual")
 
                 ' The TX/RX test has no installation or file tabs, so FService receives Nothing
@@ -308,7 +308,7 @@ Public Class FMain
             objWizardTabs.Add(objTab4, objDownloadSchedule)
             objWizardTabs.Add(objTab5, New CDataWizardBase("CFinalMessage"))
 
-            If objWizardTabs.Start() = EButtonRet.bPremuto Then
+            If objWizardTabs.Start() = EButtonRet.ButtonOk Then
                 objCommConfig.SaveData("Automatic")
                 objDownloadImpianto.SaveData("Automatic")
                 objFileDirManager.SaveData("Automatic")
@@ -386,7 +386,7 @@ Public Class FMain
             objWizardTabs.Add(objTab3, objResetCmd)
             objWizardTabs.Add(objTab4, New CDataWizardBase("CFinalMessage"))
 
-            If objWizardTabs.Start() = EButtonRet.bPremuto Then
+            If objWizardTabs.Start() = EButtonRet.ButtonOk Then
                 ObjCCommConfig.SaveData("Manual")
                 objDownloadImpianto.SaveData("Manual")
                 objResetCmd.SaveData("Manual")
@@ -657,7 +657,7 @@ Public Class FMain
             objWizardTabs.Add(objTab2, objDownloadImpianto)
             objWizardTabs.Add(objTab3, New CDataWizardBase("CFinalMessage"))
 
-            If objWizardTabs.Start() = EButtonRet.bPremuto Then
+            If objWizardTabs.Start() = EButtonRet.ButtonOk Then
                 objCommConfig.SaveData("Manual")
                 objDownloadImpianto.SaveData("Manual")
 

@@ -178,7 +178,7 @@ Public Class FWFuse
 
         ' The display is refreshed only on Ok. Any other return leaves the shown figures as they
         ' were.
-        If Dlg.ButtonRet = EButtonRet.Ok Then
+        If Dlg.ButtonRet = EButtonRet.ButtonOk Then
 
             SetControlData()
 

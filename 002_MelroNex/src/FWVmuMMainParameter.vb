@@ -166,17 +166,17 @@ Public Class FWVmuMMainParameter
         ' protocol locks option 1.
         If m_VmuMMainParameter.GruppoMaster.TipoComunicazione = Net_TipoProtocollo.RS485 Or m_VmuMMainParameter.GruppoMaster.TipoComunicazione = Net_TipoProtocollo.ETHERNET Then
             If m_VmuMMainParameter.GruppoMaster.TipoImpianto = 1 Then
-                m_SourceACEnergy.EnableOption(0, False)
+                m_SourceACEnergy.EnableItem(0, False)
             End If
         Else
-            m_SourceACEnergy.EnableOption(1, False)
+            m_SourceACEnergy.EnableItem(1, False)
         End If
         ' Calculation types 1 and 2 need a VmuP, and string-control functions 1 and 2 need at
         ' least two VmuS. Option 0 of each always stays available.
-        m_PVEfficiencyCalcType.EnableOption(1, m_VmuMMainParameter.GruppoMaster.IsPresentVmuP)
-        m_PVEfficiencyCalcType.EnableOption(2, m_VmuMMainParameter.GruppoMaster.IsPresentVmuP)
-        m_StringControlFunction.EnableOption(1, m_VmuMMainParameter.GruppoMaster.TotalVmuS >= 2)
-        m_StringControlFunction.EnableOption(2, m_VmuMMainParameter.GruppoMaster.TotalVmuS >= 2)
+        m_PVEfficiencyCalcType.EnableItem(1, m_VmuMMainParameter.GruppoMaster.IsPresentVmuP)
+        m_PVEfficiencyCalcType.EnableItem(2, m_VmuMMainParameter.GruppoMaster.IsPresentVmuP)
+        m_StringControlFunction.EnableItem(1, m_VmuMMainParameter.GruppoMaster.TotalVmuS >= 2)
+        m_StringControlFunction.EnableItem(2, m_VmuMMainParameter.GruppoMaster.TotalVmuS >= 2)
         ' These settings replace the designer ranges. For example, maximum power becomes 0 to 1000
         ' instead of -1000 to 1500.
         m_PVMaximumPower.UnitaIngegneristica = "W"

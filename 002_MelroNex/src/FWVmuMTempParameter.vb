@@ -132,7 +132,7 @@ Public Class FWVmuMTempParameter
             m_SetPoint2.DPScaleFixed = 4
             ' Input channel option 1 can be chosen only when DCACEfficiencyEnable is 0 or
             ' SourceACEnergy is 1.
-            If .VmuMMainParameter.DCACEfficiencyEnable = 0 Or .VmuMMainParameter.SourceACEnergy = 1 Then m_FunctInputChannel.EnableOption(1, True) Else m_FunctInputChannel.EnableOption(1, False)
+            If .VmuMMainParameter.DCACEfficiencyEnable = 0 Or .VmuMMainParameter.SourceACEnergy = 1 Then m_FunctInputChannel.EnableItem(1, True) Else m_FunctInputChannel.EnableItem(1, False)
 
         End With
     End Sub
