@@ -218,7 +218,7 @@ Friend Class FViewVariable
 
             For r As Integer = 0 To CVmuXModule.MAX_MODULE - 1
                 For c As Integer = 0 To 7
-                    m_Righe(r).TextCol(c) = Gruppo(r)(c)
+                    m_Righe(r).TextCol(c) = If(Gruppo(r)(c), "")
                 Next
                 m_Righe(r).LedStatus = Gruppo(r).ErrorBit
             Next
