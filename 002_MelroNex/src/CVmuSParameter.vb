@@ -630,7 +630,7 @@ End Class
 ''' These are the codes compared against ModuleType, which is written to m_Base00 and to map offset
 ''' 0.
 ''' </summary>
-Public Class CVmuXModule
+Partial Public Class CVmuXModule
     Public Const NO_MODULE As Short = 0
     Public Const VMU_S0 As Short = 2
     Public Const VMU_S30 As Short = 5

@@ -226,7 +226,7 @@ Friend Class FService
             If Me.m_Connect.CommunicationTest(addr) Then
                 script &= ResourcesString("tmTitleServiceTestTxRxOK")
             Else
-                If Me.m_Connect.CommunicationStatus = eSerialError.UserAbort Then
+                If Me.m_Connect.CommunicationStatus = eSerialError.KillProcess Then
                     Return False
                 End If
                 script &= ResourcesString("tmTitleServiceTestTxRxFailure")
@@ -607,17 +607,17 @@ skipdbimpianto:
     'gestisce gli errori di comunicazione
     Private Function HandleCommError() As Boolean
         If Me.m_Action = EnumVarie.eAction.ManualDownloadDataEvent Then 'Download manuale
-            If Me.m_Connect.CommunicationStatus = eSerialError.UserAbort Then
+            If Me.m_Connect.CommunicationStatus = eSerialError.KillProcess Then
                 Return False
-            ElseIf Me.m_Connect.CommunicationStatus = eSerialError.TimeOutExpired Then
+            ElseIf Me.m_Connect.CommunicationStatus = eSerialError.TimeOut Then
                 MsgBox(ResourcesString("tmErrorTimeOut"), MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, ResourcesString("tmErrorComm"))
-            ElseIf Me.m_Connect.CommunicationStatus = eSerialError.Uart Then
+            ElseIf Me.m_Connect.CommunicationStatus = eSerialError.UARTError Then
                 MsgBox(ResourcesString("tmErrorUart"), MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, ResourcesString("tmErrorComm"))
-            ElseIf Me.m_Connect.CommunicationStatus = eSerialError.ErroreCRC Then
+            ElseIf Me.m_Connect.CommunicationStatus = eSerialError.CRCError Then
                 MsgBox(ResourcesString("tmErroreCRC"), MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, ResourcesString("tmErrorComm"))
             End If
         Else    'downlad automatico
-            If (Me.m_Connect.CommunicationStatus = eSerialError.UserAbort) Then
+            If (Me.m_Connect.CommunicationStatus = eSerialError.KillProcess) Then
                 Return False
             ElseIf (Me.m_Connect.CommunicationStatus <> eSerialError.Success) Then
                 If Me.m_InstrInfo.ValidInfo Then
