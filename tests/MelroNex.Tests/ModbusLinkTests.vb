@@ -44,55 +44,33 @@ Public Class VmuSimFixture
     End Function
 End Class
 
-Public Class ModbusLinkTests
-    Implements IClassFixture(Of VmuSimFixture)
+<CollectionDefinition("VMU stand-in")>
+Public Class VmuSimCollection
+    Implements ICollectionFixture(Of VmuSimFixture)
+End Class
 
-    Private Shared Function Open() As CModbusConnect
+<Collection("VMU stand-in")>
+Public Class ModbusLinkTests
+
+    Friend Shared Function Open() As CModbusConnect
         Dim c As New CModbusConnect(New CCommConfig With {.ComPort = 8, .BaudRate = 9600})
         Assert.Equal(ConnectStatus.OK, c.OpenConnection())
         Return c
     End Function
 
-    Private Shared Function ReadInstrInfo(ByVal c As CModbusConnect, ByVal networkAdd As Short) As CInstrInfo
-        Dim info As New CInstrInfo(networkAdd)
-        Dim maps As New List(Of CMemoryMap)
-        info.Add(maps, Nothing, MemoryMapReadWrite.Read)
-        For Each m As CMemoryMap In maps
-            Assert.True(c.ReadMemory(networkAdd, m.Address, m.NumWord, m.MemoryMap))
-        Next
-        info.GetMap()
-        Return info
-    End Function
-
     <Fact>
-    Public Sub InstrumentInfoBlockIsReadAndDecoded()
+    Public Sub MemoryMapIsWrittenAndReadBack()
         Dim c As CModbusConnect = Open()
-        Dim info As CInstrInfo = ReadInstrInfo(c, 1)
-        c.CloseConnection()
-        Assert.Equal(CShort(CInstrBaseInfo.VMUM_Type.VMUm), info.InstrModel)
-        Assert.Equal(&H410CS, info.FWVersion)
-        Assert.Equal(0S, info.PasswordSetupCfg)
-        Assert.Equal({2S, 5S, 3S, 4S, 0S}, Enumerable.Range(0, 5).Select(Function(i) info.GruppoMaster(i)))
-        Assert.True(info.GruppoMaster.RealModule(2))
-        ' The 128-word name block goes in two requests.
-        Assert.Equal("Impianto Prova", info.GruppoMaster.NomeImpianto)
-        Assert.Equal("Gruppo 1", info.GruppoMaster.NomeGruppo)
-    End Sub
-
-    <Fact>
-    Public Sub GroupNamesAreWrittenAndReadBack()
-        Dim c As CModbusConnect = Open()
-        Dim g As New CGruppoMaster With {.NomeImpianto = "Nuovo Impianto", .NomeGruppo = "Gruppo Due"}
-        Dim maps As New List(Of CMemoryMap)
-        g.Add(maps, Nothing, MemoryMapReadWrite.Write)
-        g.FillMap()
-        For Each m As CMemoryMap In maps
-            Assert.True(c.WriteMemory(3, m.Address, m.NumWord, m.MemoryMap))
+        Dim w As New CMemoryMap(&H500, &H80, MemoryMapReadWrite.ReadWrite)
+        For i As Integer = 0 To w.MemoryMap.Length - 1
+            w.MemoryMap(i) = CByte((i * 7) And &HFF)
         Next
-        Dim info As CInstrInfo = ReadInstrInfo(c, 3)
+        ' 128 words: over the Modbus limits, so both go in two requests.
+        Assert.True(c.WriteMemory(3, w.Address, w.NumWord, w.MemoryMap))
+        Dim r As New CMemoryMap(&H500, &H80, MemoryMapReadWrite.Read)
+        Assert.True(c.ReadMemory(3, r.Address, r.NumWord, r.MemoryMap))
         c.CloseConnection()
-        Assert.Equal("Nuovo Impianto", info.GruppoMaster.NomeImpianto)
-        Assert.Equal("Gruppo Due", info.GruppoMaster.NomeGruppo)
+        Assert.Equal(w.MemoryMap, r.MemoryMap)
     End Sub
 
     <Fact>
