@@ -1,8 +1,8 @@
 ''' <summary>
-''' Row type of the VMU-O header row of the variable view (a VMU-O code, so the row takes the VMU-O colours).
+''' Row type of the VMU-O header row of the variable view (the VMU-O code 4, so the row takes the VMU-O colours).
 ''' </summary>
 Public Enum eModuleType As Short
-    VMU__O = CVmuXModule.VMU_O_I2_R2
+    VMU__O = 4
 End Enum
 
 Partial Public Class CVmuMMainParameter
