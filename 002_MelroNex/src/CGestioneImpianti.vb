@@ -45,7 +45,7 @@ Friend Class CGestioneImpianti
         ' I4 modules are added before the main parameters, and the second loop does not match
         ' their type, so their slots are not overwritten.
         For index = 0 To 14
-            If m_DatiGruppoMaster(index) = eTipoGruppoModbus.IdModulo_I4 Or m_DatiGruppoMaster(index) = eTipoGruppoModbus.IdModulo_I4_AllSuMasterI4 Then
+            If m_DatiGruppoMaster(index) = eModuleCode.VMU_O_I2_R2 Or m_DatiGruppoMaster(index) = eModuleCode.VMU_O_AT Then
                 VmuOEnable = True
                 System.Diagnostics.Trace.WriteLine("Aggiungo modulo VMU-O.")
                 FWOParameter = New FWVmuOParameter
@@ -73,15 +73,15 @@ Friend Class CGestioneImpianti
         'Aggiungo VmuS
         For index = 0 To 14
             Select Case m_DatiGruppoMaster(index)
-                Case eTipoGruppoModbus.NessunModulo
+                Case eModuleCode.NO_MODULE
                     System.Diagnostics.Trace.WriteLine("Aggiungo modulo NO MODULE.")
-                    DatiVmuNoModuleParameter = New CVmuNoModuleParameter(CShort(index + 1), eModuloVMU.Nessuno)
+                    DatiVmuNoModuleParameter = New CVmuNoModuleParameter(CShort(index + 1), eModuleCode.NO_MODULE)
                     m_CollFWizard.Add(DatiVmuNoModuleParameter.ClassName, New FWizardBase)
                     m_CollCDataWizard.Add(DatiVmuNoModuleParameter.ClassName, DatiVmuNoModuleParameter)
                     m_ArrayIMemoryMap(index + 1) = DatiVmuNoModuleParameter
-                Case eTipoGruppoModbus.IdModulo_S, eTipoGruppoModbus.IdModulo_S30
+                Case eModuleCode.VMU_S0, eModuleCode.VMU_S30
                     System.Diagnostics.Trace.WriteLine("Aggiungo modulo VMU-S o VMU-S30.")
-                    If m_DatiGruppoMaster(index) = eTipoGruppoModbus.IdModulo_S Then
+                    If m_DatiGruppoMaster(index) = eModuleCode.VMU_S0 Then
                         ' Only a plain S module, not an S30, enables Vmu2 for the fuse
                         ' calculation.
                         Vmu2Enable = True
@@ -95,18 +95,18 @@ Friend Class CGestioneImpianti
                     m_CollFWizard.Add(DatiVmuSParameter.ClassName, New FWVmuSParameter)
                     m_CollCDataWizard.Add(DatiVmuSParameter.ClassName, DatiVmuSParameter)
                     m_ArrayIMemoryMap(index + 1) = DatiVmuSParameter
-                Case eTipoGruppoModbus.IdModulo_P, eTipoGruppoModbus.IdModulo_P18
+                Case eModuleCode.VMU_P, eModuleCode.VMU_P2
                     System.Diagnostics.Trace.WriteLine("Aggiungo modulo VMU-P.")
                     VmuPEnable = True
-                    DatiVmuPParameter = New CVmuPParameter(CShort(index + 1), CType(m_DatiGruppoMaster(index), eTipoGruppoModbus))
+                    DatiVmuPParameter = New CVmuPParameter(CShort(index + 1), CType(m_DatiGruppoMaster(index), eModuleCode))
                     DatiVmuPParameter.GruppoMaster = DatiGruppoMaster
                     DatiVmuPParameter.VmuMMainParameter = m_DatiVmuMMainParameter
                     m_CollFWizard.Add(DatiVmuPParameter.ClassName, New FWVmuPParameter)
                     m_CollCDataWizard.Add(DatiVmuPParameter.ClassName, DatiVmuPParameter)
                     m_ArrayIMemoryMap(index + 1) = DatiVmuPParameter
-                Case eTipoGruppoModbus.IdModulo_O
+                Case eModuleCode.VMU_O_I2
                     System.Diagnostics.Trace.WriteLine("Aggiungo modulo VMU-O(I2).")
-                    DatiVmuOParameter = New CVmuOParameter(CShort(index + 1), CType(m_DatiGruppoMaster(index), eTipoGruppoModbus))
+                    DatiVmuOParameter = New CVmuOParameter(CShort(index + 1), CType(m_DatiGruppoMaster(index), eModuleCode))
                     DatiVmuOParameter.VmuMMainParameter = m_DatiVmuMMainParameter
                     ' I2-type O modules get a plain base page, and PreShowNextTabs/PreShowBackTabs
                     ' skip it.
@@ -178,7 +178,7 @@ Friend Class CGestioneImpianti
 
     Public Sub CopyGruppoFromTo(ByVal SourceIDGruppo As Integer, ByVal DestIDGruppo As Integer)
         ' Only serial communication is handled here.
-        System.Diagnostics.Trace.Assert((m_DatiGruppoMaster.TipoComunicazione = eTipoComunicazione.Seriale), "Non vengono gestiti tipi di comunicazione diversi da quella seriale")
+        System.Diagnostics.Trace.Assert((m_DatiGruppoMaster.TipoComunicazione = eCommunicationType.Seriale), "Non vengono gestiti tipi di comunicazione diversi da quella seriale")
 
         Dim DatiGruppoMaster As CGruppoMaster = New CGruppoMaster
         ' Only the destination's network address and name are kept, and the whole program is then
@@ -198,7 +198,7 @@ Friend Class CGestioneImpianti
     End Sub
 
     Public Sub CopyGruppo(ByVal SourceIDGruppo As Integer, ByVal DestIDGruppo As Integer)
-        System.Diagnostics.Trace.Assert((m_DatiGruppoMaster.TipoComunicazione = eTipoComunicazione.Seriale), "Non vengono gestite comunicazioni diverse da quella seriale")
+        System.Diagnostics.Trace.Assert((m_DatiGruppoMaster.TipoComunicazione = eCommunicationType.Seriale), "Non vengono gestite comunicazioni diverse da quella seriale")
         ' The copy takes the next free network address and advances the counter for the next copy.
         m_DatiGruppoMaster.NetworkAdd = m_DatiGruppoMaster.NextNetworkAdd
         m_DatiGruppoMaster.NextNetworkAdd = CShort(m_DatiGruppoMaster.NextNetworkAdd + 1)
@@ -319,14 +319,14 @@ Friend Class CGestioneImpianti
             ' The modem page is skipped only for serial groups, and otherwise SkipTab is left as
             ' the caller set it.
             Case "CVmuMSMSModem"
-                If m_DatiGruppoMaster.TipoComunicazione = eTipoComunicazione.Seriale Then
+                If m_DatiGruppoMaster.TipoComunicazione = eCommunicationType.Seriale Then
                     e.SkipTab = True
                 End If
 
             Case Else
                 If ClassName.IndexOf("_VmuO") <> -1 Then
                     Dim DatiVmuO As CVmuOParameter = CType(e.CollCDataWizard.Item(ClassName), CVmuOParameter)
-                    e.SkipTab = DatiVmuO.ModuleType = eTipoGruppoModbus.IdModulo_O
+                    e.SkipTab = DatiVmuO.ModuleType = eModuleCode.VMU_O_I2
                 End If
         End Select
 
@@ -350,13 +350,13 @@ Friend Class CGestioneImpianti
                 CalcolaFuse = CType(e.CollCDataWizard.Item(ClassName), CCalcolaFuse)
                 e.SkipTab = Not CalcolaFuse.ViewCalcolaFuse
             Case "CVmuMSMSModem"
-                If m_DatiGruppoMaster.TipoComunicazione = eTipoComunicazione.Seriale Then
+                If m_DatiGruppoMaster.TipoComunicazione = eCommunicationType.Seriale Then
                     e.SkipTab = True
                 End If
             Case Else
                 If ClassName.IndexOf("_VmuO") <> -1 Then
                     Dim DatiVmuO As CVmuOParameter = CType(e.CollCDataWizard.Item(ClassName), CVmuOParameter)
-                    e.SkipTab = DatiVmuO.ModuleType = eTipoGruppoModbus.IdModulo_O
+                    e.SkipTab = DatiVmuO.ModuleType = eModuleCode.VMU_O_I2
                 End If
         End Select
     End Sub

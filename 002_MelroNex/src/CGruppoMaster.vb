@@ -77,7 +77,7 @@ Public Class CGruppoMaster
         m_NomeImpianto = CTortalorClassGlobal.ResourcesString("tmImpiantoSenzaNome")
         m_NomeGruppo = CTortalorClassGlobal.ResourcesString("tmGruppoSenzaNome")
         For Idx As Integer = 0 To 14
-            m_Modulo(Idx) = CVmuXModule.TypeModuleID.No_Module
+            m_Modulo(Idx) = eModuleCode.NO_MODULE
             m_ModuloStatus(Idx) = 0
         Next
         m_TipoImpianto = 0
@@ -219,7 +219,7 @@ Public Class CGruppoMaster
     ''' </summary>
     Public ReadOnly Property RealModule(ByVal modulePos As Short) As Boolean
         Get
-            If m_Modulo(modulePos) = CVmuXModule.TypeModuleID.No_Module Then
+            If m_Modulo(modulePos) = eModuleCode.NO_MODULE Then
                 Return False
             ElseIf CVmuXModule.IsVMU_S(m_Modulo(modulePos)) = True Then
                 Return CTortalorClassGlobal.BitTest(m_ModuloStatus(modulePos), CVMUSBase.FWStatus.VMU_GAV_DisableSingle) = False
@@ -575,14 +575,14 @@ Public Class CGruppoMaster
             m_Modulo(Idx) = BitConverter.ToInt16(m_MapModuleCode(Idx).MemoryMap, 0)
 
             ' An unexpected code only triggers the assert. The value is kept in m_Modulo anyway.
-            System.Diagnostics.Trace.Assert(((m_Modulo(Idx) = CVmuXModule.TypeModuleID.No_Module) Or _
-                                            (m_Modulo(Idx) = CVmuXModule.TypeModuleID.VMU_S) Or _
-                                            (m_Modulo(Idx) = CVmuXModule.TypeModuleID.VMU_S_C) Or _
-                                            (m_Modulo(Idx) = CVmuXModule.TypeModuleID.VMU_O) Or _
-                                            (m_Modulo(Idx) = CVmuXModule.TypeModuleID.V_Link) Or _
-                                            (m_Modulo(Idx) = CVmuXModule.TypeModuleID.V_Link_P) Or _
-                                            (m_Modulo(Idx) = CVmuXModule.TypeModuleID.V_Link_Combo) Or _
-                                            (m_Modulo(Idx) = CVmuXModule.TypeModuleID.V_Link_Combo_P)), _
+            System.Diagnostics.Trace.Assert(((m_Modulo(Idx) = eModuleCode.NO_MODULE) Or _
+                                            (m_Modulo(Idx) = eModuleCode.VMU_S0) Or _
+                                            (m_Modulo(Idx) = eModuleCode.VMU_S30) Or _
+                                            (m_Modulo(Idx) = eModuleCode.VMU_O_I2_R2) Or _
+                                            (m_Modulo(Idx) = eModuleCode.VMU_O_I2) Or _
+                                            (m_Modulo(Idx) = eModuleCode.VMU_P) Or _
+                                            (m_Modulo(Idx) = eModuleCode.VMU_O_AT) Or _
+                                            (m_Modulo(Idx) = eModuleCode.VMU_P2)), _
                                             "Codifica modulo non prevista")
 
             m_ModuloStatus(Idx) = BitConverter.ToInt16(m_MapModuleCode(Idx).MemoryMap, 2)

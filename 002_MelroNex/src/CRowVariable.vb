@@ -75,7 +75,7 @@ Public Class CRowVariable
     ''' Does not call AzzeraValoriModulo, so measured fields start at 0 rather than
     ''' VALUE_NOT_PRESENT until the first ProcessDataVariable.
     ''' </summary>
-    Public Sub New(ByVal ModuleType As Short, ByVal ModulePos As Short, ByVal LinkAlarm As CLinkAlarm)
+    Public Sub New(ByVal ModuleType As Short, ByVal ModulePos As Short, Optional ByVal LinkAlarm As CLinkAlarm = Nothing)
         m_pLinkAlarm = Nothing
 
         m_ModulePos = ModulePos

@@ -291,7 +291,7 @@ Public Class FWCalcolaFuse
     End Sub
     Private Sub ImpostaUnitaIng()
 
-        If m_CalcolaFuse.UnitaIngFormat = CDataGlobal.EFormatUI.NDF Then
+        If m_CalcolaFuse.UnitaIngFormat = UnitaIngegneristicaFormat.Celsius Then
             Me.Label11.Text = CTortalorClassGlobal.ResourcesString("tmLabel11TextEURO")
             Me.m_Tmin_mod.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmUITemperaturaCentigradi")
             Me.m_Tbox_max.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmUITemperaturaCentigradi")

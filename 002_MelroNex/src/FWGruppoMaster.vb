@@ -137,7 +137,7 @@ Public Class FWGruppoMaster
 
             ' A start address is only stored for manual addressing. Otherwise the form shows
             ' RealNetworkAdd.
-            If (.NetworkAdd = EnumVarie.eNetworkAdd.Manual) Then
+            If (.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual) Then
                 .StartNetworkAdd = m_StartNetworkAdd.Value
             End If
         End With
@@ -164,7 +164,7 @@ Public Class FWGruppoMaster
 
             chkTipoImpianto.Checked = (.TipoImpianto = EnumVarie.eTypeOfCentral.Complex)
 
-            If (.NetworkAdd = EnumVarie.eNetworkAdd.Manual) Then
+            If (.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual) Then
                 Me.m_StartNetworkAdd.Value = .StartNetworkAdd
             Else
                 Me.m_StartNetworkAdd.Value = .RealNetworkAdd
@@ -189,14 +189,14 @@ Public Class FWGruppoMaster
         End If
 
 
-        frmNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.Manual))
+        frmNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual))
         ' With RS485VMU the address is hidden and forced to 1.
         If (m_GruppoMaster.TipoComunicazione = EnumVarie.eCommunicationType.RS485VMU) Then
             frmNetworkAdd.Visible = False
             Me.m_StartNetworkAdd.Value = 1
         Else
-            frmNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.Manual))
-            m_StartNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.Manual))
+            frmNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual))
+            m_StartNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual))
         End If
 
         ' The bound is only narrowed when the address can actually be edited here.
@@ -295,7 +295,7 @@ Public Class FWGruppoMaster
         Dim iCount As Integer = 0
 
         For i = 0 To 14
-            If (m_Modulo(i).SelectedItem = enumVarie.eTypeOfVMUXModule.VMU_O) Then iCount = iCount + 1
+            If (m_Modulo(i).SelectedItem = EnumVarie.eModuleCode.VMU_O_I2_R2) Then iCount = iCount + 1
         Next
 
         ' At most 7 VMU_O modules are allowed across the 15 slots.
@@ -307,7 +307,7 @@ Public Class FWGruppoMaster
         Dim iCount As Integer = 0
 
         For i = 0 To 14
-            If (m_Modulo(i).SelectedItem = enumVarie.eTypeOfVMUXModule.VMU_O_AT) Then iCount = iCount + 1
+            If (m_Modulo(i).SelectedItem = EnumVarie.eModuleCode.VMU_O_AT) Then iCount = iCount + 1
         Next
 
         Return (iCount > 1)
@@ -319,8 +319,8 @@ Public Class FWGruppoMaster
         Dim iCountT As Integer = 0
 
         For i = 0 To 14
-            If (m_Modulo(i).SelectedItem = enumVarie.eTypeOfVMUXModule.VMU_O) Then iCountO = iCountO + 1
-            If (m_Modulo(i).SelectedItem = enumVarie.eTypeOfVMUXModule.VMU_O_AT) Then iCountT = iCountT + 1
+            If (m_Modulo(i).SelectedItem = EnumVarie.eModuleCode.VMU_O_I2_R2) Then iCountO = iCountO + 1
+            If (m_Modulo(i).SelectedItem = EnumVarie.eModuleCode.VMU_O_AT) Then iCountT = iCountT + 1
         Next
 
         ' The mixed rule is stricter than the separate limits. For example, 4 VMU_O plus 1

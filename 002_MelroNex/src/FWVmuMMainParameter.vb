@@ -157,14 +157,14 @@ Public Class FWVmuMMainParameter
             End If
         End If
 
-        If m_VmuMMainParameter.GruppoMaster.TipoComunicazione = Net_TipoProtocollo.GSM Then
+        If m_VmuMMainParameter.GruppoMaster.TipoComunicazione = EnumVarie.eCommunicationType.GSM Then
             frmBaudRateRS485.Enabled = False
             m_BaudRate.SelectedItem = 3
         End If
 
         ' With RS485 or Ethernet, source option 0 is locked only when TipoImpianto is 1. Any other
         ' protocol locks option 1.
-        If m_VmuMMainParameter.GruppoMaster.TipoComunicazione = Net_TipoProtocollo.RS485 Or m_VmuMMainParameter.GruppoMaster.TipoComunicazione = Net_TipoProtocollo.ETHERNET Then
+        If m_VmuMMainParameter.GruppoMaster.TipoComunicazione = EnumVarie.eCommunicationType.Seriale Then
             If m_VmuMMainParameter.GruppoMaster.TipoImpianto = 1 Then
                 m_SourceACEnergy.EnableOption(0, False)
             End If

@@ -74,7 +74,7 @@ Public Class FWVmuOParameter
 
    Private Sub GetControlDataDigOut(ByVal index As Integer)
       With m_VmuOParameter
-         .TipoDO(index) = CType(m_TypeDigOut.Value, Integer)
+         .TypeDigOut(index) = CType(m_TypeDigOut.Value, Integer)
          .InitialOutState(index) = CType(m_InitialOutState.Value, Integer)
          .OnHour(index) = CType(dtpOnHour.Value.Hour, Integer)
          .OnMinute(index) = CType(dtpOnHour.Value.Minute, Integer)
@@ -100,7 +100,7 @@ Public Class FWVmuOParameter
 
    Private Sub SetControlDataDigOut(ByVal index As Integer)
       With m_VmuOParameter
-         m_TypeDigOut.Value = .TipoDO(index)
+         m_TypeDigOut.Value = .TypeDigOut(index)
          m_InitialOutState.Value = .InitialOutState(index)
          ' Only the time of day matters here. The fixed date is never stored, and seconds are
          ' always 0.
@@ -160,10 +160,10 @@ Public Class FWVmuOParameter
    Private Sub ImpostaTabDigOut()
       tsVmuOConfig.TabPages.Clear()
       ' VMU400 gets two output channels. VMU410 gets one output and three inputs.
-      If m_VmuOParameter.ModuleType = CTortalorBaseModule.eType.VMU400 Then
+      If m_VmuOParameter.ModuleType = eModuleCode.VMU_O_I2_R2 Then
          tsVmuOConfig.Controls.Add(CreateNewTabPage(KeyDigOut, 0))
          tsVmuOConfig.Controls.Add(CreateNewTabPage(KeyDigOut, 1))
-      ElseIf m_VmuOParameter.ModuleType = CTortalorBaseModule.eType.VMU410 Then
+      ElseIf m_VmuOParameter.ModuleType = eModuleCode.VMU_O_AT Then
          tsVmuOConfig.Controls.Add(CreateNewTabPage(KeyDigOut, 0))
          tsVmuOConfig.Controls.Add(CreateNewTabPage(KeyDigIn, 0))
          tsVmuOConfig.Controls.Add(CreateNewTabPage(KeyDigIn, 1))
@@ -206,9 +206,9 @@ Public Class FWVmuOParameter
       ShortCutToEnd = False
       ' The initial state applies only to a monostable output. The switch-on and switch-off times
       ' apply only to a pulse output.
-      frmInitialOutState.Enabled = (newValue = CVmuOParameter.eTypeDo.Monostable)
-      frmOffTime.Enabled = (newValue = CVmuOParameter.eTypeDo.Pulse)
-      frmOnTime.Enabled = (newValue = CVmuOParameter.eTypeDo.Pulse)
+      frmInitialOutState.Enabled = (newValue = CInstrCode.TypeDigOut.On_Off)
+      frmOffTime.Enabled = (newValue = CInstrCode.TypeDigOut.Timer)
+      frmOnTime.Enabled = (newValue = CInstrCode.TypeDigOut.Timer)
 
    End Sub
 End Class

@@ -208,7 +208,7 @@ Public Class FWVmuPParameter
 
         ' eVmuP uses millivolts from 0 to 1500 with scale 4. eVmuPV uses milliamperes from 0 to
         ' 2200 with scale 3. Any other module type keeps the designer limits.
-        If m_VmuPParameter.ModuleType = EModule.eVmuP Then
+        If m_VmuPParameter.ModuleType = eModuleCode.VMU_P Then
             m_MinElectricScale.Min = 0
             m_MinElectricScale.Max = 1500
             m_MinElectricScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmMilliVolt")
@@ -217,7 +217,7 @@ Public Class FWVmuPParameter
             m_MaxElectricScale.Max = 1500
             m_MaxElectricScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmMilliVolt")
             m_MaxElectricScale.DPScaleFixed = 4
-        ElseIf m_VmuPParameter.ModuleType = EModule.eVmuPV Then
+        ElseIf m_VmuPParameter.ModuleType = eModuleCode.VMU_P2 Then
             m_MinElectricScale.Min = 0
             m_MinElectricScale.Max = 2200
             m_MinElectricScale.UnitaIngegneristica = CTortalorClassGlobal.ResourcesString("tmMilliAmpere")

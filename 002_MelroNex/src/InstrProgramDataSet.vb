@@ -43,4 +43,26 @@ Partial Class InstrProgramDataSet
         End Try
     End Function
 
+    ''' <summary>
+    ''' Inserts a group of the plant (CGruppoMaster and CInfoGruppo rows carrying IDImpianto) and
+    ''' returns its IDGruppo; the group classes then save into it with create False.
+    ''' </summary>
+    Public Function CreateNewIDGruppo(ByVal IDImpianto As Integer) As Integer
+        Dim tmpGruppo As CGruppoMasterTableAdapter = My.DataBase.DBInstrConfig.AdapterManager.CGruppoMasterTableAdapter
+        Try
+            tmpGruppo.Connection.Open()
+            Dim com As New OleDbCommand("INSERT INTO CGruppoMaster (IDImpianto) VALUES (?)", tmpGruppo.Connection)
+            com.Parameters.AddWithValue("IDImpianto", IDImpianto)
+            com.ExecuteNonQuery()
+            Dim IDGruppo As Integer = CInt(New OleDbCommand("SELECT @@IDENTITY", tmpGruppo.Connection).ExecuteScalar)
+            com = New OleDbCommand("INSERT INTO CInfoGruppo (IDImpianto, IDGruppo) VALUES (?, ?)", tmpGruppo.Connection)
+            com.Parameters.AddWithValue("IDImpianto", IDImpianto)
+            com.Parameters.AddWithValue("IDGruppo", IDGruppo)
+            com.ExecuteNonQuery()
+            Return IDGruppo
+        Finally
+            tmpGruppo.Connection.Close()
+        End Try
+    End Function
+
 End Class
