@@ -446,7 +446,7 @@ Public Class FGestioneImpianti
         di.NomeImpianto = g.GruppoMaster.NomeImpianto
         di.IDGruppo = IDGruppo
         ' 1 = only the group IDGruppo (as FWDownloadImpianto's choice).
-        di.SelectGruppo = If(action = eAction.TxImpiantoRS485, eSelGruppo.All, 1)
+        di.SelectGruppo = If(action = eAction.TxImpiantoRS485, eSelGruppoDownload.Impianto, 1)
         Dim dlg As New FProgParameter(action, cc, di, g.ListResetCmd)
         dlg.ShowDialog()
         CaricaImpianti()

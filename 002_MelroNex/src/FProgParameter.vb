@@ -54,7 +54,7 @@ Friend Class FProgParameter
             End Select
             If m_Action = eAction.RxNewImpianto Then
                 If RxImpianto() Then DialogResult = Windows.Forms.DialogResult.OK
-            ElseIf m_Connect.CommConfig.InterfaceType = eInterface.RS232 Then
+            ElseIf m_Connect.CommConfig.InterfaceType = CCommConfig.EnumInterfaceType.RS232 Then
                 If ProgrammaSingoloStrumento() Then DialogResult = Windows.Forms.DialogResult.OK
             Else
                 If ProgrammaImpiantoRS485() Then DialogResult = Windows.Forms.DialogResult.OK
@@ -101,7 +101,7 @@ Friend Class FProgParameter
 
         Dim g_Master As New CGruppoMaster
         g_Master.LoadDataFromDBInstr(listGruppi(0))
-        m_Connect.CommConfig.SelNetworkAdd = eNetworkAdd.AddressManual
+        m_Connect.CommConfig.SelNetworkAdd = eNetworkAdd.Manual
         m_Connect.CommConfig.NetworkAdd = g_Master.RealNetworkAdd
         Dim recExt As New CVmuMMainParameter(g_Master)
         recExt.LoadDataFromDBInstr(listGruppi(0))
@@ -134,7 +134,7 @@ Friend Class FProgParameter
         If m_Action = eAction.ResetCmd Then Return ScriviResetCmd(NetworkAdd, m_ListResetCmd)
 
         ' The instrument must carry the modules of the program (as FDBDownload checks them).
-        If m_Connect.CommConfig.VerifyModule = eVerifyModule.Present Then
+        If m_Connect.CommConfig.VerifyModule = eVerifyModule.VerifyModuleType Then
             For i As Int16 = 0 To 14
                 If m_InstrInfo.GruppoMaster.RealModule(i) AndAlso gm(i) <> m_InstrInfo.GruppoMaster(i) Then
                     MsgBox(ResourcesString("tmErrorModule"), MsgBoxStyle.Exclamation, ResourcesString("tmErrorComm"))
@@ -326,7 +326,7 @@ Friend Class FProgParameter
     ''' Every group of the plant, or the selected one.
     ''' </summary>
     Private Function GetListaIDGruppi(ByVal di As CDownloadImpianto) As Integer()
-        If di.SelectGruppo = eSelGruppo.All Then
+        If di.SelectGruppo = eSelGruppoDownload.Impianto Then
             Return (From r In My.DataBase.DBInstrConfig.AdapterManager.CGruppoMasterTableAdapter.GetDataByGruppiPerImpianto(di.IDImpianto) Select r.IDGruppo).ToArray
         End If
         Return New Integer() {di.IDGruppo}

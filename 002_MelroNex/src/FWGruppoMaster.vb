@@ -137,7 +137,7 @@ Public Class FWGruppoMaster
 
             ' A start address is only stored for manual addressing. Otherwise the form shows
             ' RealNetworkAdd.
-            If (.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual) Then
+            If (.NetworkAdd = EnumVarie.eNetworkAdd.Manual) Then
                 .StartNetworkAdd = m_StartNetworkAdd.Value
             End If
         End With
@@ -164,7 +164,7 @@ Public Class FWGruppoMaster
 
             chkTipoImpianto.Checked = (.TipoImpianto = EnumVarie.eTypeOfCentral.Complex)
 
-            If (.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual) Then
+            If (.NetworkAdd = EnumVarie.eNetworkAdd.Manual) Then
                 Me.m_StartNetworkAdd.Value = .StartNetworkAdd
             Else
                 Me.m_StartNetworkAdd.Value = .RealNetworkAdd
@@ -189,14 +189,14 @@ Public Class FWGruppoMaster
         End If
 
 
-        frmNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual))
+        frmNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.Manual))
         ' With RS485VMU the address is hidden and forced to 1.
         If (m_GruppoMaster.TipoComunicazione = EnumVarie.eCommunicationType.RS485VMU) Then
             frmNetworkAdd.Visible = False
             Me.m_StartNetworkAdd.Value = 1
         Else
-            frmNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual))
-            m_StartNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.AddressManual))
+            frmNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.Manual))
+            m_StartNetworkAdd.Enabled = ((m_Action = EnumVarie.eAction.NewImpianto) Or (m_Action = EnumVarie.eAction.NewEditGruppo And m_GruppoMaster.NetworkAdd = EnumVarie.eNetworkAdd.Manual))
         End If
 
         ' The bound is only narrowed when the address can actually be edited here.
