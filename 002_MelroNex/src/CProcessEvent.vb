@@ -183,6 +183,7 @@ Public Class CProcessEvent
             File.Copy(Path.Combine(My.Application.CurrentCultureFilePath, FileXLSBaseEventi), m_FileDestEventsXLS)
         Else
             MsgBox(String.Format(ResourcesString("tmNoSystemFileForNew"), FileXLSBaseEventi), MsgBoxStyle.Critical)
+            Exit Sub
         End If
 
         'Apertura e inizializzazione del file EXCEL

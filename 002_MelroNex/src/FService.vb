@@ -117,7 +117,7 @@ Friend Class FService
             If Me.m_Action = EnumVarie.eAction.ServiceDownloadDataEvent Then
                 Me.Text = ResourcesString("tmTitleServiceDataEventDownload")
 
-                If Me.m_Connect.CommConfig.InterfaceType = EnumVarie.eCommInterface.RS232 Then
+                If Me.m_Connect.CommConfig.InterfaceType = CCommConfig.EnumInterfaceType.RS232 Then
                     If Not Me.ReadDBSingleGruppo() Then Exit Sub
                 Else                    'RS485
                     If Not Me.ReadDBImpiantoRS485() Then Exit Sub
@@ -137,7 +137,7 @@ Friend Class FService
                 If Not ServiceConnect() Then Exit Sub
 
                 Try
-                    If Me.m_Connect.CommConfig.InterfaceType = EnumVarie.eCommInterface.RS232 Then
+                    If Me.m_Connect.CommConfig.InterfaceType = CCommConfig.EnumInterfaceType.RS232 Then
                         Me.m_Connect.CommConfig.VerifyModule = EnumVarie.eVerifyModule.NoVerify
                         Me.m_NetworkAdd = Me.m_Connect.CommConfig.NetworkAdd
                         Me.lblInstrInfo.Text = System.String.Format(ResourcesString("tmAddrNetwork"), "", Me.m_NetworkAdd)
@@ -299,7 +299,7 @@ Friend Class FService
     Private Function ServiceConnect() As Boolean
         Debug.Assert(Me.m_Connect IsNot Nothing, "m_Connect non inizializzata")
 
-        If Me.m_Action = EnumVarie.eAction.ServiceDownloadDataEvent And Me.m_Connect.CommConfig.InterfaceType = EnumVarie.eCommInterface.RS485 Then
+        If Me.m_Action = EnumVarie.eAction.ServiceDownloadDataEvent And Me.m_Connect.CommConfig.InterfaceType = CCommConfig.EnumInterfaceType.RS485 Then
             'Recupera i parametri del primo gruppo dell'impianto per selezionare la configurazione seriale
             'Recupera la lista di ID dei gruppi dell'impianto
             Dim listIDGruppi() As Integer = Me.GetListaIDGruppi(Me.m_DownloadImpianto)

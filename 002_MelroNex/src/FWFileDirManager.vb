@@ -201,7 +201,7 @@ Public Class FWFileDirManager
 
     Protected Overrides Function ValidateData() As Boolean
 
-        If buttonRet = EButtonRet.Avanti Or buttonRet = EButtonRet.Fine Then Return True
+        If buttonRet = EButtonRet.ButtonBack Then Return True
 
         If chkDataDownload.Checked Then
 
