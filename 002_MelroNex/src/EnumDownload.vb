@@ -4,26 +4,36 @@
 Partial Public Module EnumVarie
 
     ''' <summary>
+    ''' CCommConfig.InterfaceType, the items of frmInterfaceType: RS232 reaches one instrument, RS485
+    ''' the plant bus. StandardCpo has no item.
+    ''' </summary>
+    Public Enum eInterface
+        RS232 = 0
+        RS485 = 1
+        StandardCpo = 2
+    End Enum
+
+    ''' <summary>
     ''' CCommConfig.SelNetworkAdd and CGruppoMaster.NetworkAdd: 1 is the address typed by hand
     ''' (FWCommConfig item 1; the first group of a plant).
     ''' </summary>
     Public Enum eNetworkAdd
-        Manual = 1
+        AddressManual = 1
     End Enum
 
     ''' <summary>
     ''' CCommConfig.VerifyModule, the items of frmVerifyModule.
     ''' </summary>
     Public Enum eVerifyModule
-        NoVerify = 0
-        VerifyModuleType = 1
+        NotPresent = 0
+        Present = 1
     End Enum
 
     ''' <summary>
     ''' CDownloadImpianto.SelectGruppo, the items of frmSelectGruppo (1 is the one chosen group).
     ''' </summary>
-    Public Enum eSelGruppoDownload
-        Impianto = 0
+    Public Enum eSelGruppo
+        All = 0
     End Enum
 
     ''' <summary>
@@ -34,17 +44,3 @@ Partial Public Module EnumVarie
     End Enum
 
 End Module
-
-Partial Public Class CCommConfig
-
-    ''' <summary>
-    ''' CCommConfig.InterfaceType: the items of frmInterfaceType (RS232 one instrument, RS485 the
-    ''' plant bus). StandardCpo has no item.
-    ''' </summary>
-    Public Enum EnumInterfaceType
-        RS232 = 0
-        RS485 = 1
-        StandardCpo = 2
-    End Enum
-
-End Class
