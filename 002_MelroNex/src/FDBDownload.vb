@@ -64,7 +64,7 @@ Friend Class FDBDownload
             If m_Action = eAction.ManualDownloadDataEvent Then
                 'Caso tortalor lettura database singolo gruppo
                 'Caso tortalor lettura database sull'impianto
-                If m_Connect.CommConfig.InterfaceType = eInterface.RS232 Then
+                If m_Connect.CommConfig.InterfaceType = CCommConfig.EnumInterfaceType.RS232 Then
                     'Lettura database di un singolo gruppo
                     If ReadDBSingleGruppo() = False Then Exit Sub
                 Else
@@ -121,7 +121,7 @@ Friend Class FDBDownload
         g_Master.NomeImpianto = m_DownloadImpianto.NomeImpianto
         ' The whole plant is reached through one manual network address and baud rate, both taken
         ' from the first group in the list.
-        m_Connect.CommConfig.SelNetworkAdd = eNetworkAdd.AddressManual
+        m_Connect.CommConfig.SelNetworkAdd = eNetworkAdd.Manual
         m_Connect.CommConfig.NetworkAdd = g_Master.RealNetworkAdd
         ' carico i parametri esterni per poter aprire la connessione tortalor VMU-M
         Dim recExt As New CVmuMMainParameter(g_Master)
@@ -283,7 +283,7 @@ Friend Class FDBDownload
         If IDGruppo = -1 Then
             'Caso tortalor lettura database non basato su indirizzo di network automatico
             'Se arrivo qui devo leggere il classico modulo 2, uno qualunque di VMU-M o VMU-S senza impianto
-            m_Connect.CommConfig.VerifyModule = eVerifyModule.NotPresent
+            m_Connect.CommConfig.VerifyModule = eVerifyModule.NoVerify
 
             'Assegno un network fittizio a questo impianto
             m_NetworkAdd = m_Connect.CommConfig.NetworkAdd
@@ -309,7 +309,7 @@ Friend Class FDBDownload
 
         ' Only the 15 module slots, 0 to 14, that the instrument reports as really present are
         ' compared with the stored group. Slots it reports as absent are not checked.
-        If m_Connect.CommConfig.VerifyModule = eVerifyModule.Present Then
+        If m_Connect.CommConfig.VerifyModule = eVerifyModule.VerifyModuleType Then
             'Se questo parametro è a true effettuo la verifica che il gruppo connesso appartenga a quello del database
             'Verifica tortalor presenza dei moduli
             For i As Int16 = 0 To 14
@@ -387,7 +387,7 @@ Friend Class FDBDownload
         Dim g_Master As New CGruppoMaster
         g_Master.LoadDataFromDBInstr(listGruppi(0))
         g_Master.NomeImpianto = m_DownloadImpianto.NomeImpianto
-        m_Connect.CommConfig.SelNetworkAdd = eNetworkAdd.AddressManual
+        m_Connect.CommConfig.SelNetworkAdd = eNetworkAdd.Manual
         m_Connect.CommConfig.NetworkAdd = g_Master.RealNetworkAdd
         ' carico i parametri esterni per poter aprire la connessione tortalor VMU-M
         Dim recExt As New CVmuMMainParameter(g_Master)
@@ -472,7 +472,7 @@ Friend Class FDBDownload
             'Il passord letto corrisponde a quello inserire dall'utilizzatore
             If VerifyPassword() = True Then
                 lblInstrInfo.Text = String.Format(ResourcesString("tmAddrNetwork"), m_InstrInfo.GruppoMaster.NomeGruppo, m_NetworkAdd)
-                If m_Connect.CommConfig.VerifyModule = eVerifyModule.Present Then
+                If m_Connect.CommConfig.VerifyModule = eVerifyModule.VerifyModuleType Then
                     'Gestione tortalor verifica corrispondenza tra gruppo e network address
                     'Se questo parametro è a true effettuo la verifica che il gruppo connesso appartenga a quello del database
                     'Verifica tortalor presenza dei moduli
@@ -760,7 +760,7 @@ EndReset:
 
         ' All returns every group of the plant in table order. Otherwise the result is a
         ' one-element array with the selected group.
-        If di.SelectGruppo = eSelGruppo.All Then
+        If di.SelectGruppo = eSelGruppoDownload.Impianto Then
             listGruppi = My.DataBase.DBInstrConfig.AdapterManager.CGruppoMasterTableAdapter.GetDataByGruppiPerImpianto(di.IDImpianto)
             ' At least one group is required. The assert only reports an empty table.
             Trace.Assert(listGruppi.Rows.Count <> 0, "Non ci sono gruppi per questo impianto!!!")

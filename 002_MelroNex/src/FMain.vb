@@ -569,7 +569,7 @@ Public Class FMain
                 ' With the StandardCpo interface the installation tab is skipped. The same rule
                 ' must hold in wizComm_PreShowBackTabs, or Back would land on a tab that Next
                 ' skipped.
-                e.SkipTab = (objCommConfig.InterfaceType = eInterface.StandardCpo)
+                e.SkipTab = (objCommConfig.InterfaceType = CCommConfig.EnumInterfaceType.StandardCpo)
             Case "CFileDirManagerService"
                 ' Only the service download has a tab with this name. Before that tab opens,
                 ' FService reads the database info using the data collected so far.
@@ -590,7 +590,7 @@ Public Class FMain
 
         Select Case e.ClassName
             Case "CDownloadImpianto"
-                e.SkipTab = (objCommConfig.InterfaceType = eInterface.StandardCpo)
+                e.SkipTab = (objCommConfig.InterfaceType = CCommConfig.EnumInterfaceType.StandardCpo)
         End Select
 
     End Sub

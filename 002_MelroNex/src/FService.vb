@@ -117,7 +117,7 @@ Friend Class FService
             If Me.m_Action = EnumVarie.eAction.ServiceDownloadDataEvent Then
                 Me.Text = ResourcesString("tmTitleServiceDataEventDownload")
 
-                If Me.m_Connect.CommConfig.InterfaceType = eInterface.RS232 Then
+                If Me.m_Connect.CommConfig.InterfaceType = CCommConfig.EnumInterfaceType.RS232 Then
                     If Not Me.ReadDBSingleGruppo() Then Exit Sub
                 Else                    'RS485
                     If Not Me.ReadDBImpiantoRS485() Then Exit Sub
@@ -137,8 +137,8 @@ Friend Class FService
                 If Not ServiceConnect() Then Exit Sub
 
                 Try
-                    If Me.m_Connect.CommConfig.InterfaceType = eInterface.RS232 Then
-                        Me.m_Connect.CommConfig.VerifyModule = eVerifyModule.NotPresent
+                    If Me.m_Connect.CommConfig.InterfaceType = CCommConfig.EnumInterfaceType.RS232 Then
+                        Me.m_Connect.CommConfig.VerifyModule = EnumVarie.eVerifyModule.NoVerify
                         Me.m_NetworkAdd = Me.m_Connect.CommConfig.NetworkAdd
                         Me.lblInstrInfo.Text = System.String.Format(ResourcesString("tmAddrNetwork"), "", Me.m_NetworkAdd)
 
@@ -299,7 +299,7 @@ Friend Class FService
     Private Function ServiceConnect() As Boolean
         Debug.Assert(Me.m_Connect IsNot Nothing, "m_Connect non inizializzata")
 
-        If Me.m_Action = EnumVarie.eAction.ServiceDownloadDataEvent And Me.m_Connect.CommConfig.InterfaceType = eInterface.RS485 Then
+        If Me.m_Action = EnumVarie.eAction.ServiceDownloadDataEvent And Me.m_Connect.CommConfig.InterfaceType = CCommConfig.EnumInterfaceType.RS485 Then
             'Recupera i parametri del primo gruppo dell'impianto per selezionare la configurazione seriale
             'Recupera la lista di ID dei gruppi dell'impianto
             Dim listIDGruppi() As Integer = Me.GetListaIDGruppi(Me.m_DownloadImpianto)
@@ -386,7 +386,7 @@ Friend Class FService
         Dim GruppoExtractor As New CGruppoMaster()
 
         If IDGruppo = -1 Then
-            Me.m_Connect.CommConfig.VerifyModule = eVerifyModule.NotPresent
+            Me.m_Connect.CommConfig.VerifyModule = EnumVarie.eVerifyModule.NoVerify
             Me.m_NetworkAdd = Me.m_Connect.CommConfig.NetworkAdd
             Me.lblInstrInfo.Text = System.String.Format(ResourcesString("tmAddrNetwork"), "", Me.m_NetworkAdd)
 
@@ -407,7 +407,7 @@ Friend Class FService
 
         Me.lblInstrInfo.Text = System.String.Format(ResourcesString("tmAddrNetwork"), Me.m_InstrInfo.GruppoMaster.NomeGruppo, Me.m_NetworkAdd)
 
-        If Me.m_Connect.CommConfig.VerifyModule = eVerifyModule.Present Then
+        If Me.m_Connect.CommConfig.VerifyModule = EnumVarie.eVerifyModule.VerifyModuleType Then
             For i = 0 To 14
                 If Me.m_InstrInfo.GruppoMaster.RealModule(i) Then
                     If GruppoExtractor(i) <> Me.m_InstrInfo.GruppoMaster(i) Then
@@ -653,7 +653,7 @@ skipdbimpianto:
 
 
         'Seleziona in base al fatto se il download è da singolo gruppo o da impianto
-        If di.SelectGruppo = eSelGruppo.All Then
+        If di.SelectGruppo = EnumVarie.eSelGruppoDownload.Impianto Then
             GruppoMasterDim = AdapterManager.CGruppoMasterTableAdapter.GetDataByGruppiPerImpianto(New Integer?(di.IDImpianto))
             Debug.Assert(GruppoMasterDim.Rows.Count <> 0, "Non ci sono gruppi per questo impianto!!!")
             GruppoMaster = GruppoMasterDim(0)
