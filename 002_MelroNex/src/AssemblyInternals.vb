@@ -1,0 +1,2 @@
+' The test project reaches the program's Friend forms, settings and database.
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("MelroNex.Tests")>
