@@ -52,12 +52,12 @@ Partial Class InstrProgramDataSet
         Try
             tmpGruppo.Connection.Open()
             Dim com As New OleDbCommand("INSERT INTO CGruppoMaster (IDImpianto) VALUES (?)", tmpGruppo.Connection)
-            com.Parameters.AddWithValue("IDImpianto", IDImpianto)
+            com.Parameters.Add("IDImpianto", OleDbType.Integer).Value = IDImpianto
             com.ExecuteNonQuery()
             Dim IDGruppo As Integer = CInt(New OleDbCommand("SELECT @@IDENTITY", tmpGruppo.Connection).ExecuteScalar)
             com = New OleDbCommand("INSERT INTO CInfoGruppo (IDImpianto, IDGruppo) VALUES (?, ?)", tmpGruppo.Connection)
-            com.Parameters.AddWithValue("IDImpianto", IDImpianto)
-            com.Parameters.AddWithValue("IDGruppo", IDGruppo)
+            com.Parameters.Add("IDImpianto", OleDbType.Integer).Value = IDImpianto
+            com.Parameters.Add("IDGruppo", OleDbType.Integer).Value = IDGruppo
             com.ExecuteNonQuery()
             Return IDGruppo
         Finally
