@@ -46,6 +46,7 @@ Partial Class FGestioneImpianti
         'tsImpianti
         '
         Me.tsImpianti.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.tsImpianti.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.tsImpianti.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbNewImpianto, Me.tsbRxImpianto, Me.tsbTxImpianto, Me.tsbDeleteImpianto, Me.sep1, Me.tsbNewGruppo, Me.tsbEditGruppo, Me.tsbCopyGruppo, Me.tsbCopyFromTo, Me.tsbDeleteGruppo, Me.tsbPrintGruppo, Me.tsbTxGruppo, Me.sep2, Me.tsbExportGruppo, Me.tsbImportGruppo, Me.tsbOption})
         Me.tsImpianti.Location = New System.Drawing.Point(0, 0)
         Me.tsImpianti.Name = "tsImpianti"

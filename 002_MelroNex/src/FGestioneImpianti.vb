@@ -277,16 +277,17 @@ Public Class FGestioneImpianti
 
 #Region " Wizard"
     ''' <summary>
-    ''' Step A: the group master page alone.
+    ''' Step A: the group master page, as a dialog.
     ''' </summary>
     Private Function WizardGruppoMaster(ByVal gm As CGruppoMaster, ByVal action As eAction, ByVal Caption As String) As Boolean
-        Dim wiz As New CWizardTabs
-        Dim Page As New FWGruppoMaster
-        Page.Action = action
-        wiz.Caption = Caption
-        wiz.Icon = My.Resources.NewImpiantoIco
-        wiz.Add(Page, gm)
-        Return wiz.Start() = EButtonRet.ButtonOk
+        Using Page As New FWGruppoMaster(EFormType.ftDialog)
+            Page.Action = action
+            Page.Text = Caption
+            Page.Icon = My.Resources.NewImpiantoIco
+            Page.LocalData = gm
+            Page.ShowDialog()
+            Return Page.ButtonRet = EButtonRet.ButtonOk
+        End Using
     End Function
 
     ''' <summary>
