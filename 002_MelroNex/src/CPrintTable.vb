@@ -29,39 +29,90 @@ Public Class CPrintTable
     Private m_Righe As New List(Of CRiga)
     Private m_RigaCorrente As Integer
     Private m_Pagina As Integer
+    Private m_Larghezza As Integer
 
     Public Sub CreateDocument(ByVal HeaderDoc As CCellStyle, ByVal FieldHeaderDoc As List(Of CCellStyle), ByVal ListStyle As List(Of List(Of CCellStyle)), ByVal ListTable As List(Of List(Of String)))
         m_HeaderDoc = HeaderDoc
         m_FieldHeaderDoc = FieldHeaderDoc
         m_Righe.Clear()
+        m_Larghezza = HeaderDoc.Size.Width
         For t As Integer = 0 To ListTable.Count - 1
             Dim Table As List(Of String) = ListTable(t)
             Dim Style As List(Of CCellStyle) = ListStyle(t)
-            ' The columns sit where the name and value prototypes sit; the title spans both.
-            Dim xNome As Integer = Style(3).Point.X - Style(0).Point.X
-            Dim xValore As Integer = Style(4).Point.X - Style(0).Point.X
-            AggiungiRiga(New CCellStyle() {Cella(Style(0), Table(0), 0, Style(0).Size.Width)})
-            AggiungiRiga(New CCellStyle() {Cella(Style(1), Table(1), xNome, Style(3).Size.Width), Cella(Style(2), Table(2), xValore, Style(4).Size.Width)})
+            ' The title is as wide as the table: the name column as its prototype, the value
+            ' column the rest.
+            Dim Larghezza As Integer = Style(0).Size.Width
+            Dim wNome As Integer = Style(3).Size.Width
+            AggiungiRiga(New CCellStyle() {Cella(Style(0), Table(0), 0, Larghezza)})
+            AggiungiRiga(New CCellStyle() {Cella(Style(1), Table(1), 0, wNome), Cella(Style(2), Table(2), wNome, Larghezza - wNome)})
             For i As Integer = 3 To Table.Count - 2 Step 2
-                AggiungiRiga(New CCellStyle() {Cella(Style(3), Table(i), xNome, Style(3).Size.Width), Cella(Style(4), Table(i + 1), xValore, Style(4).Size.Width)})
+                AggiungiRiga(New CCellStyle() {Cella(Style(3), Table(i), 0, wNome), Cella(Style(4), Table(i + 1), wNome, Larghezza - wNome)})
             Next
+            m_Larghezza = Math.Max(m_Larghezza, Larghezza)
         Next
     End Sub
 
+    ''' <summary>
+    ''' Shows the pages, drawn on images, in a window whose Print button sends the document to a
+    ''' printer (the preview needs none).
+    ''' </summary>
     Public Sub PreviewDocument()
-        Using dlg As New PrintPreviewDialog
+        Using f As New Form, pnl As New FlowLayoutPanel, ts As New ToolStrip
+            f.Text = ResourcesString("tmGIPrintGruppo")
+            f.Size = New Size(900, 700)
+            f.StartPosition = FormStartPosition.CenterParent
+            pnl.Dock = DockStyle.Fill
+            pnl.AutoScroll = True
+            pnl.FlowDirection = FlowDirection.TopDown
+            pnl.WrapContents = False
+            pnl.BackColor = Color.Gray
+            For Each Pagina As Bitmap In DisegnaPagine()
+                Dim pb As New PictureBox
+                pb.Image = Pagina
+                pb.SizeMode = PictureBoxSizeMode.AutoSize
+                pb.Margin = New Padding(10)
+                pnl.Controls.Add(pb)
+            Next
+            ts.Items.Add(ResourcesString("tmGIPrintGruppo"), Nothing, AddressOf Stampa)
+            f.Controls.Add(pnl)
+            f.Controls.Add(ts)
+            f.ShowDialog()
+        End Using
+    End Sub
+
+    Public Sub PrintDocument()
+        PreviewDocument()
+    End Sub
+
+    Private Sub Stampa(ByVal sender As Object, ByVal e As EventArgs)
+        Using dlg As New PrintDialog
             dlg.Document = m_Document
-            dlg.WindowState = FormWindowState.Maximized
-            dlg.ShowDialog()
+            If dlg.ShowDialog() = DialogResult.OK Then m_Document.Print()
         End Using
     End Sub
 
     ''' <summary>
-    ''' The document is shown in the preview, whose toolbar sends it to the printer.
+    ''' The document's pages on A4 images with one-inch margins (one pixel a hundredth of an inch):
+    ''' without a printer there are no page settings to read.
     ''' </summary>
-    Public Sub PrintDocument()
-        PreviewDocument()
-    End Sub
+    Private Function DisegnaPagine() As List(Of Bitmap)
+        Dim ps As PageSettings = m_Document.DefaultPageSettings
+        Dim Pagina As New Rectangle(0, 0, 827, 1169)
+        Dim Margini As New Rectangle(100, 100, 627, 969)
+        Dim Pagine As New List(Of Bitmap)
+        Dim e As PrintPageEventArgs
+        m_Document_BeginPrint(Nothing, Nothing)
+        Do
+            Dim b As New Bitmap(Pagina.Width, Pagina.Height)
+            Using g As Graphics = Graphics.FromImage(b)
+                g.Clear(Color.White)
+                e = New PrintPageEventArgs(g, Margini, Pagina, ps)
+                m_Document_PrintPage(Nothing, e)
+            End Using
+            Pagine.Add(b)
+        Loop While e.HasMorePages
+        Return Pagine
+    End Function
 
     Private Function Cella(ByVal Style As CCellStyle, ByVal Testo As String, ByVal x As Integer, ByVal Larghezza As Integer) As CCellStyle
         Dim c As New CCellStyle
@@ -112,42 +163,46 @@ Public Class CPrintTable
         m_Pagina = 0
     End Sub
 
+    ''' <summary>
+    ''' The content is drawn in the prototype's units, scaled down when wider than the page.
+    ''' </summary>
     Private Sub m_Document_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles m_Document.PrintPage
         Dim Area As Rectangle = e.MarginBounds
-        Dim y As Integer = Area.Top
-        Dim Fondo As Integer = Area.Bottom
+        Dim Scala As Single = CSng(Math.Min(1.0, Area.Width / m_Larghezza))
+        Dim Piede As Integer = If(EnableFootNote OrElse EnablePageNumber, 40, 0)
+        Dim Fondo As Integer = CInt((Area.Height - Piede) / Scala)
+        Dim y As Integer = 0
         m_Pagina += 1
+        e.Graphics.TranslateTransform(Area.Left, Area.Top)
+        e.Graphics.ScaleTransform(Scala, Scala)
 
         If m_Pagina = 1 Then
             If EnableHeader AndAlso PathImageHeader <> "" AndAlso IO.File.Exists(PathImageHeader) Then
                 Using img As Image = Image.FromFile(PathImageHeader)
-                    Dim Scala As Double = Math.Min(1.0, Area.Width / img.Width)
-                    Dim h As Integer = CInt(img.Height * Scala)
-                    e.Graphics.DrawImage(img, Area.Left, y, CInt(img.Width * Scala), h)
+                    Dim h As Integer = CInt(img.Height * Math.Min(1.0, m_Larghezza / img.Width))
+                    e.Graphics.DrawImage(img, 0, y, CInt(img.Width * Math.Min(1.0, m_Larghezza / img.Width)), h)
                     y += h + 10
                 End Using
             End If
-            If m_HeaderDoc IsNot Nothing Then
-                DisegnaCella(e.Graphics, m_HeaderDoc, Area.Left, y)
-                For Each c As CCellStyle In m_FieldHeaderDoc
-                    DisegnaCella(e.Graphics, c, Area.Left + c.Point.X, y + c.Point.Y)
-                Next
-                y += m_HeaderDoc.Size.Height + 20
-            End If
+            DisegnaCella(e.Graphics, m_HeaderDoc, 0, y)
+            For Each c As CCellStyle In m_FieldHeaderDoc
+                DisegnaCella(e.Graphics, c, c.Point.X, y + c.Point.Y)
+            Next
+            y += m_HeaderDoc.Size.Height + 20
         End If
 
-        If EnableFootNote OrElse EnablePageNumber Then Fondo -= 40
         While m_RigaCorrente < m_Righe.Count
             Dim r As CRiga = m_Righe(m_RigaCorrente)
             ' A row taller than an empty page is printed anyway, so the document always ends.
-            If y + r.Altezza > Fondo AndAlso y > Area.Top Then Exit While
+            If y + r.Altezza > Fondo AndAlso y > 0 Then Exit While
             For Each c As CCellStyle In r.Celle
-                DisegnaCella(e.Graphics, c, Area.Left + c.Point.X, y)
+                DisegnaCella(e.Graphics, c, c.Point.X, y)
             Next
             y += r.Altezza
             m_RigaCorrente += 1
         End While
 
+        e.Graphics.ResetTransform()
         Using f As New Font("Microsoft Sans Serif", 8.0!)
             If EnableFootNote Then
                 e.Graphics.DrawString(TestoFootNotePrimaRiga, f, Brushes.Black, Area.Left, Area.Bottom - 34)

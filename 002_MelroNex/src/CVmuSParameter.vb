@@ -600,7 +600,7 @@ Public Class CVmuSParameter
                     .Add(String.Format(CTortalorClassGlobal.ResourcesString(5230), CTortalorClassGlobal.ResourcesString(5221 + i), CTortalorClassGlobal.ResourcesString(5231))) '"PV%s link al sensore
                     ' Link codes index directly into the alarm-link list, so a stored code must
                     ' lie within that list.
-                    .Add(ListAllarmLink(m_AlarmLink(i)).ItemTextNoID)
+                    .Add(ListAllarmLink(Array.IndexOf(ListAllarmLink, New CListControlItem("", m_AlarmLink(i)))).ItemTextNoID)
                     If m_AlarmLink(i) <> 0S Then
                         ' Index 0 has no setpoints, so only its delay follows.
                         If i > 0 Then
@@ -617,7 +617,7 @@ Public Class CVmuSParameter
             Next
             For i As Integer = 0 To 3
                 .Add(CTortalorClassGlobal.ResourcesString(5246 + i))
-                .Add(ListAllarmLink(m_AlarmLinkModuleError(i)).ItemTextNoID)
+                .Add(ListAllarmLink(Array.IndexOf(ListAllarmLink, New CListControlItem("", m_AlarmLinkModuleError(i)))).ItemTextNoID)
             Next
         End With
         Return ls
