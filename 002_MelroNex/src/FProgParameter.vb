@@ -41,9 +41,13 @@ Friend Class FProgParameter
         cmdCancel.Text = ResourcesString("tfCancelButton")
     End Sub
 
+    ''' <summary>
+    ''' The outcome is set only at the end: set earlier, DialogResult would close the modal form
+    ''' while the link pumps the window's messages.
+    ''' </summary>
     Private Sub FProgParameter_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Dim Esito As Windows.Forms.DialogResult = Windows.Forms.DialogResult.Abort
         Try
-            DialogResult = Windows.Forms.DialogResult.Abort
             Select Case m_Action
                 Case eAction.ResetCmd
                     Me.Text = ResourcesString("tmResetCmd")
@@ -52,12 +56,18 @@ Friend Class FProgParameter
                 Case Else
                     Me.Text = ResourcesString("tmTitleTxProgram")
             End Select
+            Dim Ok As Boolean
             If m_Action = eAction.RxNewImpianto Then
-                If RxImpianto() Then DialogResult = Windows.Forms.DialogResult.OK
+                Ok = RxImpianto()
             ElseIf m_Connect.CommConfig.InterfaceType = CCommConfig.EnumInterfaceType.RS232 Then
-                If ProgrammaSingoloStrumento() Then DialogResult = Windows.Forms.DialogResult.OK
+                Ok = ProgrammaSingoloStrumento()
             Else
-                If ProgrammaImpiantoRS485() Then DialogResult = Windows.Forms.DialogResult.OK
+                Ok = ProgrammaImpiantoRS485()
+            End If
+            If Ok Then
+                Esito = Windows.Forms.DialogResult.OK
+            ElseIf m_Connect.CommunicationStatus = eSerialError.KillProcess Then
+                Esito = Windows.Forms.DialogResult.Cancel
             End If
         Catch ex As Exception
             Trace.WriteLine(ex.Message)
@@ -65,6 +75,7 @@ Friend Class FProgParameter
             Throw New ApplicationException(ResourcesString("tmManagedExceptionSendDBG"))
         Finally
             m_PendingFormClosing = True
+            DialogResult = Esito
             Me.Close()
         End Try
     End Sub
