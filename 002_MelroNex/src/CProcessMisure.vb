@@ -273,7 +273,7 @@ Public Class CProcessMisure
 
         ' Arrays are sized for 16 entries, so MAX_MODULE must not exceed 16. ConvertRecord always
         ' addresses the first 15.
-        For intIndex = 0 To CVmuXModule.MAX_MODULE - 1
+        For intIndex = 0 To CMelroNexConst.MAX_MODULE - 1
 
             ' "#0" gives no leading zero, so sheet names are numbered 1 to MAX_MODULE.
             Dim sSheetName As String = String.Format(BaseSheetVMUSName, (intIndex + 1).ToString("#0"))
@@ -327,7 +327,7 @@ Public Class CProcessMisure
         If Not m_OperationTotalStepCallBack Is Nothing Then
             ' The step total is one for the main sheet plus one per module, matching the
             ' increments below.
-            m_OperationTotalStepCallBack(0, CVmuXModule.MAX_MODULE + 1, CTortalorClassGlobal.ResourcesString("tmConvertDataDB"))
+            m_OperationTotalStepCallBack(0, CMelroNexConst.MAX_MODULE + 1, CTortalorClassGlobal.ResourcesString("tmConvertDataDB"))
         End If
 
         intPasoElaborato = 0
@@ -339,7 +339,7 @@ Public Class CProcessMisure
             m_OperationCurrentStepCallBack(intPasoElaborato, String.Format(CTortalorClassGlobal.ResourcesString("tmExportInProgress"), CTortalorClassGlobal.PathCompress(m_FileDestDatiXLS, 60)))
         End If
 
-        For intIndex As Integer = 0 To CVmuXModule.MAX_MODULE - 1
+        For intIndex As Integer = 0 To CMelroNexConst.MAX_MODULE - 1
             m_AdapterVMUS(intIndex).Update(m_DataSetVMUS(intIndex))
 
             If Not m_OperationCurrentStepCallBack Is Nothing Then
