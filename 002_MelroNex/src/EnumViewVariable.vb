@@ -13,12 +13,3 @@ Partial Public Class CVmuMMainParameter
         StringControlDisabled = 0
     End Enum
 End Class
-
-''' <summary>
-''' CFusibileGruppoRow.m_FindTestFuseType: 1 = fuse chosen from the catalogue list.
-''' </summary>
-Public Class CFusibileGruppo
-    Public Enum SelectFuseTypeEnum As Short
-        SelectFuseInList = 1
-    End Enum
-End Class

@@ -295,7 +295,7 @@ Public Class FWGruppoMaster
         Dim iCount As Integer = 0
 
         For i = 0 To 14
-            If (m_Modulo(i).SelectedItem = enumVarie.eTypeOfVMUXModule.VMU_O) Then iCount = iCount + 1
+            If (m_Modulo(i).SelectedItem = EnumVarie.eModuleCode.VMU_O_I2_R2) Then iCount = iCount + 1
         Next
 
         ' At most 7 VMU_O modules are allowed across the 15 slots.
@@ -307,7 +307,7 @@ Public Class FWGruppoMaster
         Dim iCount As Integer = 0
 
         For i = 0 To 14
-            If (m_Modulo(i).SelectedItem = enumVarie.eTypeOfVMUXModule.VMU_O_AT) Then iCount = iCount + 1
+            If (m_Modulo(i).SelectedItem = EnumVarie.eModuleCode.VMU_O_AT) Then iCount = iCount + 1
         Next
 
         Return (iCount > 1)
@@ -319,8 +319,8 @@ Public Class FWGruppoMaster
         Dim iCountT As Integer = 0
 
         For i = 0 To 14
-            If (m_Modulo(i).SelectedItem = enumVarie.eTypeOfVMUXModule.VMU_O) Then iCountO = iCountO + 1
-            If (m_Modulo(i).SelectedItem = enumVarie.eTypeOfVMUXModule.VMU_O_AT) Then iCountT = iCountT + 1
+            If (m_Modulo(i).SelectedItem = EnumVarie.eModuleCode.VMU_O_I2_R2) Then iCountO = iCountO + 1
+            If (m_Modulo(i).SelectedItem = EnumVarie.eModuleCode.VMU_O_AT) Then iCountT = iCountT + 1
         Next
 
         ' The mixed rule is stricter than the separate limits. For example, 4 VMU_O plus 1
