@@ -127,7 +127,7 @@ Friend Class FDBDownload
         Dim recExt As New CVmuMMainParameter(g_Master)
         ' The baud rate value stored for the selected group is mapped through ListValidBaudRate
         ' before the port is opened.
-        recExt.LoadDataFromDBInstr(m_DownloadImpianto.IDGruppo)
+        recExt.LoadDataFromDBInstr(listGruppi(0))
         m_Connect.CommConfig.BaudRate = m_Connect.CommConfig.ListValidBaudRate(recExt.BaudRate)
 
         'Apro connessione
@@ -391,7 +391,7 @@ Friend Class FDBDownload
         m_Connect.CommConfig.NetworkAdd = g_Master.RealNetworkAdd
         ' carico i parametri esterni per poter aprire la connessione tortalor VMU-M
         Dim recExt As New CVmuMMainParameter(g_Master)
-        recExt.LoadDataFromDBInstr(m_DownloadImpianto.IDGruppo)
+        recExt.LoadDataFromDBInstr(listGruppi(0))
         m_Connect.CommConfig.BaudRate = m_Connect.CommConfig.ListValidBaudRate(recExt.BaudRate)
 
         'Apro connessione
