@@ -23,6 +23,8 @@ Friend Class FDBDownload
     Private m_DownloadManager As CProcessDownloadDBManager
     'Gestione uscita di sicurezza dalla maschera
     Private m_PendingFormClosing As Boolean = False
+    'Esito di Shown, dato alla forma solo alla fine: Mono chiude una forma modale appena si imposta DialogResult
+    Private m_Result As Windows.Forms.DialogResult
 #End Region
 
 #Region " Metodi e Property Pubblici e qielli richiesti da interfacce "
@@ -59,7 +61,7 @@ Friend Class FDBDownload
         'Routine effettuata al caricamento tortalor maschera
         Try
             'Default dialog result
-            DialogResult = Windows.Forms.DialogResult.Abort
+            m_Result = Windows.Forms.DialogResult.Abort
 
             If m_Action = eAction.ManualDownloadDataEvent Then
                 'Caso tortalor lettura database singolo gruppo
@@ -71,11 +73,11 @@ Friend Class FDBDownload
                     'Lettura database dell'impianto
                     If ReadDBImpiantoRS485() = False Then Exit Sub
                 End If
-                DialogResult = Windows.Forms.DialogResult.OK
+                m_Result = Windows.Forms.DialogResult.OK
             ElseIf m_Action = eAction.AutomaticDownloadDataEvent Then
                 'Lettura automatica eventi e dati su impianto RS485.
                 'Questo caso può essere fatto solo via RS485
-                DialogResult = AutomaticReadDBImpiantoRS485()
+                m_Result = AutomaticReadDBImpiantoRS485()
             ElseIf m_Action = eAction.TestDBConvert Then
                 'Effettua un test per convertire il db tortalor misura e per generare il file .xls per EXCEL
                 Dim ddb As New CProcessMisure("D:\VisualStudio2008\Project\Eos-ArraySoft\Eos-ArraySoft\bin\Debug\BinaryMeasureEvent\Misure_31102011_230333.mem", _
@@ -84,7 +86,7 @@ Friend Class FDBDownload
                 ddb.SetOperationCallBack(AddressOf OperationTotalStep, AddressOf OperationCurrentStep)
                 lblInstrInfo.Text = ResourcesString("tmConvertDataDB")
                 ddb.TerminateProcess()
-                DialogResult = Windows.Forms.DialogResult.OK
+                m_Result = Windows.Forms.DialogResult.OK
 
             End If
 
@@ -97,6 +99,7 @@ Friend Class FDBDownload
         Finally
             'Chiudo la forma
             m_PendingFormClosing = True
+            DialogResult = m_Result
             Me.Close()
         End Try
 

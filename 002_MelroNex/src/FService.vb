@@ -25,6 +25,8 @@ Friend Class FService
     Private m_FileDirManager As CFileDirManager = Nothing       'Directory e file manager
     Private m_DownloadManager As CProcessDownloadDBManager
     Private m_PendingFormClosing As Boolean = False
+    'Esito di Shown, dato alla forma solo alla fine: Mono chiude una forma modale appena si imposta DialogResult
+    Private m_Result As Windows.Forms.DialogResult
 
 #End Region
 
@@ -110,7 +112,7 @@ Friend Class FService
     Private Sub FService_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             'Setta il risultato della finestra di dialogo su annullato
-            Me.DialogResult = Windows.Forms.DialogResult.Abort  'annullamento operazione
+            Me.m_Result = Windows.Forms.DialogResult.Abort  'annullamento operazione
 
             'Test download display event
             'PASSO 2 STEP: Download dei dati da extractor
@@ -124,7 +126,7 @@ Friend Class FService
                 End If
 
                 'Setta il risultato della finestra di dialogo su Ok
-                Me.DialogResult = Windows.Forms.DialogResult.OK     'download corretto
+                Me.m_Result = Windows.Forms.DialogResult.OK     'download corretto
 
                 Exit Sub
             End If
@@ -166,7 +168,7 @@ Friend Class FService
                     Me.m_FileDirManager.DBInfo = dbnew
 
                     'Setta il risultato della finestra di dialogo su Ok
-                    Me.DialogResult = Windows.Forms.DialogResult.OK     'download corretto
+                    Me.m_Result = Windows.Forms.DialogResult.OK     'download corretto
 
                     Exit Sub
                 Finally
@@ -204,6 +206,7 @@ Friend Class FService
 
             If Me.cmdCancel.Visible Then
                 Me.m_PendingFormClosing = True
+                Me.DialogResult = Me.m_Result
                 Me.Close()
             End If
         End Try

@@ -205,7 +205,7 @@ Public Class FWFileDirManager
 
         If chkDataDownload.Checked Then
 
-            If txtDirDataFilesXLS.Text = "" OrElse Not IsValidDir(txtDirDataFilesXLS.Text) Then
+            If m_DirDataFilesXLS = "" OrElse Not IsValidDir(m_DirDataFilesXLS) Then
                 MsgBox(ResourcesString("tmDestDataFolderError"), MsgBoxStyle.Information)
                 txtDirDataFilesXLS.Focus()
                 Return False
@@ -229,7 +229,7 @@ Public Class FWFileDirManager
         End If
 
         If chkEventDownload.Checked Then
-            If txtDirEventFilesXLS.Text = "" OrElse Not IsValidDir(txtDirEventFilesXLS.Text) Then
+            If m_DirEventFilesXLS = "" OrElse Not IsValidDir(m_DirEventFilesXLS) Then
                 MsgBox(ResourcesString("tmDestEventFolderError"), MsgBoxStyle.Information)
                 txtDirEventFilesXLS.Focus()
                 Return False

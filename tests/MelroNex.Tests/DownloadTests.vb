@@ -1,0 +1,173 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Windows.Forms
+Imports NPOI.HSSF.UserModel
+Imports MelroNex.CTortalorClassGlobal
+
+''' <summary>
+''' The VMU stand-in as COM8 in the tests' folder: the trial VMU-M at address 1; at 2 the same with
+''' group name "Gruppo 2" and measures 1..2, events 1..3 new; at 5 with setup password 1234.
+''' </summary>
+Public Class DownloadSimFixture
+    Implements IDisposable
+
+    Public Sub New()
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Dim d As String = Path.Combine(VmuSimFixture.Root, "stubs", "VmuSim", "data", "vmum.")
+        Dim mem As String = File.ReadAllText(d & "mem")
+        File.WriteAllText("vmum-2.mem", mem.Replace("02E0: 0000 0003 0000 0004", "02E0: 0000 0002 0000 0003").Replace("206F 0031", "206F 0032"))
+        File.WriteAllText("vmum-5.mem", mem.Replace("0050: 0000", "0050: 04D2"))
+        Dim recs As String = "," & d & "mis," & d & "evt"
+        Sh("start", Environment.CurrentDirectory, "COM8", port.ToString, "1=" & d & "mem" & recs, "2=" & Path.GetFullPath("vmum-2.mem") & recs, "5=" & Path.GetFullPath("vmum-5.mem") & recs)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Sh("stop", Environment.CurrentDirectory, "COM8")
+    End Sub
+
+    Private Shared Sub Sh(ParamArray args() As String)
+        Dim psi As New ProcessStartInfo("bash", String.Join(" ", {Path.Combine(VmuSimFixture.Root, "stubs", "vmu-sim.sh")}.Concat(args).Select(Function(a) """" & a & """")))
+        psi.UseShellExecute = False
+        psi.RedirectStandardOutput = True
+        Using p As Process = Process.Start(psi)
+            p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Assert.Equal(0, p.ExitCode)
+        End Using
+    End Sub
+End Class
+
+''' <summary>
+''' The download jobs as FMain joins them (its wizard pages and handler, then FDBDownload or FService)
+''' against the stand-in, the workbooks read back; then the rules they rest on.
+''' </summary>
+<Collection("DataBase")>
+Public Class DownloadTests
+    Implements IClassFixture(Of DownloadSimFixture), IDisposable
+
+    Private ReadOnly m_Dir As String = Path.Combine(Path.GetTempPath(), "MelroNexDownload" & Guid.NewGuid.ToString("N"))
+    Private ReadOnly m_Messages As New List(Of String)
+
+    Public Sub New()
+        Directory.CreateDirectory(m_Dir)
+        AppDomain.CurrentDomain.SetData("DataDirectory", m_Dir)
+        CTortalorClassGlobal.InitResourceAssembly("MelroNex.risorse", GetType(CTortalorClassGlobal).Assembly)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        Directory.Delete(m_Dir, True)
+    End Sub
+
+    ''' <summary>
+    ''' Runs show() and answers what it opens: a message box is noted and closed; a wizard page gets
+    ''' page(form), then Next (End on the last page), and Cancel if it stays open after a message;
+    ''' a finished TX/RX test has its lines noted and is closed.
+    ''' </summary>
+    Private Sub Run(ByVal show As Action, Optional ByVal page As Action(Of Form) = Nothing)
+        Dim seen As New Dictionary(Of Form, Integer)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                   If f.GetType.Name = "MessageBoxForm" Then
+                                       m_Messages.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                       f.Close()
+                                   ElseIf TypeOf f Is FWizardBase AndAlso f.Visible Then
+                                       Dim w As FWizardBase = CType(f, FWizardBase)
+                                       If Not seen.ContainsKey(w) Then
+                                           seen(w) = m_Messages.Count
+                                           If page IsNot Nothing Then page(w)
+                                           Click(w, If(w.LastTab, "cmdEnd", "cmdNext"))
+                                       ElseIf m_Messages.Count > seen(w) Then
+                                           Click(w, "cmdCancel")
+                                       End If
+                                   ElseIf TypeOf f Is FService AndAlso CType(f, FService).cmdClose.Visible Then
+                                       m_Messages.AddRange(CType(f, FService).lbTestResult.Items.Cast(Of String))
+                                       CType(f, FService).cmdClose.PerformClick()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            show()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A click posted to the form, so that the boxes it opens run outside the timer's tick.
+    ''' </summary>
+    Private Shared Sub Click(ByVal f As Form, ByVal button As String)
+        f.BeginInvoke(New Action(AddressOf CType(f.Controls.Find(button, True)(0), Button).PerformClick))
+    End Sub
+
+    ''' <summary>
+    ''' FMain.tsbManualDownload_Click: the four pages, then FDBDownload; its result, or None when the
+    ''' wizard did not end.
+    ''' </summary>
+    Private Function ManualDownload(ByVal cc As CCommConfig, ByVal di As CDownloadImpianto, ByVal fdm As CFileDirManager) As DialogResult
+        Dim res As DialogResult = DialogResult.None
+        Run(Sub()
+                Dim w As New CWizardTabs
+                w.Add(New FWCommConfig(EnumVarie.eAction.ManualDownloadDataEvent), cc)
+                w.Add(New FWDownloadImpianto(EnumVarie.eAction.ManualDownloadDataEvent), di)
+                w.Add(New FWFileDirManager(EnumVarie.eAction.ManualDownloadDataEvent), fdm)
+                w.Add(New FWFinalSetupMessage(EnumVarie.eAction.ManualDownloadDataEvent), New CDataWizardBase("CFinalMessage"))
+                If w.Start() = EButtonRet.ButtonOk Then
+                    res = New FDBDownload(EnumVarie.eAction.ManualDownloadDataEvent, cc, di, fdm).ShowDialog()
+                End If
+            End Sub)
+        Return res
+    End Function
+
+    Private Shared Function Comm(ByVal interfaceType As CCommConfig.EnumInterfaceType, ByVal networkAdd As Short) As CCommConfig
+        Return New CCommConfig With {.ComPort = 7, .BaudRate = 9600, .InterfaceType = interfaceType, .SelNetworkAdd = 1, .NetworkAdd = networkAdd}
+    End Function
+
+    Private Function Folders(ByVal fdm As CFileDirManager) As CFileDirManager
+        fdm.DirDataFilesXLS = Path.Combine(m_Dir, "Dati")
+        fdm.DirEventFilesXLS = Path.Combine(m_Dir, "Eventi")
+        Directory.CreateDirectory(fdm.DirDataFilesXLS)
+        Directory.CreateDirectory(fdm.DirEventFilesXLS)
+        Return fdm
+    End Function
+
+    ''' <summary>
+    ''' The rows under the header of one sheet of a workbook in folder (the one whose name holds part).
+    ''' </summary>
+    Private Function Rows(ByVal folder As String, ByVal sheet As String, Optional ByVal part As String = "") As List(Of String())
+        Dim book As HSSFWorkbook
+        Using fs As New FileStream(Directory.GetFiles(Path.Combine(m_Dir, folder), "*" & part & "*.XLS").Single, FileMode.Open, FileAccess.Read)
+            book = New HSSFWorkbook(fs)
+        End Using
+        Dim sh = book.GetSheet(sheet)
+        Return Enumerable.Range(1, sh.LastRowNum).Select(Function(r) sh.GetRow(r).Cells.Select(Function(c) c.ToString).ToArray).ToList
+    End Function
+
+    <Fact>
+    Public Sub ManualDownloadOverRs232WritesEachRecordDecoded()
+        Dim fdm As CFileDirManager = Folders(New CFileDirManager)
+        Assert.Equal(DialogResult.OK, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS232, 1), New CDownloadImpianto, fdm))
+        Assert.Empty(m_Messages)
+
+        ' The new events RefA+1..RefB: an input, an alarm, an output and a command.
+        Assert.Equal({#3/21/2024#.ToShortDateString, "08:00:00", "1", ResourcesString("tmModuleTypeVMU_O"), "1", ResourcesString("tmDigInStatus", 1)}, Rows("Eventi", "DigitalInputs").Single)
+        Assert.Equal({"1", "0", "65", "60", ResourcesString("tmVirtualAlarm")}, Rows("Eventi", "Alarms").Single.Skip(2).Where(Function(c, i) i <> 1 And i <> 3 And i <> 4))
+        Assert.Equal("12288", Rows("Eventi", "Commands").Single()(3))
+        Assert.Single(Rows("Eventi", "DigitalOutputs"))
+        Assert.Empty(Rows("Eventi", "Errors"))
+        Assert.StartsWith("Events_Gruppo 1_", Path.GetFileName(Directory.GetFiles(Path.Combine(m_Dir, "Eventi")).Single))
+
+        ' The measures 1..3: main unit and VMU-P on the first sheet, the VMU-S30 of slot 2 on its own.
+        Dim main As List(Of String()) = Rows("Dati", "VMU-M_VMU-P")
+        Assert.Equal({"10:00:00", "10:15:00", "09:00:00"}, main.Select(Function(r) r(1)))
+        Assert.Equal({"25.3", "18", "96.5", "12345.6", "41.5", "18", "0.812", "3.4"}, main(0).Skip(2))
+        Assert.Equal({"1", "4417", "97.9", "49.29", "8.1", "608.5"}, Rows("Dati", "Module2")(0).Skip(2))
+        Assert.Equal({"0", "0", "0", "0", "0", "0"}, Rows("Dati", "Module5")(0).Skip(2))
+    End Sub
+End Class
