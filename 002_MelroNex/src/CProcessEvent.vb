@@ -93,7 +93,7 @@ Public Class CProcessEvent
 
         ' The binary file name uses the date and the time to the second. Downloads started at
         ' different seconds get different files.
-        m_FileDestEventiBIN = String.Format(ResourcesString("tmBaseNomeFile"), sBaseDateForFileName, sBaseTimeForFileName)
+        m_FileDestEventiBIN = String.Format(ResourcesString("tmBaseNomeFile"), sBaseDateForFileName, sBaseTimeForFileName) & "_" & fi.NetworkAdd.ToString
         m_FileDestEventiBIN &= BINExt
 
         If Not Directory.Exists(fdm.DirEventFilesXLS) Then

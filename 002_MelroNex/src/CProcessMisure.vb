@@ -90,7 +90,7 @@ Public Class CProcessMisure
 
         ' The binary file name uses date and time, not the group name. Two downloads on the same
         ' day therefore get different files, down to the resolution of the time string.
-        m_FileDestDatiBIN = String.Format(CTortalorClassGlobal.ResourcesString("tmBaseNomeFileDati"), strDate, strTime)
+        m_FileDestDatiBIN = String.Format(CTortalorClassGlobal.ResourcesString("tmBaseNomeFileDati"), strDate, strTime) & "_" & fi.NetworkAdd.ToString
 
 
         m_FileDestDatiBIN &= BINExt

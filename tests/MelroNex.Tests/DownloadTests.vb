@@ -170,4 +170,33 @@ Public Class DownloadTests
         Assert.Equal({"1", "4417", "97.9", "49.29", "8.1", "608.5"}, Rows("Dati", "Module2")(0).Skip(2))
         Assert.Equal({"0", "0", "0", "0", "0", "0"}, Rows("Dati", "Module5")(0).Skip(2))
     End Sub
+
+    ''' <summary>
+    ''' A standard plant of two groups at addresses 1 and 2, as the plant window saves it.
+    ''' </summary>
+    Private Shared Function Impianto() As CDownloadImpianto
+        Dim gm As New CGruppoMaster With {.NomeImpianto = "Impianto Prova", .NomeGruppo = "Gruppo 1"}
+        gm(0) = EnumVarie.eModuleCode.VMU_S0
+        gm(1) = EnumVarie.eModuleCode.VMU_S30
+        gm(2) = EnumVarie.eModuleCode.VMU_P
+        gm(3) = EnumVarie.eModuleCode.VMU_O_I2_R2
+        Dim g As New CGestioneImpianti(gm)
+        g.PreStartWizard(Nothing, New CWizardTabsEventArgs(g.CollCDataWizard, ""))
+        g.ButtonOkClick(Nothing, New CWizardTabsEventArgs(g.CollCDataWizard, "CFinalSetupMessage"))
+        Dim id As Integer = FGestioneImpianti.SalvaNuovoImpianto(g)
+        Dim idGruppo As Integer = FGestioneImpianti.ListaGruppi(id).Single
+        FGestioneImpianti.CopiaGruppo(id, idGruppo)
+        Return New CDownloadImpianto With {.IDImpianto = id, .NomeImpianto = gm.NomeImpianto, .IDGruppo = idGruppo, .SelectGruppo = EnumVarie.eSelGruppoDownload.Impianto}
+    End Function
+
+    <Fact>
+    Public Sub ManualDownloadOfAPlantOverRs485KeepsThePeriodOfEachGroup()
+        Dim fdm As CFileDirManager = Folders(New CFileDirManager With {.DownloadMode = EnumVarie.eDownloadRecMode.ChooseIntervalDate, .DateStart = #3/21/2024#, .DateEnd = #3/21/2024#})
+        Assert.Equal(DialogResult.OK, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS485, 0), Impianto(), fdm))
+        Assert.Empty(m_Messages)
+        For Each gruppo As String In {"Gruppo 1", "Gruppo 2"}
+            Assert.Equal({"08:00:00", "09:30:00"}, Rows("Eventi", "DigitalInputs", gruppo).Concat(Rows("Eventi", "Alarms", gruppo)).Select(Function(r) r(1)))
+            Assert.Equal({"10:00:00", "10:15:00"}, Rows("Dati", "VMU-M_VMU-P", gruppo).Select(Function(r) r(1)))
+        Next
+    End Sub
 End Class
