@@ -80,8 +80,10 @@ Public Class DownloadTests
                                        Dim w As FWizardBase = CType(f, FWizardBase)
                                        If Not seen.ContainsKey(w) Then
                                            seen(w) = m_Messages.Count
-                                           If page IsNot Nothing Then page(w)
-                                           Click(w, If(w.LastTab, "cmdEnd", "cmdNext"))
+                                           w.BeginInvoke(New Action(Sub()
+                                                                        If page IsNot Nothing Then page(w)
+                                                                        Click(w, If(w.LastTab, "cmdEnd", "cmdNext"))
+                                                                    End Sub))
                                        ElseIf m_Messages.Count > seen(w) Then
                                            Click(w, "cmdCancel")
                                        End If
@@ -198,5 +200,50 @@ Public Class DownloadTests
             Assert.Equal({"08:00:00", "09:30:00"}, Rows("Eventi", "DigitalInputs", gruppo).Concat(Rows("Eventi", "Alarms", gruppo)).Select(Function(r) r(1)))
             Assert.Equal({"10:00:00", "10:15:00"}, Rows("Dati", "VMU-M_VMU-P", gruppo).Select(Function(r) r(1)))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub ServiceDownloadShowsTheDatabaseInfoAndReadsBeforeRefAAndAfterRefB()
+        Dim cc As CCommConfig = Comm(CCommConfig.EnumInterfaceType.RS232, 2)
+        Dim di As New CDownloadImpianto With {.SelectGruppo = 1}
+        Dim fdm As CFileDirManager = Folders(New CFileDirManager("CFileDirManagerService"))
+        Dim refs As String = ""
+        Run(Sub()
+                Dim w As New CWizardTabs
+                ' FMain.wizComm_PreShowNextTabs: the database info is read before the files page.
+                AddHandler w.PreShowNextTabs, Sub(sender, e)
+                                                  If e.ClassName = "CFileDirManagerService" AndAlso New FService(EnumVarie.eAction.ReadDBInfo, e.CollCDataWizard("CCommConfig"), e.CollCDataWizard("CDownloadImpianto"), e.CollCDataWizard("CFileDirManagerService")).ShowDialog() <> DialogResult.OK Then e.AbortWizard = True
+                                              End Sub
+                w.Add(New FWCommConfig(EnumVarie.eAction.ServiceDownloadDataEvent), cc)
+                w.Add(New FWDownloadImpianto(EnumVarie.eAction.ServiceDownloadDataEvent), di)
+                w.Add(New FWFileDirManager(EnumVarie.eAction.ServiceDownloadDataEvent), fdm)
+                w.Add(New FWFinalSetupMessage(EnumVarie.eAction.ServiceDownloadDataEvent), New CDataWizardBase("CFinalMessage"))
+                If w.Start() = EButtonRet.ButtonOk Then Call New FService(EnumVarie.eAction.ServiceDownloadDataEvent, cc, di, fdm).ShowDialog()
+            End Sub,
+            Sub(f)
+                If TypeOf f IsNot FWFileDirManager Then Return
+                Dim p As FWFileDirManager = CType(f, FWFileDirManager)
+                refs = String.Join(" ", p.lblDataRefA.Text, p.lblDataRefB.Text, p.lblEventRefA.Text, p.lblEventRefB.Text, p.lblTotalEventInvalidRec.Text)
+                p.m_ServiceNumRecEventToRead.Value = -1
+                p.m_ServiceNumRecDataToRead.Value = 1
+            End Sub)
+        Assert.Empty(m_Messages)
+        Assert.Equal("1 2 1 3 9997", refs)
+        ' Event RefA (record 0) and the measure after RefB (record 3).
+        Assert.Equal("18:00:00", Rows("Eventi", "Errors").Single()(1))
+        Assert.Equal("09:00:00", Rows("Dati", "VMU-M_VMU-P").Single()(1))
+    End Sub
+
+    <Fact>
+    Public Sub TxRxTestTellsTheAnsweringAddresses()
+        Dim cc As New CCommConfig With {.ComPort = 7, .BaudRate = 9600, .InterfaceType = CCommConfig.EnumInterfaceType.RS485, .SelNetworkAdd = 2, .NetworkAddFrom = 1, .NetworkAddTo = 3}
+        Run(Sub()
+                Dim w As New CWizardTabs
+                w.Add(New FWCommConfig(EnumVarie.eAction.ServiceTestTxRxImpiantoRs485), cc)
+                w.Add(New FWFinalSetupMessage(EnumVarie.eAction.ServiceTestTxRxImpiantoRs485), New CDataWizardBase("CFinalMessage"))
+                If w.Start() = EButtonRet.ButtonOk Then Call New FService(EnumVarie.eAction.ServiceTestTxRxImpiantoRs485, cc, Nothing, Nothing).ShowDialog()
+            End Sub)
+        Dim ok As String = ResourcesString("tmTitleServiceTestTxRxOK"), ko As String = ResourcesString("tmTitleServiceTestTxRxFailure")
+        Assert.Equal({1, 2, 3}.Select(Function(a) String.Format(ResourcesString("tmTitleServiceTestTxRxStep"), a) & If(a < 3, ok, ko)), m_Messages)
     End Sub
 End Class
