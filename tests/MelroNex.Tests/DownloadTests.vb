@@ -246,4 +246,51 @@ Public Class DownloadTests
         Dim ok As String = ResourcesString("tmTitleServiceTestTxRxOK"), ko As String = ResourcesString("tmTitleServiceTestTxRxFailure")
         Assert.Equal({1, 2, 3}.Select(Function(a) String.Format(ResourcesString("tmTitleServiceTestTxRxStep"), a) & If(a < 3, ok, ko)), m_Messages)
     End Sub
+
+    <Fact>
+    Public Sub WrongPasswordEndsInTheMessageWithoutWorkbooks()
+        Assert.Equal(DialogResult.Abort, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS232, 5), New CDownloadImpianto, Folders(New CFileDirManager)))
+        Assert.Equal({ResourcesString("tmIncorrectPassword")}, m_Messages)
+        Assert.Empty(Directory.GetFiles(m_Dir, "*.XLS", SearchOption.AllDirectories))
+    End Sub
+
+    <Fact>
+    Public Sub MissingTemplateEndsInTheMessageAndTheOtherWorkbookIsWritten()
+        Dim template As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "en", "ModEven.dll")
+        File.Move(template, template & ".off")
+        Try
+            Assert.Equal(DialogResult.OK, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS232, 1), New CDownloadImpianto, Folders(New CFileDirManager)))
+        Finally
+            File.Move(template & ".off", template)
+        End Try
+        Assert.Equal({String.Format(ResourcesString("tmNoSystemFileForNew"), "ModEven.dll")}, m_Messages)
+        Assert.Empty(Directory.GetFiles(Path.Combine(m_Dir, "Eventi")))
+        Assert.Equal(3, Rows("Dati", "VMU-M_VMU-P").Count)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyFolderStopsTheFilesPage()
+        Dim fdm As CFileDirManager = Folders(New CFileDirManager)
+        fdm.DirDataFilesXLS = ""
+        Assert.Equal(DialogResult.None, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS232, 1), New CDownloadImpianto, fdm))
+        Assert.Equal({ResourcesString("tmDestDataFolderError")}, m_Messages)
+    End Sub
+
+    <Fact>
+    Public Sub WorkbooksAreNamedAfterTheTypedNameOrTheGroupAndTheDay()
+        Dim fdm As CFileDirManager = Folders(New CFileDirManager With {.EventFileNameMode = 1, .FileNameEvent = "Report.xls"})
+        ' A plant download: the typed name, less its extension, with group and day; an unnamed
+        ' group is named after its address.
+        Dim procs As IDownloadDB() = {New CProcessEvent(fdm, False, "Gruppo 3", 0, New CFileInfo(3, CDBInfo.ID_FILE_EVENTI, 1, 1, CDBInfo.EVENT_REC_LEN, 10000)),
+                                      New CProcessMisure(fdm, True, "", 0, New CFileInfo(5, CDBInfo.ID_FILE_DATI, 1, 1, CDBInfo.MISURE_REC_LEN, 10000))}
+        For Each p As IDownloadDB In procs
+            p.ProcessModeStatus = ProcessMode.InProgress
+            p.ProcessModeStatus = ProcessMode.Normal
+            p.TerminateProcess()
+        Next
+        Dim day As String = GetDateForFileName(Now.ToShortDateString)
+        Assert.Equal("Report", fdm.FileNameEvent)
+        Assert.Equal("Report_Gruppo 3_" & day & ".XLS", Path.GetFileName(Directory.GetFiles(Path.Combine(m_Dir, "Eventi")).Single))
+        Assert.Equal(String.Format(ResourcesString("tmBaseNomeFileDati"), String.Format(ResourcesString("tmBaseNomeGruppo"), "05"), day) & ".XLS", Path.GetFileName(Directory.GetFiles(Path.Combine(m_Dir, "Dati")).Single))
+    End Sub
 End Class
