@@ -33,17 +33,6 @@ Public Class CInstrCode
 End Class
 
 ''' <summary>
-''' VMU-O variants by module code (CVmuXModule.VMU_O_I2_R2 and VMU_O_AT): VMU400 two outputs,
-''' VMU410 one output and three inputs.
-''' </summary>
-Public Class CTortalorBaseModule
-    Public Enum eType As Short
-        VMU400 = 4
-        VMU410 = 7
-    End Enum
-End Class
-
-''' <summary>
 ''' Type byte at the head of each 16-byte slot of the variable block: the module code
 ''' (CVmuXModule.VMU_M_BASE, VMU_P).
 ''' </summary>
