@@ -159,7 +159,9 @@ Public Class DownloadTests
 
         ' The new events RefA+1..RefB: an input, an alarm, an output and a command.
         Assert.Equal({#3/21/2024#.ToShortDateString, "08:00:00", "1", ResourcesString("tmModuleTypeVMU_O"), "1", ResourcesString("tmDigInStatus", 1)}, Rows("Eventi", "DigitalInputs").Single)
-        Assert.Equal({"1", "0", "65", "60", ResourcesString("tmVirtualAlarm")}, Rows("Eventi", "Alarms").Single.Skip(2).Where(Function(c, i) i <> 1 And i <> 3 And i <> 4))
+        Dim alarm As String() = Rows("Eventi", "Alarms").Single
+        ' Variable 0 (temperature 1 of the VMU-M): input 0, alarm 65.0, restore 60.0, virtual link.
+        Assert.Equal({"0", "0", "65", "60", ResourcesString("tmVirtualAlarm")}, {alarm(4), alarm(6), alarm(7), alarm(8), alarm(9)})
         Assert.Equal("12288", Rows("Eventi", "Commands").Single()(3))
         Assert.Single(Rows("Eventi", "DigitalOutputs"))
         Assert.Empty(Rows("Eventi", "Errors"))
