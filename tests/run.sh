@@ -3,10 +3,9 @@
 # windows and the serial-line shim for the instrument stand-in.
 set -euo pipefail
 root="$(cd "$(dirname "$0")/.." && pwd)"
-if [ -f "$root/stubs/ptyfix/ptyfix.c" ]; then
-  gcc -shared -fPIC -o "$root/stubs/ptyfix/libptyfix.so" "$root/stubs/ptyfix/ptyfix.c" -ldl
-  export LD_PRELOAD="$root/stubs/ptyfix/libptyfix.so"
-fi
+lib="$root/stubs/ptyfix/libptyfix.so"
+[ "$lib" -nt "$root/stubs/ptyfix/ptyfix.c" ] || gcc -shared -fPIC -o "$lib" "$root/stubs/ptyfix/ptyfix.c" -ldl
+export LD_PRELOAD="$lib"
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :91 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   xvfb=$!

@@ -25,4 +25,8 @@ Public Class CCellStyle
     Public Text As String = ""
     Public Tag As Object
 
+    Public Function Clone() As CCellStyle
+        Return CType(MemberwiseClone(), CCellStyle)
+    End Function
+
 End Class

@@ -6,5 +6,5 @@ Public Class CMelroNexConst
     ''' Module slots of a measure record, one workbook sheet each (CVmuXModule.MAX_MODULE counts the
     ''' rows of the variable view instead).
     ''' </summary>
-    Public Const MAX_MODULE As Integer = 15
+    Public Const MAX_MODULE As Integer = CVmuXModule.MAX_REAL_MODULE
 End Class

@@ -81,7 +81,7 @@ Public Class CPrintTable
     End Sub
 
     Public Sub PrintDocument()
-        PreviewDocument()
+        Stampa(Nothing, Nothing)
     End Sub
 
     Private Sub Stampa(ByVal sender As Object, ByVal e As EventArgs)
@@ -115,23 +115,10 @@ Public Class CPrintTable
     End Function
 
     Private Function Cella(ByVal Style As CCellStyle, ByVal Testo As String, ByVal x As Integer, ByVal Larghezza As Integer) As CCellStyle
-        Dim c As New CCellStyle
-        With c
-            .Point = New Point(x, 0)
-            .Size = New Size(Larghezza, Style.Size.Height)
-            .FillColor = Style.FillColor
-            .FrameColor = Style.FrameColor
-            .FrameSize = Style.FrameSize
-            .DrawCellFrame = Style.DrawCellFrame
-            .FontName = Style.FontName
-            .FontSize = Style.FontSize
-            .FontStyle = Style.FontStyle
-            .FontColor = Style.FontColor
-            .TextAlign = Style.TextAlign
-            .MultiLine = Style.MultiLine
-            .Trimming = Style.Trimming
-            .Text = Testo
-        End With
+        Dim c As CCellStyle = Style.Clone
+        c.Point = New Point(x, 0)
+        c.Size = New Size(Larghezza, Style.Size.Height)
+        c.Text = Testo
         Return c
     End Function
 

@@ -4,7 +4,7 @@ Partial Public Class CScale
     ''' A value held at a fixed scale as text with its unit: 1234 at scale 3 with "V" is "12.34 V".
     ''' </summary>
     Public Shared Function ConvValueToString(ByVal value As Integer, ByVal fixedDecimal As Integer, ByVal unit As String) As String
-        Return String.Format("{0} {1}{2}", (value * Scale(fixedDecimal).Moltiplicatore).ToString(Scale(fixedDecimal).Formato), Scale(fixedDecimal).UnitaMisura, unit)
+        Return New CFloatToShortDPScale(CShort(value), CShort(fixedDecimal)).ToString & unit
     End Function
 
 End Class

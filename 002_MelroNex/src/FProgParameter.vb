@@ -338,7 +338,7 @@ Friend Class FProgParameter
     ''' </summary>
     Private Function GetListaIDGruppi(ByVal di As CDownloadImpianto) As Integer()
         If di.SelectGruppo = eSelGruppoDownload.Impianto Then
-            Return (From r In My.DataBase.DBInstrConfig.AdapterManager.CGruppoMasterTableAdapter.GetDataByGruppiPerImpianto(di.IDImpianto) Select r.IDGruppo).ToArray
+            Return FGestioneImpianti.ListaGruppi(di.IDImpianto)
         End If
         Return New Integer() {di.IDGruppo}
     End Function

@@ -44,15 +44,8 @@ Friend Class FViewVariable
     ''' </summary>
     Private Sub FViewVariable_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
-            Dim ids As New List(Of Integer)
-            If m_DownloadImpianto.SelectGruppo = eSelGruppoDownload.Impianto Then
-                For Each r As InstrProgramDataSet.CGruppoMasterRow In My.DataBase.DBInstrConfig.AdapterManager.CGruppoMasterTableAdapter.GetDataByGruppiPerImpianto(m_DownloadImpianto.IDImpianto)
-                    ids.Add(r.IDGruppo)
-                Next
-            Else
-                ids.Add(m_DownloadImpianto.IDGruppo)
-            End If
-            For i As Integer = 0 To ids.Count - 1
+            Dim ids As Integer() = If(m_DownloadImpianto.SelectGruppo = eSelGruppoDownload.Impianto, FGestioneImpianti.ListaGruppi(m_DownloadImpianto.IDImpianto), New Integer() {m_DownloadImpianto.IDGruppo})
+            For i As Integer = 0 To ids.Length - 1
                 m_Pagine.Add(New CPaginaGruppo(New CGruppoMasterVariable(ids(i), i), tabGruppi))
             Next
             If m_Pagine.Count = 0 Then Exit Sub

@@ -143,12 +143,6 @@ Namespace Global.System.Data.OleDb
             Me.Inner = inner
         End Sub
 
-        Public Shadows ReadOnly Property Connection() As OleDbConnection
-            Get
-                Return m_Connection
-            End Get
-        End Property
-
         Protected Overrides ReadOnly Property DbConnection() As DbConnection
             Get
                 Return m_Connection

@@ -27,39 +27,23 @@ Namespace Global.System.Data.OleDb
         Private m_SourceColumnNullMapping As Boolean
         Private m_IsNullable As Boolean
         Private m_Size As Integer
-        Private m_Precision As Byte
-        Private m_Scale As Byte
-        Private m_OleDbType As OleDbType = OleDbType.WChar
 
         Public Sub New()
         End Sub
 
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
             m_Name = name
-            m_OleDbType = dataType
         End Sub
 
         Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
             m_Name = parameterName
-            m_OleDbType = dbType
             m_Size = size
             m_Direction = direction
-            m_Precision = precision
-            m_Scale = scale
             m_SourceColumn = sourceColumn
             m_SourceVersion = sourceVersion
             m_SourceColumnNullMapping = sourceColumnNullMapping
             m_Value = value
         End Sub
-
-        Public Property OleDbType() As OleDbType
-            Get
-                Return m_OleDbType
-            End Get
-            Set(ByVal value As OleDbType)
-                m_OleDbType = value
-            End Set
-        End Property
 
         Public Overrides Property DbType() As DbType
             Get
@@ -105,24 +89,6 @@ Namespace Global.System.Data.OleDb
             End Get
             Set(ByVal value As Integer)
                 m_Size = value
-            End Set
-        End Property
-
-        Public Overrides Property Precision() As Byte
-            Get
-                Return m_Precision
-            End Get
-            Set(ByVal value As Byte)
-                m_Precision = value
-            End Set
-        End Property
-
-        Public Overrides Property Scale() As Byte
-            Get
-                Return m_Scale
-            End Get
-            Set(ByVal value As Byte)
-                m_Scale = value
             End Set
         End Property
 

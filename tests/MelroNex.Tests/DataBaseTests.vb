@@ -19,13 +19,11 @@ Public Class DataBaseTests
     End Sub
 
     Private Shared Function NewGruppo(ByVal db As InstrProgramDataSet, ByVal IDImpianto As Integer, ByVal nome As String) As Integer
-        Dim row As InstrProgramDataSet.CGruppoMasterRow = db.CGruppoMaster.NewCGruppoMasterRow()
-        db.CGruppoMaster.Clear()
-        row.IDImpianto = IDImpianto
-        row.m_NomeGruppo = nome
-        db.CGruppoMaster.AddCGruppoMasterRow(row)
+        Dim idGruppo As Integer = db.CreateNewIDGruppo(IDImpianto)
+        db.AdapterManager.CGruppoMasterTableAdapter.FillByIDGruppo(db.CGruppoMaster, idGruppo)
+        db.CGruppoMaster(0).m_NomeGruppo = nome
         db.AdapterManager.CGruppoMasterTableAdapter.Update(db.CGruppoMaster)
-        Return db.AdapterManager.CGruppoMasterTableAdapter.GetDataByGruppiPerImpianto(IDImpianto).Select(Function(r) r.IDGruppo).Max()
+        Return idGruppo
     End Function
 
     <Fact>

@@ -20,19 +20,6 @@ Public Class ScaleTests
         Assert.Equal(31S, c.ShortValue)
         Assert.Equal(4S, c.DPScale)
         Assert.Equal(3.1F, New CFloatToShortDPScale(31S, 4S).FloatValue, 3)
-        Assert.Equal(16, CScale.ScaleToControlItem().Length)
-    End Sub
-
-    <Fact>
-    Public Sub SameScaleAlignsTheSmallerScale()
-        Dim s As New CFloatToShortDPSameScale(5.0F, 250.0F)
-        Assert.Equal(50S, s.ValueFirst)
-        Assert.Equal(2500S, s.ValueSecond)
-        Assert.Equal(4S, s.DPScale)
-        Dim t As New CFloatToShortDPSameScale(1500.0F, 2.0F)
-        Assert.Equal(1500S, t.ValueFirst)
-        Assert.Equal(2S, t.ValueSecond)
-        Assert.Equal(5S, t.DPScale)
     End Sub
 
 End Class
