@@ -115,11 +115,11 @@ Public Class FGestioneImpianti
     End Function
 
     ''' <summary>
-    ''' A new group of a complex plant: plant data of the first group, the next free address.
+    ''' A new group of a complex plant (or gm, when given): plant data of the first group, the next free address.
     ''' </summary>
-    Friend Shared Function NuovoGruppoMaster(ByVal IDImpianto As Integer) As CGruppoMaster
+    Friend Shared Function NuovoGruppoMaster(ByVal IDImpianto As Integer, Optional ByVal gm As CGruppoMaster = Nothing) As CGruppoMaster
         Dim gmPrimo As CGruppoMaster = GruppoMasterImpianto(IDImpianto)
-        Dim gm As New CGruppoMaster
+        If gm Is Nothing Then gm = New CGruppoMaster
         gm.NomeImpianto = gmPrimo.NomeImpianto
         gm.TipoImpianto = gmPrimo.TipoImpianto
         gm.TipoComunicazione = gmPrimo.TipoComunicazione
@@ -226,15 +226,7 @@ Public Class FGestioneImpianti
         Dim p As New Profile(NomeFile)
         Dim gm As New CGruppoMaster
         gm.LoadData(p)
-        If IDImpianto <> -1 Then
-            Dim gmNuovo As CGruppoMaster = NuovoGruppoMaster(IDImpianto)
-            gm.NomeImpianto = gmNuovo.NomeImpianto
-            gm.TipoImpianto = gmNuovo.TipoImpianto
-            gm.TipoComunicazione = gmNuovo.TipoComunicazione
-            gm.StartNetworkAdd = gmNuovo.StartNetworkAdd
-            gm.NetworkAdd = gmNuovo.NetworkAdd
-            gm.NextNetworkAdd = gmNuovo.NextNetworkAdd
-        End If
+        If IDImpianto <> -1 Then NuovoGruppoMaster(IDImpianto, gm)
         gm.DownloadToVMU = True
         Dim g As New CGestioneImpianti(gm)
         For Each d As CDataWizardBase In g.CollCDataWizard.Values
