@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Windows.Forms
 Imports NPOI.HSSF.UserModel
 Imports MelroNex.CTortalorClassGlobal
@@ -13,31 +11,16 @@ Public Class DownloadSimFixture
     Implements IDisposable
 
     Public Sub New()
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
         Dim d As String = Path.Combine(VmuSimFixture.Root, "stubs", "VmuSim", "data", "vmum.")
         Dim mem As String = File.ReadAllText(d & "mem")
         File.WriteAllText("vmum-2.mem", mem.Replace("02E0: 0000 0003 0000 0004", "02E0: 0000 0002 0000 0003").Replace("206F 0031", "206F 0032"))
         File.WriteAllText("vmum-5.mem", mem.Replace("0050: 0000", "0050: 04D2"))
         Dim recs As String = "," & d & "mis," & d & "evt"
-        Sh("start", Environment.CurrentDirectory, "COM8", port.ToString, "1=" & d & "mem" & recs, "2=" & Path.GetFullPath("vmum-2.mem") & recs, "5=" & Path.GetFullPath("vmum-5.mem") & recs)
+        VmuSimFixture.Sh("start", Environment.CurrentDirectory, "COM8", VmuSimFixture.FreePort.ToString, "1=" & d & "mem" & recs, "2=" & Path.GetFullPath("vmum-2.mem") & recs, "5=" & Path.GetFullPath("vmum-5.mem") & recs)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Sh("stop", Environment.CurrentDirectory, "COM8")
-    End Sub
-
-    Private Shared Sub Sh(ParamArray args() As String)
-        Dim psi As New ProcessStartInfo("bash", String.Join(" ", {Path.Combine(VmuSimFixture.Root, "stubs", "vmu-sim.sh")}.Concat(args).Select(Function(a) """" & a & """")))
-        psi.UseShellExecute = False
-        psi.RedirectStandardOutput = True
-        Using p As Process = Process.Start(psi)
-            p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Assert.Equal(0, p.ExitCode)
-        End Using
+        VmuSimFixture.Sh("stop", Environment.CurrentDirectory, "COM8")
     End Sub
 End Class
 
@@ -51,6 +34,8 @@ Public Class DownloadTests
 
     Private ReadOnly m_Dir As String = Path.Combine(Path.GetTempPath(), "MelroNexDownload" & Guid.NewGuid.ToString("N"))
     Private ReadOnly m_Messages As New List(Of String)
+    ' The last download window seen open: its DialogResult once FMain's handler is back.
+    Private m_DBDownload As FDBDownload
 
     Public Sub New()
         Directory.CreateDirectory(m_Dir)
@@ -87,6 +72,8 @@ Public Class DownloadTests
                                        ElseIf m_Messages.Count > seen(w) Then
                                            Click(w, "cmdCancel")
                                        End If
+                                   ElseIf TypeOf f Is FDBDownload Then
+                                       m_DBDownload = CType(f, FDBDownload)
                                    ElseIf TypeOf f Is FService AndAlso CType(f, FService).cmdClose.Visible Then
                                        m_Messages.AddRange(CType(f, FService).lbTestResult.Items.Cast(Of String))
                                        CType(f, FService).cmdClose.PerformClick()
@@ -109,22 +96,30 @@ Public Class DownloadTests
     End Sub
 
     ''' <summary>
-    ''' FMain.tsbManualDownload_Click: the four pages, then FDBDownload; its result, or None when the
-    ''' wizard did not end.
+    ''' Opens FMain, clicks the toolbar item button(f) while Run answers the windows, closes FMain.
+    ''' </summary>
+    Private Sub InMain(ByVal button As Func(Of FMain, ToolStripItem), Optional ByVal page As Action(Of Form) = Nothing)
+        Run(Sub()
+                Using f As New FMain
+                    f.Show()
+                    Application.DoEvents()
+                    button(f).PerformClick()
+                    f.Close()
+                End Using
+            End Sub, page)
+    End Sub
+
+    ''' <summary>
+    ''' The data saved to the "Manual" profile FMain loads, then FMain's manual download (its four
+    ''' pages, then FDBDownload); the download's result, or None when the wizard did not end.
     ''' </summary>
     Private Function ManualDownload(ByVal cc As CCommConfig, ByVal di As CDownloadImpianto, ByVal fdm As CFileDirManager) As DialogResult
-        Dim res As DialogResult = DialogResult.None
-        Run(Sub()
-                Dim w As New CWizardTabs
-                w.Add(New FWCommConfig(EnumVarie.eAction.ManualDownloadDataEvent), cc)
-                w.Add(New FWDownloadImpianto(EnumVarie.eAction.ManualDownloadDataEvent), di)
-                w.Add(New FWFileDirManager(EnumVarie.eAction.ManualDownloadDataEvent), fdm)
-                w.Add(New FWFinalSetupMessage(EnumVarie.eAction.ManualDownloadDataEvent), New CDataWizardBase("CFinalMessage"))
-                If w.Start() = EButtonRet.ButtonOk Then
-                    res = New FDBDownload(EnumVarie.eAction.ManualDownloadDataEvent, cc, di, fdm).ShowDialog()
-                End If
-            End Sub)
-        Return res
+        cc.SaveData("Manual")
+        di.SaveData("Manual")
+        fdm.SaveData("Manual")
+        m_DBDownload = Nothing
+        InMain(Function(f) f.tsbManualDownload)
+        Return If(m_DBDownload Is Nothing, DialogResult.None, m_DBDownload.DialogResult)
     End Function
 
     Private Shared Function Comm(ByVal interfaceType As CCommConfig.EnumInterfaceType, ByVal networkAdd As Short) As CCommConfig
@@ -210,18 +205,11 @@ Public Class DownloadTests
         Dim di As New CDownloadImpianto With {.SelectGruppo = 1}
         Dim fdm As CFileDirManager = Folders(New CFileDirManager("CFileDirManagerService"))
         Dim refs As String = ""
-        Run(Sub()
-                Dim w As New CWizardTabs
-                ' FMain.wizComm_PreShowNextTabs: the database info is read before the files page.
-                AddHandler w.PreShowNextTabs, Sub(sender, e)
-                                                  If e.ClassName = "CFileDirManagerService" AndAlso New FService(EnumVarie.eAction.ReadDBInfo, e.CollCDataWizard("CCommConfig"), e.CollCDataWizard("CDownloadImpianto"), e.CollCDataWizard("CFileDirManagerService")).ShowDialog() <> DialogResult.OK Then e.AbortWizard = True
-                                              End Sub
-                w.Add(New FWCommConfig(EnumVarie.eAction.ServiceDownloadDataEvent), cc)
-                w.Add(New FWDownloadImpianto(EnumVarie.eAction.ServiceDownloadDataEvent), di)
-                w.Add(New FWFileDirManager(EnumVarie.eAction.ServiceDownloadDataEvent), fdm)
-                w.Add(New FWFinalSetupMessage(EnumVarie.eAction.ServiceDownloadDataEvent), New CDataWizardBase("CFinalMessage"))
-                If w.Start() = EButtonRet.ButtonOk Then Call New FService(EnumVarie.eAction.ServiceDownloadDataEvent, cc, di, fdm).ShowDialog()
-            End Sub,
+        cc.SaveData("Manual")
+        di.SaveData("Manual")
+        fdm.SaveData("Manual")
+        ' FMain's service download reads the database info before the files page.
+        InMain(Function(f) f.tsbServiceDownload,
             Sub(f)
                 If TypeOf f IsNot FWFileDirManager Then Return
                 Dim p As FWFileDirManager = CType(f, FWFileDirManager)
@@ -239,12 +227,8 @@ Public Class DownloadTests
     <Fact>
     Public Sub TxRxTestTellsTheAnsweringAddresses()
         Dim cc As New CCommConfig With {.ComPort = 7, .BaudRate = 9600, .InterfaceType = CCommConfig.EnumInterfaceType.RS485, .SelNetworkAdd = 2, .NetworkAddFrom = 1, .NetworkAddTo = 3}
-        Run(Sub()
-                Dim w As New CWizardTabs
-                w.Add(New FWCommConfig(EnumVarie.eAction.ServiceTestTxRxImpiantoRs485), cc)
-                w.Add(New FWFinalSetupMessage(EnumVarie.eAction.ServiceTestTxRxImpiantoRs485), New CDataWizardBase("CFinalMessage"))
-                If w.Start() = EButtonRet.ButtonOk Then Call New FService(EnumVarie.eAction.ServiceTestTxRxImpiantoRs485, cc, Nothing, Nothing).ShowDialog()
-            End Sub)
+        cc.SaveData("Manual")
+        InMain(Function(f) f.tsbServiceTestTxRx)
         Dim ok As String = ResourcesString("tmTitleServiceTestTxRxOK"), ko As String = ResourcesString("tmTitleServiceTestTxRxFailure")
         Assert.Equal({1, 2, 3}.Select(Function(a) String.Format(ResourcesString("tmTitleServiceTestTxRxStep"), a) & If(a < 3, ok, ko)), m_Messages)
     End Sub

@@ -12,20 +12,30 @@ Public Class VmuSimFixture
     Public Shared ReadOnly Root As String = FindRoot(AppDomain.CurrentDomain.BaseDirectory)
 
     Public Sub New()
+        Dim d As String = Path.Combine(Root, "stubs", "VmuSim", "data", "vmum.")
+        Dim files As String = d & "mem," & d & "mis," & d & "evt"
+        Sh("start", Environment.CurrentDirectory, "COM9", FreePort.ToString, "1=" & files, "3=" & files)
+    End Sub
+
+    ''' <summary>
+    ''' A TCP port of the loopback free at the time of the call.
+    ''' </summary>
+    Friend Shared Function FreePort() As Integer
         Dim l As New TcpListener(IPAddress.Loopback, 0)
         l.Start()
         Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
         l.Stop()
-        Dim d As String = Path.Combine(Root, "stubs", "VmuSim", "data", "vmum.")
-        Dim files As String = d & "mem," & d & "mis," & d & "evt"
-        Sh("start", Environment.CurrentDirectory, "COM9", port.ToString, "1=" & files, "3=" & files)
-    End Sub
+        Return port
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Sh("stop", Environment.CurrentDirectory, "COM9")
     End Sub
 
-    Private Shared Sub Sh(ParamArray args() As String)
+    ''' <summary>
+    ''' Runs stubs/vmu-sim.sh with args and asserts that it succeeded.
+    ''' </summary>
+    Friend Shared Sub Sh(ParamArray args() As String)
         Dim psi As New ProcessStartInfo("bash", String.Join(" ", {Path.Combine(Root, "stubs", "vmu-sim.sh")}.Concat(args).Select(Function(a) """" & a & """")))
         psi.UseShellExecute = False
         psi.RedirectStandardOutput = True
