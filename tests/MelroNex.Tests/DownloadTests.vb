@@ -190,9 +190,12 @@ Public Class DownloadTests
 
     <Fact>
     Public Sub ManualDownloadOfAPlantOverRs485KeepsThePeriodOfEachGroup()
-        Dim fdm As CFileDirManager = Folders(New CFileDirManager With {.DownloadMode = EnumVarie.eDownloadRecMode.ChooseIntervalDate, .DateStart = #3/21/2024#, .DateEnd = #3/21/2024#})
+        ' The events under a typed name: less its extension, with group and day.
+        Dim fdm As CFileDirManager = Folders(New CFileDirManager With {.DownloadMode = EnumVarie.eDownloadRecMode.ChooseIntervalDate, .DateStart = #3/21/2024#, .DateEnd = #3/21/2024#, .EventFileNameMode = 1, .FileNameEvent = "Report.xls"})
         Assert.Equal(DialogResult.OK, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS485, 0), Impianto(), fdm))
         Assert.Empty(m_Messages)
+        Dim day As String = GetDateForFileName(Now.ToShortDateString)
+        Assert.Equal({"Report_Gruppo 1_" & day & ".XLS", "Report_Gruppo 2_" & day & ".XLS"}, Directory.GetFiles(Path.Combine(m_Dir, "Eventi")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n, StringComparer.Ordinal))
         For Each gruppo As String In {"Gruppo 1", "Gruppo 2"}
             Assert.Equal({"08:00:00", "09:30:00"}, Rows("Eventi", "DigitalInputs", gruppo).Concat(Rows("Eventi", "Alarms", gruppo)).Select(Function(r) r(1)))
             Assert.Equal({"10:00:00", "10:15:00"}, Rows("Dati", "VMU-M_VMU-P", gruppo).Select(Function(r) r(1)))
@@ -263,20 +266,15 @@ Public Class DownloadTests
     End Sub
 
     <Fact>
-    Public Sub WorkbooksAreNamedAfterTheTypedNameOrTheGroupAndTheDay()
-        Dim fdm As CFileDirManager = Folders(New CFileDirManager With {.EventFileNameMode = 1, .FileNameEvent = "Report.xls"})
-        ' A plant download: the typed name, less its extension, with group and day; an unnamed
-        ' group is named after its address.
-        Dim procs As IDownloadDB() = {New CProcessEvent(fdm, False, "Gruppo 3", 0, New CFileInfo(3, CDBInfo.ID_FILE_EVENTI, 1, 1, CDBInfo.EVENT_REC_LEN, 10000)),
-                                      New CProcessMisure(fdm, True, "", 0, New CFileInfo(5, CDBInfo.ID_FILE_DATI, 1, 1, CDBInfo.MISURE_REC_LEN, 10000))}
-        For Each p As IDownloadDB In procs
-            p.ProcessModeStatus = ProcessMode.InProgress
-            p.ProcessModeStatus = ProcessMode.Normal
-            p.TerminateProcess()
-        Next
+    Public Sub AnUnnamedGroupsWorkbookIsNamedAfterItsAddressAndTheDay()
+        ' The typed name is checked through the plant download above; the stand-in has no unnamed
+        ' group, so this one process is run by hand.
+        Dim fdm As CFileDirManager = Folders(New CFileDirManager)
+        Dim p As IDownloadDB = New CProcessMisure(fdm, True, "", 0, New CFileInfo(5, CDBInfo.ID_FILE_DATI, 1, 1, CDBInfo.MISURE_REC_LEN, 10000))
+        p.ProcessModeStatus = ProcessMode.InProgress
+        p.ProcessModeStatus = ProcessMode.Normal
+        p.TerminateProcess()
         Dim day As String = GetDateForFileName(Now.ToShortDateString)
-        Assert.Equal("Report", fdm.FileNameEvent)
-        Assert.Equal("Report_Gruppo 3_" & day & ".XLS", Path.GetFileName(Directory.GetFiles(Path.Combine(m_Dir, "Eventi")).Single))
         Assert.Equal(String.Format(ResourcesString("tmBaseNomeFileDati"), String.Format(ResourcesString("tmBaseNomeGruppo"), "05"), day) & ".XLS", Path.GetFileName(Directory.GetFiles(Path.Combine(m_Dir, "Dati")).Single))
     End Sub
 End Class
