@@ -1,5 +1,5 @@
 Imports System.IO
-Imports System.Reflection
+Imports System.Windows.Forms
 
 ''' <summary>Plant management: the window's operations on new database files, the group wizard's rules.</summary>
 <Collection("DataBase")>
@@ -20,7 +20,7 @@ Public Class PlantTests
     End Sub
 
     ''' <summary>A complex plant's group: two VMU-S, a VMU-P and a VMU-O, its pages as the wizard ends them.</summary>
-    Private Shared Function NuovoGruppo() As CGestioneImpianti
+    Friend Shared Function NuovoGruppo() As CGestioneImpianti
         Dim gm As New CGruppoMaster
         gm.NomeImpianto = "Impianto"
         gm.NomeGruppo = "Gruppo"
@@ -76,27 +76,48 @@ Public Class PlantTests
         Assert.Equal(New String() {"CVmuModulo03_VmuO", "CVmuMMainParameter", "CVmuMTempParameter", "CVmuModulo02_VmuS", "CResetCmd", "CFinalSetupMessage"}, shown.ToArray())
     End Sub
 
-    ''' <summary>A rule of FWGruppoMaster on the page showing the modules.</summary>
-    Private Shared Function Rifiuta(ByVal regola As String, ByVal ParamArray moduli As EnumVarie.eModuleCode()) As Boolean
+    ''' <summary>
+    ''' The message FWGruppoMaster shows when the modules' combos are validated (the rules of
+    ''' ChangeComboBoxValidating); Nothing when no box is shown.
+    ''' </summary>
+    Private Shared Function Rifiuta(ByVal ParamArray moduli As EnumVarie.eModuleCode()) As String
         Dim gm As New CGruppoMaster
         For i As Integer = 0 To moduli.Length - 1
             gm(i) = moduli(i)
         Next
-        Using page As New FWGruppoMaster
-            page.LocalData = gm
-            page.Show()
-            page.SetControlData()
-            Return CBool(GetType(FWGruppoMaster).GetMethod(regola, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(page, Nothing))
-        End Using
+        Dim messaggi As New List(Of String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                   If f.GetType.Name = "MessageBoxForm" Then
+                                       messaggi.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                       f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            Using page As New FWGruppoMaster
+                page.LocalData = gm
+                page.Show()
+                page.SetControlData()
+                page.ValidateChildren()
+            End Using
+        Finally
+            t.Dispose()
+        End Try
+        Return messaggi.Distinct().SingleOrDefault()
     End Function
 
     <Fact>
     Public Sub GroupMasterPageRefusesTooManyModulesOfAKind()
         Dim O = EnumVarie.eModuleCode.VMU_O_I2_R2
-        Assert.True(Rifiuta("VerifyTroppiVMU_P", EnumVarie.eModuleCode.VMU_P, EnumVarie.eModuleCode.VMU_S0, EnumVarie.eModuleCode.VMU_P2))
-        Assert.False(Rifiuta("VerifyTroppiVMU_P", EnumVarie.eModuleCode.VMU_P, EnumVarie.eModuleCode.VMU_S0))
-        Assert.True(Rifiuta("VerifyTroppiVMU_OeVMU_O_AT", O, O, O, O, EnumVarie.eModuleCode.VMU_O_AT))
-        Assert.False(Rifiuta("VerifyTroppiVMU_OeVMU_O_AT", O, O, O, EnumVarie.eModuleCode.VMU_O_AT))
+        Assert.NotEmpty(CTortalorClassGlobal.ResourcesString("tmErrorTroppiVMUP"))
+        Assert.NotEmpty(CTortalorClassGlobal.ResourcesString("tmErrorTroppiVMUOeVMUOAT"))
+        Assert.Equal(CTortalorClassGlobal.ResourcesString("tmErrorTroppiVMUP"), Rifiuta(EnumVarie.eModuleCode.VMU_P, EnumVarie.eModuleCode.VMU_S0, EnumVarie.eModuleCode.VMU_P2))
+        Assert.Null(Rifiuta(EnumVarie.eModuleCode.VMU_P, EnumVarie.eModuleCode.VMU_S0))
+        Assert.Equal(CTortalorClassGlobal.ResourcesString("tmErrorTroppiVMUOeVMUOAT"), Rifiuta(O, O, O, O, EnumVarie.eModuleCode.VMU_O_AT))
+        Assert.Null(Rifiuta(O, O, O, EnumVarie.eModuleCode.VMU_O_AT))
     End Sub
 
     <Fact>
@@ -115,8 +136,46 @@ Public Class PlantTests
     End Sub
 
     <Fact>
-    Public Sub GroupMapWrittenIsTheMapReadBack()
+    Public Sub ExportedGroupIsImportedAsANewPlant()
         Dim g As CGestioneImpianti = NuovoGruppo()
+        CType(g.CollCDataWizard("CVmuModulo01_VmuS"), CVmuSParameter).SetPoint2(2) = 321
+        Dim idGruppo As Integer = FGestioneImpianti.ListaGruppi(FGestioneImpianti.SalvaNuovoImpianto(g)).Single()
+        Dim file As String = Path.Combine(m_Dir, "gruppo.prg")
+        FGestioneImpianti.EsportaGruppo(idGruppo, file)
+
+        Dim idNuovo As Integer = FGestioneImpianti.ImportaGruppo(file, -1)
+        Dim gm As CGruppoMaster = FGestioneImpianti.CaricaGruppoMaster(idNuovo, "")
+        Dim i As New CGestioneImpianti(gm)
+        i.LoadDataFromDBInstr(idNuovo)
+        Assert.NotEqual(idGruppo, idNuovo)
+        Assert.Equal("Gruppo", gm.NomeGruppo)
+        Assert.Equal(EnumVarie.eModuleCode.VMU_O_I2_R2, CType(gm(3), EnumVarie.eModuleCode))
+        Assert.Equal(321S, CType(i.CollCDataWizard("CVmuModulo01_VmuS"), CVmuSParameter).SetPoint2(2))
+    End Sub
+
+End Class
+
+''' <summary>The group's maps through the program's Modbus link to the VMU stand-in.</summary>
+<Collection("VMU stand-in")>
+Public Class PlantLinkTests
+    Implements IDisposable
+
+    Private ReadOnly m_Dir As String = Path.Combine(Path.GetTempPath(), "MelroNexPlantLink" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(m_Dir)
+        AppDomain.CurrentDomain.SetData("DataDirectory", m_Dir)
+        CTortalorClassGlobal.InitResourceAssembly("MelroNex.risorse", GetType(CTortalorClassGlobal).Assembly)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        Directory.Delete(m_Dir, True)
+    End Sub
+
+    <Fact>
+    Public Sub GroupMapWrittenIsTheMapReadBack()
+        Dim g As CGestioneImpianti = PlantTests.NuovoGruppo()
         Dim s As CVmuSParameter = CType(g.CollCDataWizard("CVmuModulo02_VmuS"), CVmuSParameter)
         s.SetPoint1(1) = 1234
         Dim scritte As New List(Of CMemoryMap)
@@ -137,31 +196,21 @@ Public Class PlantTests
         For Each mm As IMemoryMap In mappe
             mm.Add(lette, Nothing, MemoryMapReadWrite.Read)
         Next
-        For Each mm As CMemoryMap In lette
-            Dim w As CMemoryMap = scritte.FirstOrDefault(Function(x) x.Address = mm.Address AndAlso x.NumWord = mm.NumWord)
-            If w IsNot Nothing Then Array.Copy(w.MemoryMap, mm.MemoryMap, w.MemoryMap.Length)
-        Next
+        ' Written to the stand-in's VMU-M at address 3 and read back from it through the program's link.
+        Dim c As CModbusConnect = ModbusLinkTests.Open()
+        Try
+            For Each w As CMemoryMap In scritte
+                Assert.True(c.WriteMemory(3, w.Address, w.NumWord, w.MemoryMap))
+            Next
+            For Each r As CMemoryMap In lette
+                Assert.True(c.ReadMemory(3, r.Address, r.NumWord, r.MemoryMap))
+            Next
+        Finally
+            c.CloseConnection()
+        End Try
         mappe.ForEach(Sub(mm) mm.GetMap())
         Assert.Equal(1234S, CType(letta.CollCDataWizard("CVmuModulo02_VmuS"), CVmuSParameter).SetPoint1(1))
         Assert.Equal("Gruppo", gm.NomeGruppo)
-    End Sub
-
-    <Fact>
-    Public Sub ExportedGroupIsImportedAsANewPlant()
-        Dim g As CGestioneImpianti = NuovoGruppo()
-        CType(g.CollCDataWizard("CVmuModulo01_VmuS"), CVmuSParameter).SetPoint2(2) = 321
-        Dim idGruppo As Integer = FGestioneImpianti.ListaGruppi(FGestioneImpianti.SalvaNuovoImpianto(g)).Single()
-        Dim file As String = Path.Combine(m_Dir, "gruppo.prg")
-        FGestioneImpianti.EsportaGruppo(idGruppo, file)
-
-        Dim idNuovo As Integer = FGestioneImpianti.ImportaGruppo(file, -1)
-        Dim gm As CGruppoMaster = FGestioneImpianti.CaricaGruppoMaster(idNuovo, "")
-        Dim i As New CGestioneImpianti(gm)
-        i.LoadDataFromDBInstr(idNuovo)
-        Assert.NotEqual(idGruppo, idNuovo)
-        Assert.Equal("Gruppo", gm.NomeGruppo)
-        Assert.Equal(EnumVarie.eModuleCode.VMU_O_I2_R2, CType(gm(3), EnumVarie.eModuleCode))
-        Assert.Equal(321S, CType(i.CollCDataWizard("CVmuModulo01_VmuS"), CVmuSParameter).SetPoint2(2))
     End Sub
 
 End Class
