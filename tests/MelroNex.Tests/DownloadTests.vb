@@ -179,10 +179,7 @@ Public Class DownloadTests
         gm(1) = EnumVarie.eModuleCode.VMU_S30
         gm(2) = EnumVarie.eModuleCode.VMU_P
         gm(3) = EnumVarie.eModuleCode.VMU_O_I2_R2
-        Dim g As New CGestioneImpianti(gm)
-        g.PreStartWizard(Nothing, New CWizardTabsEventArgs(g.CollCDataWizard, ""))
-        g.ButtonOkClick(Nothing, New CWizardTabsEventArgs(g.CollCDataWizard, "CFinalSetupMessage"))
-        Dim id As Integer = FGestioneImpianti.SalvaNuovoImpianto(g)
+        Dim id As Integer = FGestioneImpianti.SalvaNuovoImpianto(PlantTests.NuovoGruppo(gm))
         Dim idGruppo As Integer = FGestioneImpianti.ListaGruppi(id).Single
         FGestioneImpianti.CopiaGruppo(id, idGruppo)
         Return New CDownloadImpianto With {.IDImpianto = id, .NomeImpianto = gm.NomeImpianto, .IDGruppo = idGruppo, .SelectGruppo = EnumVarie.eSelGruppoDownload.Impianto}

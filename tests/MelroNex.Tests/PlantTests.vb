@@ -29,6 +29,11 @@ Public Class PlantTests
         gm(1) = EnumVarie.eModuleCode.VMU_S0
         gm(2) = EnumVarie.eModuleCode.VMU_P
         gm(3) = EnumVarie.eModuleCode.VMU_O_I2_R2
+        Return NuovoGruppo(gm)
+    End Function
+
+    ''' <summary>The group's pages built and ended with their defaults, as the plant window's wizard does.</summary>
+    Friend Shared Function NuovoGruppo(ByVal gm As CGruppoMaster) As CGestioneImpianti
         Dim g As New CGestioneImpianti(gm)
         g.PreStartWizard(Nothing, New CWizardTabsEventArgs(g.CollCDataWizard, ""))
         g.ButtonOkClick(Nothing, New CWizardTabsEventArgs(g.CollCDataWizard, "CFinalSetupMessage"))

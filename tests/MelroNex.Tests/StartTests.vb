@@ -38,10 +38,7 @@ Public Class StartTests
         gm(1) = EnumVarie.eModuleCode.VMU_S30
         gm(2) = EnumVarie.eModuleCode.VMU_P
         gm(3) = EnumVarie.eModuleCode.VMU_O_I2_R2
-        Dim g As New CGestioneImpianti(gm)
-        g.PreStartWizard(Nothing, New CWizardTabsEventArgs(g.CollCDataWizard, ""))
-        g.ButtonOkClick(Nothing, New CWizardTabsEventArgs(g.CollCDataWizard, "CFinalSetupMessage"))
-        Dim id As Integer = FGestioneImpianti.SalvaNuovoImpianto(g)
+        Dim id As Integer = FGestioneImpianti.SalvaNuovoImpianto(PlantTests.NuovoGruppo(gm))
         Return New CDownloadImpianto With {.IDImpianto = id, .NomeImpianto = gm.NomeImpianto, .IDGruppo = FGestioneImpianti.ListaGruppi(id).Single, .SelectGruppo = EnumVarie.eSelGruppoDownload.Impianto}
     End Function
 
