@@ -27,6 +27,14 @@ Partial Public Module EnumVarie
     End Enum
 
     ''' <summary>
+    ''' CListaImpianti.m_TipoImpianto, the plant list's own type (not its groups' eTypeOfCentral): the
+    ''' plants this program makes or receives are Standard, the ones the download page lists.
+    ''' </summary>
+    Public Enum enTipoImpianto As Short
+        Standard = 0
+    End Enum
+
+    ''' <summary>
     ''' CFileDirManager.DownloadMode, the items of frmDownloadMode (0 is the whole memory).
     ''' </summary>
     Public Enum eDownloadRecMode

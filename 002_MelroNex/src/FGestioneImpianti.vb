@@ -133,7 +133,7 @@ Public Class FGestioneImpianti
     ''' Creates the plant and saves the group into it; returns IDImpianto.
     ''' </summary>
     Friend Shared Function SalvaNuovoImpianto(ByVal g As CGestioneImpianti) As Integer
-        Dim IDImpianto As Integer = My.DataBase.DBInstrConfig.CreateNewIDImpianto(g.GruppoMaster.NomeImpianto, g.GruppoMaster.TipoImpianto)
+        Dim IDImpianto As Integer = My.DataBase.DBInstrConfig.CreateNewIDImpianto(g.GruppoMaster.NomeImpianto, enTipoImpianto.Standard)
         SalvaNuovoGruppo(IDImpianto, g)
         Return IDImpianto
     End Function
@@ -232,7 +232,7 @@ Public Class FGestioneImpianti
         For Each d As CDataWizardBase In g.CollCDataWizard.Values
             d.LoadData(p)
         Next
-        If IDImpianto = -1 Then IDImpianto = My.DataBase.DBInstrConfig.CreateNewIDImpianto(gm.NomeImpianto, gm.TipoImpianto)
+        If IDImpianto = -1 Then IDImpianto = My.DataBase.DBInstrConfig.CreateNewIDImpianto(gm.NomeImpianto, enTipoImpianto.Standard)
         Return SalvaNuovoGruppo(IDImpianto, g)
     End Function
 
@@ -255,7 +255,7 @@ Public Class FGestioneImpianti
                 .DownloadToVMU = False
             End With
         Next
-        Dim IDImpianto As Integer = My.DataBase.DBInstrConfig.CreateNewIDImpianto(Ordinati(0).GruppoMaster.NomeImpianto, Ordinati(0).GruppoMaster.TipoImpianto)
+        Dim IDImpianto As Integer = My.DataBase.DBInstrConfig.CreateNewIDImpianto(Ordinati(0).GruppoMaster.NomeImpianto, enTipoImpianto.Standard)
         For Each g As CGestioneImpianti In Ordinati
             SalvaNuovoGruppo(IDImpianto, g)
         Next

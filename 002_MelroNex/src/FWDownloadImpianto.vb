@@ -74,7 +74,7 @@ Public Class FWDownloadImpianto
 		Dim r As InstrProgramDataSet.ListaImpiantiRow
 		For Each r In My.DataBase.DBInstrConfig.ListaImpianti.Rows
 			' Only standard plants are listed.
-			If (r.m_TipoImpianto = EnumVarie.eTypeOfCentral.VMU) Then
+			If (r.m_TipoImpianto = enTipoImpianto.Standard) Then
 				m_IDImpianto.ctrl.Items.Add(New CListControlItem(r.m_NomeImpianto, r.IDImpianto))
 			End If
 		Next

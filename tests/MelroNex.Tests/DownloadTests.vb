@@ -171,25 +171,35 @@ Public Class DownloadTests
     End Sub
 
     ''' <summary>
-    ''' A standard plant of two groups at addresses 1 and 2, as the plant window saves it.
+    ''' A complex plant of two groups at addresses 1 and 2, as the plant window saves it.
     ''' </summary>
-    Private Shared Function Impianto() As CDownloadImpianto
-        Dim gm As New CGruppoMaster With {.NomeImpianto = "Impianto Prova", .NomeGruppo = "Gruppo 1"}
+    Private Shared Sub Impianto()
+        Dim gm As New CGruppoMaster With {.NomeImpianto = "Impianto Prova", .NomeGruppo = "Gruppo 1", .TipoImpianto = EnumVarie.eTypeOfCentral.Complex}
         gm(0) = EnumVarie.eModuleCode.VMU_S0
         gm(1) = EnumVarie.eModuleCode.VMU_S30
         gm(2) = EnumVarie.eModuleCode.VMU_P
         gm(3) = EnumVarie.eModuleCode.VMU_O_I2_R2
         Dim id As Integer = FGestioneImpianti.SalvaNuovoImpianto(PlantTests.NuovoGruppo(gm))
-        Dim idGruppo As Integer = FGestioneImpianti.ListaGruppi(id).Single
-        FGestioneImpianti.CopiaGruppo(id, idGruppo)
-        Return New CDownloadImpianto With {.IDImpianto = id, .NomeImpianto = gm.NomeImpianto, .IDGruppo = idGruppo, .SelectGruppo = EnumVarie.eSelGruppoDownload.Impianto}
-    End Function
+        FGestioneImpianti.CopiaGruppo(id, FGestioneImpianti.ListaGruppi(id).Single)
+    End Sub
 
     <Fact>
     Public Sub ManualDownloadOfAPlantOverRs485KeepsThePeriodOfEachGroup()
         ' The events under a typed name: less its extension, with group and day.
         Dim fdm As CFileDirManager = Folders(New CFileDirManager With {.DownloadMode = EnumVarie.eDownloadRecMode.ChooseIntervalDate, .DateStart = #3/21/2024#, .DateEnd = #3/21/2024#, .EventFileNameMode = 1, .FileNameEvent = "Report.xls"})
-        Assert.Equal(DialogResult.OK, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS485, 0), Impianto(), fdm))
+        Impianto()
+        Comm(CCommConfig.EnumInterfaceType.RS485, 0).SaveData("Manual")
+        Call New CDownloadImpianto With {.SelectGruppo = 1}.SaveData("Manual")
+        fdm.SaveData("Manual")
+        ' The plant chosen in the page's list, all its groups.
+        InMain(Function(f) f.tsbManualDownload,
+            Sub(f)
+                If TypeOf f IsNot FWDownloadImpianto Then Return
+                Dim p As FWDownloadImpianto = CType(f, FWDownloadImpianto)
+                p.cmbImpianto.SelectedIndex = p.cmbImpianto.FindStringExact("Impianto Prova")
+                p.optSelectGruppo001.Checked = True
+            End Sub)
+        Assert.Equal(DialogResult.OK, m_DBDownload.DialogResult)
         Assert.Empty(m_Messages)
         Dim day As String = GetDateForFileName(Now.ToShortDateString)
         Assert.Equal({"Report_Gruppo 1_" & day & ".XLS", "Report_Gruppo 2_" & day & ".XLS"}, Directory.GetFiles(Path.Combine(m_Dir, "Eventi")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n, StringComparer.Ordinal))
