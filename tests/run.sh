@@ -14,4 +14,6 @@ if [ -z "${DISPLAY:-}" ]; then
   sleep 1
 fi
 export MONO_IOMAP=all
+# The forms' Windows font through its stand-in (stubs/fonts).
+export FONTCONFIG_FILE="$root/stubs/fonts/fonts.conf"
 dotnet test "$root/tests/MelroNex.Tests" "$@"

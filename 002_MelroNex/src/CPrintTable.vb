@@ -234,7 +234,11 @@ Public Class CPrintTable
                         sf.LineAlignment = StringAlignment.Far
                 End Select
                 r.Inflate(-2, -1)
-                g.DrawString(c.Text, f, b, r, sf)
+                ' Drawn at the origin of a translated graphics: Mono's printing draws no text into a
+                ' layout rectangle away from (0, 0).
+                g.TranslateTransform(r.X, r.Y)
+                g.DrawString(c.Text, f, b, New RectangleF(0, 0, r.Width, r.Height), sf)
+                g.TranslateTransform(-r.X, -r.Y)
             End Using
         End If
     End Sub
