@@ -284,4 +284,80 @@ Public Class DownloadTests
         Dim day As String = GetDateForFileName(Now.ToShortDateString)
         Assert.Equal(String.Format(ResourcesString("tmBaseNomeFileDati"), String.Format(ResourcesString("tmBaseNomeGruppo"), "05"), day) & ".XLS", Path.GetFileName(Directory.GetFiles(Path.Combine(m_Dir, "Dati")).Single))
     End Sub
+
+    ''' <summary>
+    ''' Words of the stand-in's VMU-M at address 5 read through the program's link.
+    ''' </summary>
+    Private Shared Function Registri(ByVal address As Short, ByVal words As Short) As Short()
+        Dim b(words * 2 - 1) As Byte
+        Dim c As New CModbusConnect(Comm(CCommConfig.EnumInterfaceType.RS232, 5))
+        Assert.Equal(ConnectStatus.OK, c.OpenConnection())
+        Assert.True(c.ReadMemory(5, address, words, b))
+        c.CloseConnection()
+        Return Enumerable.Range(0, words).Select(Function(i) BitConverter.ToInt16(b, i * 2)).ToArray
+    End Function
+
+    <Fact>
+    Public Sub ResetCommandsAreWrittenOnlyWithTheSetupPassword()
+        ' The module-changed error and the deletion of the measures.
+        Call New CResetCmd With {.ListResetCmd = 9}.SaveData("Manual")
+        Comm(CCommConfig.EnumInterfaceType.RS232, 5).SaveData("Manual")
+        ' The password is typed on the communication page (it is never kept).
+        Dim password As Integer = 1
+        Dim page As Action(Of Form) = Sub(f) If TypeOf f Is FWCommConfig Then CType(f, FWCommConfig).m_Password.Value = password
+        InMain(Function(f) f.tsbResetCmd, page)
+        Assert.Equal({ResourcesString("tmIncorrectPassword")}, m_Messages)
+        Assert.Equal({0S, 0S, 0S, 0S, 3S, 0S, 4S}, Registri(&H3000, 3).Concat(Registri(&H2E0, 4)))
+
+        password = 1234
+        InMain(Function(f) f.tsbResetCmd, page)
+        ' The measures' RefA takes their RefB; the events keep theirs.
+        Assert.Equal({1S, 0S, 0S, 3S, 3S, 0S, 4S}, Registri(&H3000, 3).Concat(Registri(&H2E0, 4)))
+    End Sub
+
+    ''' <summary>
+    ''' Opens the plant window on its first plant and clicks button(f) while Run answers the windows.
+    ''' </summary>
+    Private Sub InImpianti(ByVal button As Func(Of FGestioneImpianti, ToolStripItem))
+        Run(Sub()
+                Using f As New FGestioneImpianti
+                    f.Show()
+                    f.tvImpianti.SelectedNode = f.tvImpianti.Nodes(0)
+                    button(f).PerformClick()
+                    f.Close()
+                End Using
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PlantIsSentToItsInstrumentsAndReceivedBack()
+        ' A stand-in of its own (COM10), since the plant rewrites the instruments at 1 and 2.
+        Dim d As String = Path.Combine(VmuSimFixture.Root, "stubs", "VmuSim", "data", "vmum.")
+        Dim recs As String = "," & d & "mis," & d & "evt"
+        VmuSimFixture.Sh("start", Environment.CurrentDirectory, "COM10", VmuSimFixture.FreePort.ToString, "1=" & d & "mem" & recs, "2=" & Path.GetFullPath("vmum-2.mem") & recs)
+        Dim id As Integer = -1
+        Try
+            For Each nome As String In {"Gruppo A", "Gruppo B"}
+                Dim gm As New CGruppoMaster With {.NomeImpianto = "Impianto Inviato", .NomeGruppo = nome, .TipoImpianto = EnumVarie.eTypeOfCentral.Complex}
+                If id <> -1 Then FGestioneImpianti.NuovoGruppoMaster(id, gm)
+                gm(0) = EnumVarie.eModuleCode.VMU_S0
+                gm(1) = EnumVarie.eModuleCode.VMU_S30
+                gm(2) = EnumVarie.eModuleCode.VMU_P
+                gm(3) = EnumVarie.eModuleCode.VMU_O_I2_R2
+                If id = -1 Then id = FGestioneImpianti.SalvaNuovoImpianto(PlantTests.NuovoGruppo(gm)) Else FGestioneImpianti.SalvaNuovoGruppo(id, PlantTests.NuovoGruppo(gm))
+            Next
+            Dim cc As New CCommConfig With {.ComPort = 9, .BaudRate = 9600, .InterfaceType = CCommConfig.EnumInterfaceType.RS485, .SelNetworkAdd = 2, .NetworkAddFrom = 1, .NetworkAddTo = 2}
+            cc.SaveData("Manual")
+            InImpianti(Function(f) f.tsbTxImpianto)
+            InImpianti(Function(f) f.tsbRxImpianto)
+            Assert.Empty(m_Messages)
+        Finally
+            VmuSimFixture.Sh("stop", Environment.CurrentDirectory, "COM10")
+        End Try
+        ' The received plant: its groups carry the names and modules sent.
+        Dim ricevuti As List(Of CGruppoMaster) = FGestioneImpianti.ListaGruppi(id + 1).Select(Function(g) FGestioneImpianti.CaricaGruppoMaster(g, "")).ToList
+        Assert.Equal({"Gruppo A", "Gruppo B"}, ricevuti.Select(Function(gm) gm.NomeGruppo))
+        Dim moduli As Short() = {EnumVarie.eModuleCode.VMU_S0, EnumVarie.eModuleCode.VMU_S30, EnumVarie.eModuleCode.VMU_P, EnumVarie.eModuleCode.VMU_O_I2_R2, EnumVarie.eModuleCode.NO_MODULE}
+        Assert.All(ricevuti, Sub(gm) Assert.Equal(moduli, Enumerable.Range(0, 5).Select(Function(i) CShort(gm(i)))))
+    End Sub
 End Class
