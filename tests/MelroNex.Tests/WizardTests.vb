@@ -171,4 +171,25 @@ Public Class WizardTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AboutBoxUnlocksTheServiceAndTheLanguageLogoChangesTheCaptions()
+        Dim ui As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentUICulture
+        Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("it-IT")
+        Try
+            Using f As New FAboutBox
+                f.Show()
+                Dim italiano As String = f.Label2.Text
+                Dim click As Reflection.MethodInfo = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                click.Invoke(f.pbLogoApplication, {EventArgs.Empty})
+                click.Invoke(f.pbLogoCalmeto, {EventArgs.Empty})
+                Assert.True(f.EnableService)
+                ' it, then de in SupportedCulture: the captions come from the German table.
+                Assert.StartsWith("de", Threading.Thread.CurrentThread.CurrentUICulture.Name)
+                Assert.NotEqual(italiano, f.Label2.Text)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentUICulture = ui
+        End Try
+    End Sub
+
 End Class
