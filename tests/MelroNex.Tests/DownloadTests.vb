@@ -111,14 +111,15 @@ Public Class DownloadTests
 
     ''' <summary>
     ''' The data saved to the "Manual" profile FMain loads, then FMain's manual download (its four
-    ''' pages, then FDBDownload); the download's result, or None when the wizard did not end.
+    ''' pages, answered by page as Run does, then FDBDownload); the download's result, or None when
+    ''' the wizard did not end.
     ''' </summary>
-    Private Function ManualDownload(ByVal cc As CCommConfig, ByVal di As CDownloadImpianto, ByVal fdm As CFileDirManager) As DialogResult
+    Private Function ManualDownload(ByVal cc As CCommConfig, ByVal di As CDownloadImpianto, ByVal fdm As CFileDirManager, Optional ByVal page As Action(Of Form) = Nothing) As DialogResult
         cc.SaveData("Manual")
         di.SaveData("Manual")
         fdm.SaveData("Manual")
         m_DBDownload = Nothing
-        InMain(Function(f) f.tsbManualDownload)
+        InMain(Function(f) f.tsbManualDownload, page)
         Return If(m_DBDownload Is Nothing, DialogResult.None, m_DBDownload.DialogResult)
     End Function
 
@@ -171,15 +172,22 @@ Public Class DownloadTests
     End Sub
 
     ''' <summary>
-    ''' A complex plant of two groups at addresses 1 and 2, as the plant window saves it.
+    ''' A group of a complex plant with the stand-in's modules: VMU-S, VMU-S30, VMU-P, VMU-O.
     ''' </summary>
-    Private Shared Sub Impianto()
-        Dim gm As New CGruppoMaster With {.NomeImpianto = "Impianto Prova", .NomeGruppo = "Gruppo 1", .TipoImpianto = EnumVarie.eTypeOfCentral.Complex}
+    Private Shared Function GruppoMaster(ByVal nomeImpianto As String, ByVal nomeGruppo As String) As CGruppoMaster
+        Dim gm As New CGruppoMaster With {.NomeImpianto = nomeImpianto, .NomeGruppo = nomeGruppo, .TipoImpianto = EnumVarie.eTypeOfCentral.Complex}
         gm(0) = EnumVarie.eModuleCode.VMU_S0
         gm(1) = EnumVarie.eModuleCode.VMU_S30
         gm(2) = EnumVarie.eModuleCode.VMU_P
         gm(3) = EnumVarie.eModuleCode.VMU_O_I2_R2
-        Dim id As Integer = FGestioneImpianti.SalvaNuovoImpianto(PlantTests.NuovoGruppo(gm))
+        Return gm
+    End Function
+
+    ''' <summary>
+    ''' A complex plant of two groups at addresses 1 and 2, as the plant window saves it.
+    ''' </summary>
+    Private Shared Sub Impianto()
+        Dim id As Integer = FGestioneImpianti.SalvaNuovoImpianto(PlantTests.NuovoGruppo(GruppoMaster("Impianto Prova", "Gruppo 1")))
         FGestioneImpianti.CopiaGruppo(id, FGestioneImpianti.ListaGruppi(id).Single)
     End Sub
 
@@ -188,18 +196,14 @@ Public Class DownloadTests
         ' The events under a typed name: less its extension, with group and day.
         Dim fdm As CFileDirManager = Folders(New CFileDirManager With {.DownloadMode = EnumVarie.eDownloadRecMode.ChooseIntervalDate, .DateStart = #3/21/2024#, .DateEnd = #3/21/2024#, .EventFileNameMode = 1, .FileNameEvent = "Report.xls"})
         Impianto()
-        Comm(CCommConfig.EnumInterfaceType.RS485, 0).SaveData("Manual")
-        Call New CDownloadImpianto With {.SelectGruppo = 1}.SaveData("Manual")
-        fdm.SaveData("Manual")
         ' The plant chosen in the page's list, all its groups.
-        InMain(Function(f) f.tsbManualDownload,
+        Assert.Equal(DialogResult.OK, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS485, 0), New CDownloadImpianto With {.SelectGruppo = 1}, fdm,
             Sub(f)
                 If TypeOf f IsNot FWDownloadImpianto Then Return
                 Dim p As FWDownloadImpianto = CType(f, FWDownloadImpianto)
                 p.cmbImpianto.SelectedIndex = p.cmbImpianto.FindStringExact("Impianto Prova")
                 p.optSelectGruppo001.Checked = True
-            End Sub)
-        Assert.Equal(DialogResult.OK, m_DBDownload.DialogResult)
+            End Sub))
         Assert.Empty(m_Messages)
         Dim day As String = GetDateForFileName(Now.ToShortDateString)
         Assert.Equal({"Report_Gruppo 1_" & day & ".XLS", "Report_Gruppo 2_" & day & ".XLS"}, Directory.GetFiles(Path.Combine(m_Dir, "Eventi")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n, StringComparer.Ordinal))
@@ -338,12 +342,8 @@ Public Class DownloadTests
         Dim id As Integer = -1
         Try
             For Each nome As String In {"Gruppo A", "Gruppo B"}
-                Dim gm As New CGruppoMaster With {.NomeImpianto = "Impianto Inviato", .NomeGruppo = nome, .TipoImpianto = EnumVarie.eTypeOfCentral.Complex}
+                Dim gm As CGruppoMaster = GruppoMaster("Impianto Inviato", nome)
                 If id <> -1 Then FGestioneImpianti.NuovoGruppoMaster(id, gm)
-                gm(0) = EnumVarie.eModuleCode.VMU_S0
-                gm(1) = EnumVarie.eModuleCode.VMU_S30
-                gm(2) = EnumVarie.eModuleCode.VMU_P
-                gm(3) = EnumVarie.eModuleCode.VMU_O_I2_R2
                 If id = -1 Then id = FGestioneImpianti.SalvaNuovoImpianto(PlantTests.NuovoGruppo(gm)) Else FGestioneImpianti.SalvaNuovoGruppo(id, PlantTests.NuovoGruppo(gm))
             Next
             Dim cc As New CCommConfig With {.ComPort = 9, .BaudRate = 9600, .InterfaceType = CCommConfig.EnumInterfaceType.RS485, .SelNetworkAdd = 2, .NetworkAddFrom = 1, .NetworkAddTo = 2}
