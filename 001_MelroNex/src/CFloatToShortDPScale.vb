@@ -260,8 +260,8 @@ Public Class CFloatToShortDPScale
                 index = 5
             ElseIf Math.Abs(f) >= 10000.0F Then
                 If Single.IsInfinity(f) Then
-                    f = 1.0F
-                    index = 18
+                    f = 0.0F
+                    index = 2
                 Else
                     ' Each division by ten moves one scale up. 123456 goes to 12345.6, then
                     ' 1234.56, and is stored as 1235 at index 7, meaning 123500.
@@ -269,6 +269,11 @@ Public Class CFloatToShortDPScale
                         f = f / 10.0F
                         index += 1
                     Loop
+                    ' Beyond the last scale the value is sent as 0 at scale 2.
+                    If index > 17 Then
+                        f = 0.0F
+                        index = 2
+                    End If
                 End If
             End If
             ' CShort rounds half to even. NaN fails every range test above and makes CShort
