@@ -640,7 +640,7 @@ New CoeffDeratingFromTo(80, 200, 0.69)}
     Public Overrides Sub CopyTo(ByVal obj As MelroNex.CDataWizardBase)
         MyBase.CopyTo(obj)
         With CType(obj, CCalcolaFuse)
-            For i As Integer = 0 To 51
+            For i As Integer = 0 To 54
                 .Table(i) = Me.Table(i)
             Next
             .CalcutateIr = Me.CalcutateIr
@@ -653,6 +653,7 @@ New CoeffDeratingFromTo(80, 200, 0.69)}
             .KthCustomFuse = Me.KthCustomFuse
             .In_Chosen_CustomFuse = Me.In_Chosen_CustomFuse
             .UpminCustomFuse = Me.UpminCustomFuse
+            .m_UnitaIngFormat = Me.m_UnitaIngFormat
         End With
     End Sub
 
@@ -720,8 +721,8 @@ New CoeffDeratingFromTo(80, 200, 0.69)}
             m_Table(2) = .GetValue(ClassName, "m_Imod_reverse", DEFAULT_Imod_reverse)
             m_Table(3) = .GetValue(ClassName, "m_Voc", DEFAULT_Voc)
             m_Table(4) = .GetValue(ClassName, "m_Vmpp", DEFAULT_Vmpp)
-            m_Table(5) = .GetValue(ClassName, "m_Alfa_Isc", DEFAULT_Alfa_Isc)
-            m_Table(6) = .GetValue(ClassName, "m_Beta_Voc", DEFAULT_Beta_Voc)
+            m_Table(5) = .GetValue(ClassName, "m_Alfa_Isc", CSng(DEFAULT_Alfa_Isc / 100.0))
+            m_Table(6) = .GetValue(ClassName, "m_Beta_Voc", CSng(DEFAULT_Beta_Voc / 100.0))
 
             m_Table(7) = .GetValue(ClassName, "m_Tmax_Cell", DEFAULT_Tmax_Cell)
 
@@ -1177,10 +1178,10 @@ New CoeffDeratingFromTo(80, 200, 0.69)}
             End If
 
             'check 05
-            m_Table(53) = m_Table(9) * (1 + (CondStdTemp - m_Table(14)) * m_Table(6))
+            m_Table(53) = m_Table(9) * (1 + (CondStdTemp - ConvertTempToCelsius(m_Table(14), UnitaIngFormat)) * Math.Abs(m_Table(6)))
             DoTraceMsg("check-05 " + m_Table(52).ToString("#0.00") + ">" + m_Table(53).ToString("#0.00"))
             ' The minimum voltage Upmin must strictly exceed the corrected string Voc in
-            ' m_Table(53). That value is the string Voc scaled by (1 + (25 − Tmin_mod) × Beta
+            ' m_Table(53). That value is the string Voc scaled by (1 + (25 − Tmin_mod) × |Beta|
             ' fraction).
             If m_Table(52) > m_Table(53) Then
                 DoTraceMsg("check-05 ---> OK")
@@ -1372,7 +1373,7 @@ New CoeffDeratingFromTo(80, 200, 0.69)}
             End If
 
             'check 05
-            m_Table(53) = m_Table(9) * (1 + (CondStdTemp - m_Table(14)) * m_Table(6))
+            m_Table(53) = m_Table(9) * (1 + (CondStdTemp - ConvertTempToCelsius(m_Table(14), UnitaIngFormat)) * Math.Abs(m_Table(6)))
             DoTraceMsg("check-05 " + m_Table(52).ToString("#0.00") + ">" + m_Table(53).ToString("#0.00"))
             ' The fuse's Upmin must strictly exceed the corrected string Voc in m_Table(53).
             If m_Table(52) > m_Table(53) Then

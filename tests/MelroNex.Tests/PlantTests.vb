@@ -141,6 +141,21 @@ Public Class PlantTests
     End Sub
 
     <Fact>
+    Public Sub ColdModulesRaiseTheStringVoltageOfTheFuseCheck()
+        Dim f As New CCalcolaFuse(True)
+        ' -25 °C is 50 degrees under the standard 25 °C, 0.36 % more Voc for each.
+        f.SelectedFuse(6)
+        Assert.Equal(1.18, f(53) / f(9), 3)
+        ' The same with the coefficient's magnitude, as the fuse window passes it, and in °F.
+        f.Beta_Voc = 0.36F
+        f.SelectedFuse(6)
+        Assert.Equal(1.18, f(53) / f(9), 3)
+        f.UnitaIngFormat = 1
+        f.SelectedFuse(6)
+        Assert.Equal(1.18, f(53) / f(9), 3)
+    End Sub
+
+    <Fact>
     Public Sub ExportedGroupIsImportedAsANewPlant()
         Dim g As CGestioneImpianti = NuovoGruppo()
         CType(g.CollCDataWizard("CVmuModulo01_VmuS"), CVmuSParameter).SetPoint2(2) = 321
