@@ -555,11 +555,11 @@ Public Class CGruppoMaster
         Array.Copy(CTortalorClassGlobal.StringToByteArray("Eos-Array"), 0, m_Map0500_057F.MemoryMap, 0, 9)
         m_Map0500_057F.MemoryMap(9) = CByte(0)
         ' Scrivo Nome Impianto at address 0x50A, 51 caratteri
-        Array.Copy(CTortalorClassGlobal.StringToByteArray(m_NomeImpianto), 0, m_Map0500_057F.MemoryMap, 10, m_NomeImpianto.Length)
-        m_Map0500_057F.MemoryMap(10 + m_NomeImpianto.Length) = 0
+        Array.Copy(CTortalorClassGlobal.StringToByteArray(m_NomeImpianto), 0, m_Map0500_057F.MemoryMap, 10, Math.Min(m_NomeImpianto.Length, 50))
+        m_Map0500_057F.MemoryMap(10 + Math.Min(m_NomeImpianto.Length, 50)) = 0
         ' Scrivo Nome Gruppo at address 0x53D, 51 caratteri
-        Array.Copy(CTortalorClassGlobal.StringToByteArray(m_NomeGruppo), 0, m_Map0500_057F.MemoryMap, 61, m_NomeGruppo.Length)
-        m_Map0500_057F.MemoryMap(61 + m_NomeGruppo.Length) = 0
+        Array.Copy(CTortalorClassGlobal.StringToByteArray(m_NomeGruppo), 0, m_Map0500_057F.MemoryMap, 61, Math.Min(m_NomeGruppo.Length, 50))
+        m_Map0500_057F.MemoryMap(61 + Math.Min(m_NomeGruppo.Length, 50)) = 0
 
         ' Scrivo indirizzo seriale ModBus at address 0x62
         Array.Copy(BitConverter.GetBytes(CShort(RealNetworkAdd)), 0, m_MapRS485Address.MemoryMap, 0, 2)
