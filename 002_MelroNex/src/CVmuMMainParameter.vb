@@ -987,18 +987,19 @@ Public Class CVmuMMainParameter
         System.Array.Copy(System.BitConverter.GetBytes(m_DayLightSaving), 0, m_Map0063_0066.MemoryMap, 6, 2)
 
         'OrologioDaPC
-        m_Map0067_006C.MemoryMap(0) = LoByte(Now.Year)
-        m_Map0067_006C.MemoryMap(1) = HiByte(Now.Year)
-        m_Map0067_006C.MemoryMap(2) = LoByte(Now.Month)
-        m_Map0067_006C.MemoryMap(3) = HiByte(Now.Month)
-        m_Map0067_006C.MemoryMap(4) = LoByte(Now.Day)
-        m_Map0067_006C.MemoryMap(5) = HiByte(Now.Day)
-        m_Map0067_006C.MemoryMap(6) = LoByte(Now.Hour)
-        m_Map0067_006C.MemoryMap(7) = HiByte(Now.Hour)
-        m_Map0067_006C.MemoryMap(8) = LoByte(Now.Minute)
-        m_Map0067_006C.MemoryMap(9) = HiByte(Now.Minute)
-        m_Map0067_006C.MemoryMap(10) = LoByte(Now.Second)
-        m_Map0067_006C.MemoryMap(11) = HiByte(Now.Second)
+        Dim OraPC As DateTime = Now
+        m_Map0067_006C.MemoryMap(0) = LoByte(OraPC.Year)
+        m_Map0067_006C.MemoryMap(1) = HiByte(OraPC.Year)
+        m_Map0067_006C.MemoryMap(2) = LoByte(OraPC.Month)
+        m_Map0067_006C.MemoryMap(3) = HiByte(OraPC.Month)
+        m_Map0067_006C.MemoryMap(4) = LoByte(OraPC.Day)
+        m_Map0067_006C.MemoryMap(5) = HiByte(OraPC.Day)
+        m_Map0067_006C.MemoryMap(6) = LoByte(OraPC.Hour)
+        m_Map0067_006C.MemoryMap(7) = HiByte(OraPC.Hour)
+        m_Map0067_006C.MemoryMap(8) = LoByte(OraPC.Minute)
+        m_Map0067_006C.MemoryMap(9) = HiByte(OraPC.Minute)
+        m_Map0067_006C.MemoryMap(10) = LoByte(OraPC.Second)
+        m_Map0067_006C.MemoryMap(11) = HiByte(OraPC.Second)
 
 
         System.Array.Copy(System.BitConverter.GetBytes(m_DCACEfficiencyAlarmLink), 0, m_Map0075_0080.MemoryMap, 0, 2)
@@ -1168,6 +1169,9 @@ Public Class CVmuMMainParameter
         'Puntatori
         If m_Map0090_FWA12.ValidMap Then
             m_AlarmLinkTheftFibraOttica = System.BitConverter.ToInt16(m_Map0090_FWA12.MemoryMap, 0)
+        End If
+        If m_Map0090_FWB7.ValidMap Then
+            m_AlarmLinkTheftFibraOttica = System.BitConverter.ToInt16(m_Map0090_FWB7.MemoryMap, 0)
         End If
 
         ' Cleared first, so a device with neither 5020 block reads back as 0. Any value other than
