@@ -37,8 +37,8 @@ Public Class CVmuNoModuleParameter
 
     Private Sub InitClass()
         CaricaDefaultValue()
-        ' m_ModuloPos must be set first. The map address is fixed here, so a later change to
-        ' ModuloPos does not move it.
+        ' m_ModuloPos must be set first. The map address is set here, and a later change to
+        ' ModuloPos rebuilds the map at the new address.
         InitMemoryMap()
     End Sub
 
@@ -52,6 +52,7 @@ Public Class CVmuNoModuleParameter
         End Get
         Set(ByVal value As Short)
             m_ModuloPos = value
+            InitMemoryMap()
         End Set
     End Property
 
