@@ -77,6 +77,7 @@ Public Class CVmuOParameter
             MyBase.LinkAlarm.InitialOutState(m_ModuloPos - 1, i) = m_InitialOutState(i)
             MyBase.LinkAlarm.DigInUse(m_ModuloPos, i) = m_DigInUse(i)
         Next
+        MyBase.LinkAlarm.DigInUse(m_ModuloPos, 2) = m_DigInUse(2)
     End Sub
     Default Public Property TypeDigOut(ByVal index As Integer) As Short
         Get
