@@ -348,8 +348,8 @@ Public Class CVmuSParameter
     End Sub
     Public Overrides Sub LoadData(ByVal ProfileFile As MelroNex.Profile)
         MyBase.LoadData(ProfileFile)
-        Me.m_PVHeightPanel = ProfileFile.GetValue(Me.ClassName, "m_PVHeightPanel", CType(1000, Short))
-        Me.m_PVWidthPanel = ProfileFile.GetValue(Me.ClassName, "m_PVWidthPanel", CType(0, Short))
+        Me.m_PVHeightPanel = ProfileFile.GetValue(Me.ClassName, "m_PVHeightPanel", Default_PVHeightPanel)
+        Me.m_PVWidthPanel = ProfileFile.GetValue(Me.ClassName, "m_PVWidthPanel", Default_PVWidthPanel)
         Me.m_PVTotalPanel = ProfileFile.GetValue(Me.ClassName, "m_PVTotalPanel", CType(0, Short))
         Me.m_PVTotalPanelArea = ProfileFile.GetValue(Me.ClassName, "m_PVTotalPanelArea", CType(0, Integer))
         For i As Integer = 0 To 4
