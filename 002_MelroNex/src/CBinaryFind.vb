@@ -3,7 +3,7 @@
 ''' reads and compares with the key one at a time (CompareKeyWithElement). After StartFind,
 ''' FirstElement and LastElement are the first and last position equal to the key; FirstElement is
 ''' -32768 when no element equals it (NotFoundFirstElement is then the last position before the
-''' key, not below first) and -32767 when the handler stopped the search.
+''' key, first - 1 when there is none) and -32767 when the handler stopped the search.
 ''' </summary>
 Public Class CBinaryFind
     Public Event CompareKeyWithElement(ByVal ElementPos As Short, ByRef bKeyMinorElement As Boolean, ByRef bElementEqualKey As Boolean, _
@@ -33,7 +33,7 @@ Public Class CBinaryFind
             m_LastElement = CShort(hi - 1)
         Else
             m_FirstElement = -32768
-            m_NotFoundFirstElement = CShort(Math.Max(first, lo - 1))
+            m_NotFoundFirstElement = CShort(lo - 1)
         End If
     End Sub
 

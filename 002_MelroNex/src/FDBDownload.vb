@@ -593,10 +593,10 @@ EndDownload:
 
 EndReset:
         If m_Connect.CommunicationStatus = eSerialError.KillProcess Then
-            CProcessError.StepEndCancelDownloadFile(DBInfo.NomeGruppo, m_NetworkAdd)
+            CProcessError.StepEndCancelDownloadFile(DBInfo.NomeGruppo, DBInfo.NetworkAdd)
             Return DialogResult.Cancel
         Else
-            CProcessError.StepEndErrorDownloadFile(DBInfo.NomeGruppo, m_NetworkAdd)
+            CProcessError.StepEndErrorDownloadFile(DBInfo.NomeGruppo, DBInfo.NetworkAdd)
             Return DialogResult.Abort
         End If
     End Function
@@ -787,6 +787,7 @@ EndReset:
     ''' </summary>
     Private Sub OperationTotalStep(ByVal StartStep As Integer, ByVal EndStep As Integer, ByVal MainMsg As String)
         'Notifiko a chi mi ha chiamato quale è il range complessivo tortalor progressbar
+        If EndStep < StartStep Then EndStep = StartStep
         pbTransfer.Minimum = StartStep
         pbTransfer.Maximum = EndStep
         pbTransfer.Value = StartStep
@@ -891,10 +892,10 @@ EndReset:
             If .FileInfoEvent.DownloadRecInterval = True Then
                 If StartFind(.FileInfoEvent, RecStart, RecEnd, DataStart, DataEnd) = False Then Return False
 
-                ' Equal start and end positions are taken to mean the period holds no records.
+                ' A start position after the end position means the period holds no records.
                 ' That file is then excluded from the download with a message, and the method
                 ' still returns True.
-                If RecStart = RecEnd Then
+                If RecStart > RecEnd Then
                     .FileInfoEvent.DownloadRecInterval = False
                     MsgBox(String.Format(ResourcesString("tmNoEventsPresentFindPeriod"), .NomeGruppo), MsgBoxStyle.Exclamation)
                 Else
@@ -906,7 +907,7 @@ EndReset:
 
             If .FileInfoData.DownloadRecInterval = True Then
                 If StartFind(.FileInfoData, RecStart, RecEnd, DataStart, DataEnd) = False Then Return False
-                If RecStart = RecEnd Then
+                If RecStart > RecEnd Then
                     .FileInfoData.DownloadRecInterval = False
                     MsgBox(String.Format(ResourcesString("tmNoDataPresentFindPeriod"), .NomeGruppo), MsgBoxStyle.Exclamation)
                 Else
@@ -936,10 +937,10 @@ EndReset:
         End If
         If cbf.FirstElement = -32768 Then
             'Record non trovato
-            Trace.WriteLine("StartDate non trovata!!! Prendo la prima precedente valida.")
-            ' When the start date is missing, the position the search gives for a missing key is
-            ' used as the start.
-            recStart = cbf.NotFoundFirstElement
+            Trace.WriteLine("StartDate non trovata!!! Prendo la prima successiva valida.")
+            ' When the start date is missing, the record after the position the search gives for a
+            ' missing key is used as the start.
+            recStart = cbf.NotFoundFirstElement + 1S
         Else
             'Record trovato
             recStart = cbf.FirstElement

@@ -214,6 +214,26 @@ Public Class DownloadTests
     End Sub
 
     <Fact>
+    Public Sub APeriodOfOneRecordIsDownloadedAndAPeriodOfNoneIsNot()
+        Dim fdm As CFileDirManager = Folders(New CFileDirManager With {.DownloadMode = EnumVarie.eDownloadRecMode.ChooseIntervalDate, .DateStart = #3/22/2024#, .DateEnd = #3/22/2024#})
+        Assert.Equal(DialogResult.OK, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS232, 1), New CDownloadImpianto, fdm))
+        Assert.Empty(m_Messages)
+        Assert.Equal({"09:00:00"}, Rows("Dati", "VMU-M_VMU-P").Select(Function(r) r(1)))
+        Assert.Equal({"07:45:00", "12:00:00"}, Rows("Eventi", "DigitalOutputs").Concat(Rows("Eventi", "Commands")).Select(Function(r) r(1)))
+
+        ' The day after the last record: each file is left out with its message.
+        Folders(fdm)
+        For Each f As String In Directory.GetFiles(m_Dir, "*.XLS", SearchOption.AllDirectories)
+            File.Delete(f)
+        Next
+        fdm.DateStart = #3/23/2024#
+        fdm.DateEnd = #3/23/2024#
+        ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS232, 1), New CDownloadImpianto, fdm)
+        Assert.Equal({String.Format(ResourcesString("tmNoEventsPresentFindPeriod"), "Gruppo 1"), String.Format(ResourcesString("tmNoDataPresentFindPeriod"), "Gruppo 1")}, m_Messages.Take(2))
+        Assert.Empty(Directory.GetFiles(m_Dir, "*.XLS", SearchOption.AllDirectories))
+    End Sub
+
+    <Fact>
     Public Sub ServiceDownloadShowsTheDatabaseInfoAndReadsBeforeRefAAndAfterRefB()
         Dim cc As CCommConfig = Comm(CCommConfig.EnumInterfaceType.RS232, 2)
         Dim di As New CDownloadImpianto With {.SelectGruppo = 1}

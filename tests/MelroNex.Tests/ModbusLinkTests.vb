@@ -165,6 +165,6 @@ Public Class DateSearchTests
         f.StartFind(10, 15, 23, Nothing)
         Assert.Equal({Short.MinValue, 14S}, {f.FirstElement, f.NotFoundFirstElement})
         f.StartFind(10, 15, 1, Nothing)
-        Assert.Equal({Short.MinValue, 10S}, {f.FirstElement, f.NotFoundFirstElement})
+        Assert.Equal({Short.MinValue, 9S}, {f.FirstElement, f.NotFoundFirstElement})
     End Sub
 End Class
