@@ -60,7 +60,7 @@ Public Class FOption
 
     ''' <summary>
     ''' Each item's value is always the hour 0..23, and only the caption changes. For example, with
-    ''' a non-zero format 13 shows "PM 1" and 12 shows "AM 12". A stored hour therefore stays valid
+    ''' a non-zero format 13 shows "PM 1", 12 shows "PM 12" and 0 shows "AM 12". A stored hour therefore stays valid
     ''' when the format is switched.
     ''' </summary>
     Private Function FillComboHour(ByVal ModoVisDataOra as Integer) As MelroNex.CListControlItem()
@@ -70,10 +70,10 @@ Public Class FOption
             If ModoVisDataOra = 0 Then
                 DisplayValue = String.Format("{0:D}", i)
             Else
-                If i <= 12 Then
-                    DisplayValue = String.Format("AM {0:D}", i)
+                If i < 12 Then
+                    DisplayValue = String.Format("AM {0:D}", ((i + 11) Mod 12) + 1)
                 Else
-                    DisplayValue = String.Format("PM {0:D}", i - 12)
+                    DisplayValue = String.Format("PM {0:D}", ((i + 11) Mod 12) + 1)
                 End If
             End If
 
@@ -176,9 +176,9 @@ Public Class FOption
         Diagnostics.Trace.WriteLine("cmdBrowse_Click")
         Dim fileName As String = ""
         Dim folderName As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-        ' The dialog starts from the saved option value, not from the text box, and falls back to
+        ' The dialog starts from the folder of the saved option value, not from the text box, and falls back to
         ' My Documents when that value is empty.
-        If m_Option.HeaderPagePath <> "" Then folderName = m_Option.HeaderPagePath
+        If m_Option.HeaderPagePath <> "" Then folderName = IO.Path.GetDirectoryName(m_Option.HeaderPagePath)
         If Not Me.SelectFolderAndFileName(folderName, fileName) Then Return
         txtHeaderPagePath.Text = IO.Path.combine(folderName, filename)
 
