@@ -312,7 +312,7 @@ Friend Class FService
             Me.m_Connect.CommConfig.SelNetworkAdd = 1
             Me.m_Connect.CommConfig.NetworkAdd = g.RealNetworkAdd
             Dim vmu As New CVmuMMainParameter(g)
-            vmu.LoadDataFromDBInstr(Me.m_DownloadImpianto.IDGruppo)
+            vmu.LoadDataFromDBInstr(listIDGruppi(0))
             Me.m_Connect.CommConfig.BaudRate = Me.m_Connect.CommConfig.ListValidBaudRate(CInt(vmu.BaudRate))
         End If
 
@@ -686,6 +686,7 @@ skipdbimpianto:
     '     Creazione
     '***************************************************************************
     Private Sub OperationTotalStep(ByVal StartStep As Integer, ByVal EndStep As Integer, ByVal MainMsg As String)
+        If EndStep < StartStep Then EndStep = StartStep
         Me.pbTransfer.Minimum = StartStep
         Me.pbTransfer.Maximum = EndStep
         Me.pbTransfer.Value = StartStep
