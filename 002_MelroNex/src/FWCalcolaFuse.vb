@@ -156,6 +156,7 @@ Public Class FWCalcolaFuse
 
         If m_SelectFuse.SelectedItem = -1 Then
             AzzeraCampiCalcolati()
+            m_ToolTip.SetToolTip(lblFinalCheck, "")
             Return
         End If
         m_CalcolaFuse.SelectedFuse(m_SelectFuse.SelectedItem)
@@ -269,6 +270,7 @@ Public Class FWCalcolaFuse
             .PWImppCustomFuse = Me.m_PW_Impp_CustomFuse.ValueSingle
             .KthCustomFuse = Me.m_Kth_CustomFuse.ValueSingle
             .In_Chosen_CustomFuse = Me.m_In_Chosen_CustomFuse.ValueSingle
+            .UpminCustomFuse = Me.m_Upmin_CustomFuse.ValueSingle
         End With
     End Sub
 
