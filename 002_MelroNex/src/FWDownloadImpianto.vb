@@ -90,6 +90,7 @@ Public Class FWDownloadImpianto
 		Dim gr As InstrProgramDataSet.CGruppoMasterRow
 		Dim da As InstrProgramDataSet.CGruppoMasterDataTable = My.DataBase.DBInstrConfig.AdapterManager.CGruppoMasterTableAdapter.GetDataByGruppiPerImpianto(Me.m_IDImpianto.SelectedItem)
 		Trace.Assert(da.Rows.Count <> 0, "Non ci sono gruppi per questo impianto!!!")
+		If da.Rows.Count = 0 Then Exit Sub
 		gr = da(0)
 		For Each gr In da.Rows
 			Me.m_IDGruppo.ctrl.Items.Add(New CListControlItem(gr.m_NomeGruppo, gr.IDGruppo))
