@@ -49,11 +49,19 @@ Public Class FWDownloadSchedule
             Else
                 Me.m_PeriodEvent.SelectedItem = .PeriodEvent
             End If
-            Me.dtpDailyStartEvent.Value = DateTime.Now
+            If .DailyStartEvent < System.Windows.Forms.DateTimePicker.MinimumDateTime Then
+                Me.dtpDailyStartEvent.Value = DateTime.Now
+            Else
+                Me.dtpDailyStartEvent.Value = .DailyStartEvent
+            End If
             ' EveryDays must lie within the control's 1 to 365 range, or the assignment throws
             ' ArgumentOutOfRangeException.
             Me.udEveryDays.Value = .EveryDays
-            Me.dtpAtHour.Value = DateTime.Now
+            If .AtHour < System.Windows.Forms.DateTimePicker.MinimumDateTime Then
+                Me.dtpAtHour.Value = DateTime.Now
+            Else
+                Me.dtpAtHour.Value = .AtHour
+            End If
             Me.chkConfirmAutomaticRead.Checked = .RequestConfirm
             Me.chkDisableAutomaticControlIfError.Checked = .DisableAutomaticControlIfError
             Me.chkStartAutomaticControl.Checked = .StartAutomaticControl

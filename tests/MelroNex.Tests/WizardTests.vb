@@ -47,7 +47,7 @@ Public Class WizardTests
 
     <Fact>
     Public Sub WizardGoesNextBackSkipsAbortsAndEndsWithTheDataOfThePages()
-        Dim schedule As New CDownloadSchedule
+        Dim schedule As New CDownloadSchedule With {.DailyStartEvent = #3/21/2024#, .AtHour = #3/21/2024 5:45:00 AM#}
         Dim pSchedule As New FWDownloadSchedule
         Dim pOption As New FOption
         Dim pFinal As Form = CType(Activator.CreateInstance(GetType(FWFinalSetupMessage), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Object() {EnumVarie.eAction.AutomaticDownloadDataEvent}, Nothing), Form)
@@ -89,6 +89,8 @@ Public Class WizardTests
         Assert.Equal(New String() {"FWDownloadSchedule", "FWFinalSetupMessage", "FWDownloadSchedule", "FWFinalSetupMessage"}, m_Shown)
         Assert.Equal(New Boolean() {False, False}, buttons)  ' no Back on the first page, no Next on the last
         Assert.Equal(2, schedule.PeriodEvent)                ' GetControlData of the page
+        ' The stored start day and hour come back from the page as they were.
+        Assert.Equal({#3/21/2024#, #3/21/2024 5:45:00 AM#}, {schedule.DailyStartEvent.Date, schedule.AtHour})
         Assert.NotNull(DirectCast(Find(pFinal, "pbInstr"), PictureBox).Image)
 
         ' A handler aborts before the last page: the wizard ends as cancelled, the page unseen.
