@@ -84,9 +84,10 @@ Public Class FWFuse
         'Se il tipo di fusibile selezionato è "Fuse Undefined" o "No Fuse" non mostriamo nessun dato calcolato
         If m_CalcolaFuse.FindTestFuseType = 0 OrElse (m_CalcolaFuse.FindTestFuseType = 1 And m_CalcolaFuse.IDFuse = -1) Then
             ' For FindTestFuseType 0, or type 1 with IDFuse -1, there are no figures to show. The
-            ' method returns before the final check, so the tooltip set on an earlier call stays.
+            ' method returns before the final check, so the tooltip of the final check is cleared here.
             pnlDatiSelectedFuse.Enabled = False
             AzzeraCampiCalcolati()
+            m_ToolTip.SetToolTip(lblFinalCheck, "")
             Exit Sub
         End If
 
@@ -183,6 +184,8 @@ Public Class FWFuse
             SetControlData()
 
         End If
+
+        Dlg.Dispose()
 
     End Sub
 
