@@ -143,14 +143,6 @@ Partial Class MyApplication
         Trace.WriteLine("Aggiornamento DB da versione base a versione 10000")
         Trace.Assert(CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "CInfoGruppo"), "Impossibile aggiornare il DB con la tabella CInfoGruppo")
 
-        'aggiorno la tabella CompatibilityControl
-        Dim MyRow As InstrProgramDataSet.CompatibilityControlRow
-        MyRow = DataBase.DBInstrConfig.CompatibilityControl.NewCompatibilityControlRow
-        MyRow.m_VersionMyDB = 10000
-        MyRow.m_ValidVersionSW = 20006
-        DataBase.DBInstrConfig.CompatibilityControl.AddCompatibilityControlRow(MyRow)
-        DataBase.DBInstrConfig.AdapterManager.CompatibilityControlTableAdapter.Update(DataBase.DBInstrConfig.CompatibilityControl)
-
         'partendo dal presupposto che la tabella CInfoGruppo è rimasta vuota e che lo sia anche CGruppoMaster
         'copio i gruppi da CGruppoMaster a CInfoGruppo
         Dim RowInfoGruppo As InstrProgramDataSet.CInfoGruppoRow
@@ -171,14 +163,23 @@ Partial Class MyApplication
 
         'modifico la tabella CInfoGruppo in modo tale che se cancello un gruppo in CGruppoMaster, cancello automaticamente 
         'le informazioni del gruppo stesso in CInfoGruppo
-        Dim cn As New OleDb.OleDbConnection(String.Format("Provider=Microsoft.Jet.OLEDB.4.0;Data Source={0}", My.Application.Info.DirectoryPath & "\InstrProgram.cfg; Jet OLEDB:Database Password=;"))
-        ' The constraint is added only after the copy, when every CInfoGruppo row points to an
-        ' existing group. The version check keeps this from running twice on the same database.
-        Dim cc As New OleDb.OleDbCommand("ALTER TABLE CInfoGruppo ADD FOREIGN KEY (IDGruppo) REFERENCES CGruppoMaster(IDGruppo) ON DELETE CASCADE;")
-        cc.Connection = cn
-        cn.Open()
-        cc.ExecuteNonQuery()
-        cn.Close()
+        Using cn As New OleDb.OleDbConnection(String.Format("Provider=Microsoft.Jet.OLEDB.4.0;Data Source={0}", My.Application.Info.DirectoryPath & "\InstrProgram.cfg; Jet OLEDB:Database Password=;"))
+            ' The constraint is added only after the copy, when every CInfoGruppo row points to an
+            ' existing group. The version check keeps this from running twice on the same database.
+            Dim cc As New OleDb.OleDbCommand("ALTER TABLE CInfoGruppo ADD FOREIGN KEY (IDGruppo) REFERENCES CGruppoMaster(IDGruppo) ON DELETE CASCADE;")
+            cc.Connection = cn
+            cn.Open()
+            cc.ExecuteNonQuery()
+            cn.Close()
+        End Using
+
+        'aggiorno la tabella CompatibilityControl
+        Dim MyRow As InstrProgramDataSet.CompatibilityControlRow
+        MyRow = DataBase.DBInstrConfig.CompatibilityControl.NewCompatibilityControlRow
+        MyRow.m_VersionMyDB = 10000
+        MyRow.m_ValidVersionSW = 20006
+        DataBase.DBInstrConfig.CompatibilityControl.AddCompatibilityControlRow(MyRow)
+        DataBase.DBInstrConfig.AdapterManager.CompatibilityControlTableAdapter.Update(DataBase.DBInstrConfig.CompatibilityControl)
 
 
     End Sub
@@ -188,21 +189,11 @@ Partial Class MyApplication
         'aggiornamento al database
         'Tabelle modificate: CFuseDatiInput, CFusibileGruppo e CompatibilityControl
         'Tabelle inserite: ProduttoriFusibili, CodiceInfoFusibili e CoeffDerating
-        Trace.Assert(CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "ProduttoriFusibili"), "Impossibile aggiornare il DB con la tabella ProduttoriFusibili")
-        Trace.Assert(CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "CodiceInfoFusibili"), "Impossibile aggiornare il DB con la tabella CodiceInfoFusibili")
-        Trace.Assert(CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "CoeffDerating"), "Impossibile aggiornare il DB con la tabella CoeffDerating")
-        Trace.Assert(CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "CFuseDatiInput"), "Impossibile aggiornare il DB con la tabella CFuseDatiInput")
-        Trace.Assert(CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "CFusibileGruppo"), "Impossibile aggiornare il DB con la tabella CFusibileGruppo")
-
-        'aggiorno la tabella CompatibilityControl
-        DataBase.DBInstrConfig.AdapterManager.CompatibilityControlTableAdapter.Fill(DataBase.DBInstrConfig.CompatibilityControl)
-        ' Rows(0) needs at least one version row. When arriving from version 10000 through the
-        ' chain above, the previous step left exactly one. Any further rows are left unchanged.
-        Dim MyRow As InstrProgramDataSet.CompatibilityControlRow = CType(DataBase.DBInstrConfig.CompatibilityControl.Rows(0), InstrProgramDataSet.CompatibilityControlRow)
-        MyRow.m_VersionMyDB = 10001
-        MyRow.m_ValidVersionSW = 20008
-        ' Only this row is saved, and it keeps its existing key.
-        DataBase.DBInstrConfig.AdapterManager.CompatibilityControlTableAdapter.Update(MyRow)
+        If Not CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "ProduttoriFusibili") Then Throw New InvalidOperationException("Impossibile aggiornare il DB con la tabella ProduttoriFusibili")
+        If Not CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "CodiceInfoFusibili") Then Throw New InvalidOperationException("Impossibile aggiornare il DB con la tabella CodiceInfoFusibili")
+        If Not CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "CoeffDerating") Then Throw New InvalidOperationException("Impossibile aggiornare il DB con la tabella CoeffDerating")
+        If Not CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "CFuseDatiInput") Then Throw New InvalidOperationException("Impossibile aggiornare il DB con la tabella CFuseDatiInput")
+        If Not CTortalorClassGlobal.DBCopyTable(My.Application.Info.DirectoryPath & "\InstrSetup.dll", My.Application.Info.DirectoryPath & "\InstrProgram.cfg", "CFusibileGruppo") Then Throw New InvalidOperationException("Impossibile aggiornare il DB con la tabella CFusibileGruppo")
 
         'creo un nuovo gruppo di dati
         Dim Fuse10001 As New CCalcolaFuse
@@ -263,17 +254,28 @@ Partial Class MyApplication
 
         'modifico le tabelle CFuseDatiInput e CFusibileGruppo in modo tale che se cancello un gruppo in CGruppoMaster, cancello automaticamente 
         'le informazioni del gruppo stesso in queste due tabelle
-        Dim cn As New OleDb.OleDbConnection(String.Format("Provider=Microsoft.Jet.OLEDB.4.0;Data Source={0}", My.Application.Info.DirectoryPath & "\InstrProgram.cfg; Jet OLEDB:Database Password=;"))
-        ' Jet rejects a foreign key when existing rows break it. Every IDGruppo written above,
-        ' taken from CVmuMMainParameter, must already exist in CGruppoMaster.
-        Dim cc1 As New OleDb.OleDbCommand("ALTER TABLE CFusibileGruppo ADD FOREIGN KEY (IDGruppo) REFERENCES CGruppoMaster(IDGruppo) ON DELETE CASCADE;")
-        cc1.Connection = cn
-        Dim cc2 As New OleDb.OleDbCommand("ALTER TABLE CFuseDatiInput ADD FOREIGN KEY (IDGruppo) REFERENCES CGruppoMaster(IDGruppo) ON DELETE CASCADE;")
-        cc2.Connection = cn
-        cn.Open()
-        cc1.ExecuteNonQuery()
-        cc2.ExecuteNonQuery()
-        cn.Close()
+        Using cn As New OleDb.OleDbConnection(String.Format("Provider=Microsoft.Jet.OLEDB.4.0;Data Source={0}", My.Application.Info.DirectoryPath & "\InstrProgram.cfg; Jet OLEDB:Database Password=;"))
+            ' Jet rejects a foreign key when existing rows break it. Every IDGruppo written above,
+            ' taken from CVmuMMainParameter, must already exist in CGruppoMaster.
+            Dim cc1 As New OleDb.OleDbCommand("ALTER TABLE CFusibileGruppo ADD FOREIGN KEY (IDGruppo) REFERENCES CGruppoMaster(IDGruppo) ON DELETE CASCADE;")
+            cc1.Connection = cn
+            Dim cc2 As New OleDb.OleDbCommand("ALTER TABLE CFuseDatiInput ADD FOREIGN KEY (IDGruppo) REFERENCES CGruppoMaster(IDGruppo) ON DELETE CASCADE;")
+            cc2.Connection = cn
+            cn.Open()
+            cc1.ExecuteNonQuery()
+            cc2.ExecuteNonQuery()
+            cn.Close()
+        End Using
+
+        'aggiorno la tabella CompatibilityControl
+        DataBase.DBInstrConfig.AdapterManager.CompatibilityControlTableAdapter.Fill(DataBase.DBInstrConfig.CompatibilityControl)
+        ' Rows(0) needs at least one version row. When arriving from version 10000 through the
+        ' chain above, the previous step left exactly one. Any further rows are left unchanged.
+        Dim MyRow As InstrProgramDataSet.CompatibilityControlRow = CType(DataBase.DBInstrConfig.CompatibilityControl.Rows(0), InstrProgramDataSet.CompatibilityControlRow)
+        MyRow.m_VersionMyDB = 10001
+        MyRow.m_ValidVersionSW = 20008
+        ' Only this row is saved, and it keeps its existing key.
+        DataBase.DBInstrConfig.AdapterManager.CompatibilityControlTableAdapter.Update(MyRow)
 
     End Sub
 End Class
