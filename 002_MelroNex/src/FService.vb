@@ -786,7 +786,7 @@ skipdbimpianto:
     '******************************************************************************************
     Private Function VerifyPassword() As Boolean
         'verifica la password
-        If (Me.m_InstrInfo.PasswordSetupCfg = 0) Or (Me.m_Connect.CommConfig.Password = 3721) Then
+        If (Me.m_InstrInfo.PasswordSetupCfg = 0) Or (Me.m_Connect.CommConfig.Password = CInstrInfo.PassPourTout) Then
             'Non richiede la password
             Return True
         End If
