@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-'The head of CGruppoMasterDataTable (the rest is in InstrProgramDataSet.4.Designer.vb).
+'The head of CGruppoMasterDataTable (the rest is in InstrProgramDataSet.CGruppoMasterDataTable-CLinkAlarmDataTable.Designer.vb).
 Partial Public Class InstrProgramDataSet
     
     '''<summary>
