@@ -297,9 +297,9 @@ Public Class CRowVariable
 
                     ' An input raises an alarm only when it is marked in use in the link table and
                     ' its status equals 1. m_pLinkAlarm must not be Nothing here.
-                    m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 0, (m_pLinkAlarm.DigInUse(m_ModulePos, 0) = CByte(1)) And CBool(m_StatusIn1 = CInt(1)))
-                    m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 1, (m_pLinkAlarm.DigInUse(m_ModulePos, 1) = CByte(1)) And CBool(m_StatusIn2 = CInt(1)))
-                    m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 2, (m_pLinkAlarm.DigInUse(m_ModulePos, 2) = CByte(1)) And CBool(m_StatusIn3 = CInt(1)))
+                    m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 0, (m_pLinkAlarm.DigInUse(m_ModulePos, 0) = 1) And (m_StatusIn1 = 1))
+                    m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 1, (m_pLinkAlarm.DigInUse(m_ModulePos, 1) = 1) And (m_StatusIn2 = 1))
+                    m_AlarmBit = CTortalorClassGlobal.BitCopy(m_AlarmBit, 2, (m_pLinkAlarm.DigInUse(m_ModulePos, 2) = 1) And (m_StatusIn3 = 1))
 
                 End If
 
@@ -543,7 +543,7 @@ Public Class CRowVariable
         If StatusOut = CInt(ViewVariableConst.VALUE_NOT_PRESENT) Then
             Return ViewVariableConst.VARIABLE_NORMAL & ViewVariableConst.TEXT_NO_VALUE
 
-        ElseIf UseDigOut <> CInt(1) Then
+        ElseIf UseDigOut <> 1 Then
 
             ' Outputs not in mode 1 get no colour prefix and no link marker.
             Return Label & String.Format(CTortalorClassGlobal.ResourcesString("tmOutStatus", StatusOut), String.Empty)
@@ -572,12 +572,12 @@ Public Class CRowVariable
 
             ' An output whose initial state is 1 is shown inverted: a raw 0 is displayed and
             ' coloured as 1 (alarm), and a raw 1 as 0.
-            If InitialOutState = CInt(1) Then
+            If InitialOutState = 1 Then
                 StatusOut = StatusOut Xor 1
             End If
 
 
-            If StatusOut = CInt(1) Then
+            If StatusOut = 1 Then
                 Return ViewVariableConst.VARIABLE_ALARM & Label & String.Format(CTortalorClassGlobal.ResourcesString("tmOutStatus", StatusOut), mode)
             Else
                 Return ViewVariableConst.VARIABLE_NORMAL & Label & String.Format(CTortalorClassGlobal.ResourcesString("tmOutStatus", StatusOut), mode)
