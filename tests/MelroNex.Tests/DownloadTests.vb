@@ -222,7 +222,6 @@ Public Class DownloadTests
         Assert.Equal({"07:45:00", "12:00:00"}, Rows("Eventi", "DigitalOutputs").Concat(Rows("Eventi", "Commands")).Select(Function(r) r(1)))
 
         ' The day after the last record: each file is left out with its message.
-        Folders(fdm)
         For Each f As String In Directory.GetFiles(m_Dir, "*.XLS", SearchOption.AllDirectories)
             File.Delete(f)
         Next
