@@ -116,7 +116,9 @@ Public Class CProcessEvent
         ' workbook is kept until the export copies the template.
         If fdm.EventDownload And File.Exists(m_FileDestEventsXLS) Then
             If MsgBox(String.Format(ResourcesString("tmEventFileAlreadyExist"), m_FileDestEventsXLS), MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.No Then
-                ' Answering No returns with the file names set and the status still NotStarted.
+                ' Answering No takes this file out of the download: the caller skips it, and the
+                ' instrument keeps its records.
+                fi.DownloadRecInterval = False
                 Exit Sub
             Else
                 'Cancello il file per poter ricominciare
@@ -194,14 +196,16 @@ Public Class CProcessEvent
         ' Tables(0) of each DataSet.
         InitSheetEvent()
 
-        ' Exceptions from reading the binary file are only traced. Finally still writes the rows
-        ' gathered so far, so a failure midway leaves a workbook with a partial set of events.
+        ' An exception from reading the binary file is traced and marks the export as failed, so an
+        ' automatic download does not reset the instrument. Finally still writes the rows gathered
+        ' so far, so a failure midway leaves a workbook with a partial set of events.
         Try
             'Apertura e processo del file BINARIO
             ProcessFileBinario()
         Catch ex As Exception
             Trace.WriteLine("Eccezione in CProcessMisure::ProcessFileBinario()")
             Trace.WriteLine(ex.Message)
+            ProcessModeStatus = ProcessMode.ExportError
         Finally
 
             'Chiusura del file XLS
@@ -412,16 +416,18 @@ Public Class CProcessEvent
         End If
 
         'LOOP di lettura / scrittura del file binario
-        For nr = 0 To nRecord - 1 'il file inizia da 0
-            If Me.m_OperationCurrentStepCallBack IsNot Nothing Then
-                ' Progress is 1-based, for example "3\10" for the third of ten records.
-                Me.m_OperationCurrentStepCallBack.Invoke(nr + 1, String.Format(ResourcesString("tfConvertEventsInProgress"), String.Format("{0:D}\{1:D}", nr + 1, nRecord)))
-            End If
-            ConvertRecord(biReader.ReadBytes(dimRecord))
-        Next
-
-        ' Closing the reader also closes the underlying stream.
-        biReader.Close()
+        Try
+            For nr = 0 To nRecord - 1 'il file inizia da 0
+                If Me.m_OperationCurrentStepCallBack IsNot Nothing Then
+                    ' Progress is 1-based, for example "3\10" for the third of ten records.
+                    Me.m_OperationCurrentStepCallBack.Invoke(nr + 1, String.Format(ResourcesString("tfConvertEventsInProgress"), String.Format("{0:D}\{1:D}", nr + 1, nRecord)))
+                End If
+                ConvertRecord(biReader.ReadBytes(dimRecord))
+            Next
+        Finally
+            ' Closing the reader also closes the underlying stream.
+            biReader.Close()
+        End Try
 
         Trace.WriteLine("Fine CProcessMisure::ProcessFileBinario()")
 

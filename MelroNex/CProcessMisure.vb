@@ -118,8 +118,9 @@ Public Class CProcessMisure
         If fdm.DataDownload And System.IO.File.Exists(m_FileDestDatiXLS) Then
             If (MsgBox(String.Format(CTortalorClassGlobal.ResourcesString("tmDataFileAlreadyExist"), m_FileDestDatiXLS), _
               MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No) Then
-                ' Declining leaves the status NotStarted, so a later TerminateProcess does
-                ' nothing.
+                ' Declining takes this file out of the download: the caller skips it, and the
+                ' instrument keeps its records.
+                fi.DownloadRecInterval = False
                 Exit Sub
             Else
                 System.IO.File.Delete(m_FileDestDatiXLS)
@@ -200,6 +201,7 @@ Public Class CProcessMisure
         Catch ex As Exception
             Trace.WriteLine("Eccezione in CProcessMisure::ProcessFileBinario()")
             Trace.WriteLine(ex.Message)
+            ProcessModeStatus = ProcessMode.ExportError
         Finally
             ' This runs in Finally, so records converted before a failure in the binary file are
             ' still written to the workbook.
@@ -369,13 +371,16 @@ Public Class CProcessMisure
         If Not m_OperationTotalStepCallBack Is Nothing Then
             m_OperationTotalStepCallBack(1, wMisureRecord, CTortalorClassGlobal.ResourcesString("tmConvertDataDB"))
         End If
-        For intCount As Integer = 0 To wMisureRecord - 1
-            If Not m_OperationCurrentStepCallBack Is Nothing Then
-                m_OperationCurrentStepCallBack(intCount + 1, String.Format(CTortalorClassGlobal.ResourcesString("tfConvertMeasureInProgress"), String.Format("{0:D}\{1:D}", intCount + 1, wMisureRecord)))
-            End If
-            ConvertRecord(BinaryReader.ReadBytes(wSizeFile))
-        Next
-        BinaryReader.Close()
+        Try
+            For intCount As Integer = 0 To wMisureRecord - 1
+                If Not m_OperationCurrentStepCallBack Is Nothing Then
+                    m_OperationCurrentStepCallBack(intCount + 1, String.Format(CTortalorClassGlobal.ResourcesString("tfConvertMeasureInProgress"), String.Format("{0:D}\{1:D}", intCount + 1, wMisureRecord)))
+                End If
+                ConvertRecord(BinaryReader.ReadBytes(wSizeFile))
+            Next
+        Finally
+            BinaryReader.Close()
+        End Try
         System.Diagnostics.Trace.WriteLine("Fine CProcessMisure::ProcessFileBinario()")
     End Sub
 

@@ -34,6 +34,8 @@ Public Class DownloadTests
 
     Private ReadOnly m_Dir As String = Path.Combine(Path.GetTempPath(), "MelroNexDownload" & Guid.NewGuid.ToString("N"))
     Private ReadOnly m_Messages As New List(Of String)
+    ' What each message box is answered.
+    Private m_Answer As DialogResult = DialogResult.Cancel
     ' The last download window seen open: its DialogResult once FMain's handler is back.
     Private m_DBDownload As FDBDownload
 
@@ -49,7 +51,7 @@ Public Class DownloadTests
     End Sub
 
     ''' <summary>
-    ''' Runs show() and answers what it opens: a message box is noted and closed; a wizard page gets
+    ''' Runs show() and answers what it opens: a message box is noted and answered; a wizard page gets
     ''' page(form), then Next (End on the last page), and Cancel if it stays open after a message;
     ''' a finished TX/RX test has its lines noted and is closed.
     ''' </summary>
@@ -60,7 +62,7 @@ Public Class DownloadTests
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
                                    If f.GetType.Name = "MessageBoxForm" Then
                                        m_Messages.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                                       f.Close()
+                                       f.DialogResult = m_Answer
                                    ElseIf TypeOf f Is FWizardBase AndAlso f.Visible Then
                                        Dim w As FWizardBase = CType(f, FWizardBase)
                                        If Not seen.ContainsKey(w) Then
@@ -169,6 +171,14 @@ Public Class DownloadTests
         Assert.Equal({"25.3", "18", "96.5", "12345.6", "41.5", "18", "0.812", "3.4"}, main(0).Skip(2))
         Assert.Equal({"1", "4417", "97.9", "49.29", "8.1", "608.5"}, Rows("Dati", "Module2")(0).Skip(2))
         Assert.Equal({"0", "0", "0", "0", "0", "0"}, Rows("Dati", "Module5")(0).Skip(2))
+
+        ' Again, answering No for both workbooks: each is kept as it was and its file left out.
+        Dim books As String() = {"Eventi", "Dati"}.Select(Function(d) Directory.GetFiles(Path.Combine(m_Dir, d)).Single).ToArray
+        Dim written As Date() = books.Select(Function(b) File.GetLastWriteTime(b)).ToArray
+        m_Answer = DialogResult.No
+        Assert.Equal(DialogResult.OK, ManualDownload(Comm(CCommConfig.EnumInterfaceType.RS232, 1), New CDownloadImpianto, fdm))
+        Assert.Equal({String.Format(ResourcesString("tmEventFileAlreadyExist"), books(0)), String.Format(ResourcesString("tmDataFileAlreadyExist"), books(1))}, m_Messages)
+        Assert.Equal(written, books.Select(Function(b) File.GetLastWriteTime(b)))
     End Sub
 
     ''' <summary>
