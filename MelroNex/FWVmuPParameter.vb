@@ -118,6 +118,8 @@ Public Class FWVmuPParameter
             m_SetPoint2.Value = .SetPoint2(index)
             m_Delay.Value = .Delay(index)
         End With
+        ' A link that the probe connection locks is forced back to 0 over the stored one.
+        SelectTabAlarm(index)
     End Sub
 
     Private Sub SetControlDataAlarmError(ByVal index As Integer)

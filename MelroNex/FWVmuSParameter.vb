@@ -153,6 +153,8 @@ Public Class FWVmuSParameter
             m_SetPoint2.Value = .SetPoint2(index)
             m_Delay.Value = .Delay(index)
         End With
+        ' The link of a disabled function is forced back to 0 over the stored one.
+        SelectTabAlarm(index)
     End Sub
 
     Private Sub SetControlDataAlarmError(ByVal index As Integer)
@@ -190,8 +192,7 @@ Public Class FWVmuSParameter
         'aggiungi controlli 
         e.TabPage.Controls.Add(Me.frmVmuSAlarm)
         SelectTabAlarm(e.TabPageIndex)
-        ' SelectTabAlarm runs first because it may force the link to 0 for a disabled function;
-        ' the stored values are then loaded for this tab.
+        ' The stored values are then loaded for this tab; a disabled function's link stays 0.
         SetControlDataVmuSAlarm(e.TabPageIndex)
 
     End Sub

@@ -126,6 +126,35 @@ Public Class PlantTests
     End Sub
 
     <Fact>
+    Public Sub AnAlarmTheModuleCannotRaiseKeepsNoLinkOnItsTab()
+        Dim g As CGestioneImpianti = NuovoGruppo()
+        Dim s As CVmuSParameter = CType(g.CollCDataWizard("CVmuModulo01_VmuS"), CVmuSParameter)
+        Dim p As CVmuPParameter = CType(g.CollCDataWizard("CVmuPParameter"), CVmuPParameter)
+        ' String control and efficiency off, no probe for the cell and the air; links stored before.
+        s.VmuMMainParameter.StringControlFunction = 0
+        s.VmuMMainParameter.PVEfficiencyEnable = 0
+        p.ProbeConnect = 0
+        For i As Integer = 0 To 1
+            s.AlarmLink(i) = 1
+            p.AlarmLink(i) = 1
+        Next
+        For Each pagina As String In {"CVmuModulo01_VmuS", "CVmuPParameter"}
+            Using page As FWizardBase = g.CollFWizard(pagina)
+                page.LocalData = g.CollCDataWizard(pagina)
+                page.Show()
+                Application.DoEvents()
+                Dim link As ComboBox = CType(page.Controls.Find("cmbAlarmLink", True).Single, ComboBox)
+                Assert.Equal(0, CType(link.SelectedItem, CListControlItem).ID)
+                CType(page.Controls.Find(If(TypeOf page Is FWVmuSParameter, "tsVmuSAlarm", "tsVmuPAlarm"), True).Single, TabControl).SelectedIndex = 1
+                Assert.Equal(0, CType(link.SelectedItem, CListControlItem).ID)
+                Assert.False(link.Parent.Controls.Find(If(TypeOf page Is FWVmuSParameter, "pnlParmetriVmuSAlarm", "pnlParmetriVmuPAlarm"), True).Single.Enabled)
+                page.GetControlData()
+            End Using
+        Next
+        Assert.Equal({0S, 0S, 0S, 0S}, {s.AlarmLink(0), s.AlarmLink(1), p.AlarmLink(0), p.AlarmLink(1)})
+    End Sub
+
+    <Fact>
     Public Sub FuseVerdictUsesTheDeratingBandOfTheFuse()
         Dim f As New CCalcolaFuse(True)
         ' The catalogue's fuses that pass the checks with the default string.
